@@ -1,0 +1,34 @@
+Public Class PIMFavoritosItem
+    ''' <summary>
+    ''' Visible is also False while any parent is hidden.
+    ''' </summary>
+    Public Function IsEnabled() As Boolean
+        Return Visible
+    End Function
+    Public Property Nombre As String
+        Get
+            Return LabelNombre.Text
+        End Get
+        Set(value As String)
+            _LabelNombre.Text = value
+            If (DesignMode) Then Invalidate()
+        End Set
+    End Property
+    Public Property Descripcion As String
+        Get
+            Return LabelDescripcion.Text
+        End Get
+        Set(value As String)
+            _LabelDescripcion.Text = value
+            If (DesignMode) Then Invalidate()
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Hiding rather than disposing keeps the item in the section's list, where GetFavorites skips
+    ''' it.
+    ''' </summary>
+    Private Sub ButtonRemove_Click(sender As Object, e As EventArgs) Handles ButtonRemove.Click
+        Visible = False
+    End Sub
+End Class

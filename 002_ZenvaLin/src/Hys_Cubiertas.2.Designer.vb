@@ -1,0 +1,67 @@
+Partial Class Hys_Cubiertas
+    Inherits InterfaceControls.MyForm
+
+
+    Friend WithEvents Logo As BIMControlesPriletec.PIMLogotipo
+    Friend WithEvents BtnAceptar As BIMControlesPriletec.PIMButtonInf
+    Friend WithEvents BarraEstado1 As InterfaceControls.BarraEstado
+    Friend WithEvents BandaSuperior1 As InterfaceControls.BandaSuperior
+    Friend WithEvents PanelOpciones As FlowLayoutPanel
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Label6 As Label
+    Friend WithEvents C_PosAislante As ComboBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents C_Camara As ComboBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents C_Soporte As ComboBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents C_Acabado As ComboBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents C_Tipo As ComboBox
+    Friend WithEvents Label15 As Label
+    Friend WithEvents PanelCumpleCaracteristicas As BIMControlesPriletec.PIMGrupo
+    Friend WithEvents Imagen As PictureBox
+    Friend WithEvents PanelCumpleCTE As BIMControlesPriletec.PIMGrupo
+    Friend WithEvents PanelCumpleUsuario As BIMControlesPriletec.PIMGrupo
+    Friend WithEvents PimCteHR As BIMControlesPriletec.PIMGrupo
+    Friend WithEvents PimCteHE As BIMControlesPriletec.PIMGrupo
+    Friend WithEvents PimCteHS As BIMControlesPriletec.PIMGrupo
+    Friend WithEvents PimCteSI As BIMControlesPriletec.PIMGrupo
+    Friend WithEvents PanelListado As BIMControlesPriletec.PIMGrupo
+    Friend WithEvents Leyenda As Button
+    Friend WithEvents PimListaFamilias As BIMControlesPriletec.PIMListaFamilias
+    Friend WithEvents PanelBeneficios As BIMControlesPriletec.PIMGrupo
+    Friend WithEvents Ben_Ecologico As BIMControlesPriletec.PIMItemBeneficio
+    Friend WithEvents PimItemBeneficio5 As BIMControlesPriletec.PIMItemBeneficio
+    Friend WithEvents Ben_resistenciaFuego As BIMControlesPriletec.PIMItemBeneficio
+    Friend WithEvents Ben_ResistenciaHeladas As BIMControlesPriletec.PIMItemBeneficio
+    Friend WithEvents Ben_Termico As BIMControlesPriletec.PIMItemBeneficio
+    Friend WithEvents Bnf_Estanqueidad As BIMControlesPriletec.PIMItemBeneficio
+    Friend WithEvents PanelFamilia As BIMControlesPriletec.PIMFamilies
+    Friend WithEvents PimGrupo1 As BIMControlesPriletec.PIMGrupo
+    Friend WithEvents PanelFiltros As FlowLayoutPanel
+    Friend WithEvents CrearNuevo As BIMControlesPriletec.PIMButtonAction
+    Friend WithEvents SustituirManual As BIMControlesPriletec.PIMButtonAction
+    Friend WithEvents SustituirAuto As BIMControlesPriletec.PIMButtonAction
+    Friend WithEvents H_PosAislante As BIMControlesPriletec.PIMCheckBox
+    Friend WithEvents H_Soporte As BIMControlesPriletec.PIMCheckBox
+    Friend WithEvents H_Camara As BIMControlesPriletec.PIMCheckBox
+    Friend WithEvents H_Acabado As BIMControlesPriletec.PIMCheckBox
+    Friend WithEvents H_Tipo As BIMControlesPriletec.PIMCheckBox
+    Friend WithEvents TextoSin As Label
+    Friend WithEvents CteHR As BIMControlesPriletec.PIMPanelCTE
+    Friend WithEvents HR_Uso As ComboBox
+    Friend WithEvents CteHE As BIMControlesPriletec.PIMPanelCTE
+    Friend WithEvents HE_Zona As ComboBox
+    Friend WithEvents CteHS As BIMControlesPriletec.PIMPanelCTE
+    Friend WithEvents CteSI As BIMControlesPriletec.PIMPanelCTE
+    Friend WithEvents BtnAtras As BIMControlesPriletec.PIMButtonInf
+    Friend WithEvents Btn_VerTipos As Button
+    Friend WithEvents InfoButton_ZonaRuido As Button
+    Friend WithEvents InfoButton_Indice_Ruido As Button
+    Friend WithEvents HR_Zona_Ruido As ComboBox
+    Friend WithEvents HR_Indice_Ruido As ComboBox
+    Friend WithEvents HR_Tipo_Edificio As ComboBox
+    Friend WithEvents cteHE_Valor As Label
+    Friend WithEvents Label10 As Label
+End Class

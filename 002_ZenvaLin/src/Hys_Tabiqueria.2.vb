@@ -1,0 +1,53 @@
+Imports Autodesk.Revit.UI
+Imports ZenvaLin.RevitUtilities
+
+Imports BIMControlesPriletec
+Imports BIMControlesPriletec.BIMUtilidades
+Imports FormUtilities
+
+Partial Public Class Hys_Tabiqueria
+    Inherits InterfaceControls.MyForm
+
+    Public Sub New()
+        ' Llamada necesaria para el diseñador.
+        InitializeComponent()
+
+        ' Establece el tipo de formulario
+        Barrasuperior = New InterfaceControls.BarraSuperior(Me, hkeyReg, InterfaceControls.BarraSuperior.tipoForm.Pared, Nothing, True, True, Nothing)
+
+    End Sub
+
+    Private tipoVentana As Ventana = Ventana.Avanzada
+
+    Dim cambiando As Boolean = False
+    ''' <summary>
+    ''' Field initializers run before the constructor body, so this path is already set when the
+    ''' constructor passes it to BarraSuperior.
+    ''' </summary>
+    Private hkeyReg As String = "Planillas\PIM-Priletec\Tabiqueria"
+    ''' <summary>
+    ''' This is built during field initialization, before InitializeComponent, so Working receives
+    ''' the form before its controls exist.
+    ''' </summary>
+    Private msgError As New Working(Me)
+
+    Private WithEvents filtroCteSI_pared As FiltroCte = Nothing
+    Private WithEvents filtroCteHE As FiltroCte = Nothing
+
+
+    Dim filtrando As Boolean = False
+
+    Dim debugCounter As Integer = 0
+
+    Private WithEvents TooltipTipoPared As PIMTooltip = Nothing
+    Private WithEvents TooltipExigenciaHR As PIMTooltip = Nothing
+    Private WithEvents TooltipTipoParedHR As PIMTooltip = Nothing
+    Private WithEvents TooltipTipoParedHE As PIMTooltip = Nothing
+    Private WithEvents TooltipValorHE As PIMTooltip = Nothing
+    Private WithEvents TooltipPropagacionInterior As PIMTooltip = Nothing
+    Private WithEvents TooltipParedSustentante As PIMTooltip = Nothing
+    Private WithEvents TooltipUsoSector1 As PIMTooltip = Nothing
+    Private WithEvents TooltipUsoSector2 As PIMTooltip = Nothing
+    Private WithEvents TooltipAlturaEvacuacion2 As PIMTooltip = Nothing
+
+End Class
