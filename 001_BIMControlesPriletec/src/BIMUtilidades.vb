@@ -256,8 +256,9 @@ Public Class BIMUtilidades
                 file = Me.PathAddinRevit & "\datas\" & nombreType & "\Images\" & file
                 ' extension is given without the dot, e.g. "png"; the full path is returned only
                 ' if that file exists.
+                ' Returned with the platform's separator, which Image.FromFile needs off Windows.
                 If My.Computer.FileSystem.FileExists(file & "." & extension) Then
-                    Return file & "." & extension
+                    Return (file & "." & extension).Replace("", IO.Path.DirectorySeparatorChar)
                 End If
             End If
             Return Nothing

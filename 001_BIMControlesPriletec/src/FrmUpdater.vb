@@ -179,6 +179,13 @@ Public Class FrmUpdater
         ButtonCancelClose.Text = "Cerrar"
     End Sub
 
+    ' shows the counters kept while downloading: file n of total, megabytes done of total
+    Private Sub UpdateLabels()
+        LabelFileNumber.Text = String.Format(fileCounterString, currentDownloadedFiles, Filelist.Count())
+        LabelProgress.Text = String.Format(downloadProgressString, Math.Round(currentDownloadedSize / 1048576, 2), Math.Ceiling(DOWNLOAD_TOTAL_BYTES / 1048576))
+        If DOWNLOAD_TOTAL_BYTES > 0 Then ProgressBar1.Value = Math.Min(ProgressBar1.Maximum, CInt(currentDownloadedSize * ProgressBar1.Maximum / DOWNLOAD_TOTAL_BYTES))
+    End Sub
+
     Private Shared Function IsInsideFolder(ByVal baseFolder As String, ByVal candidatePath As String) As Boolean
         Try
             Dim fullBase As String = Path.GetFullPath(baseFolder).TrimEnd(Path.DirectorySeparatorChar) & Path.DirectorySeparatorChar

@@ -69,7 +69,7 @@ Partial Class Hys_Acerca
         Me.PimGrupo2.Size = New System.Drawing.Size(660, 377)
         Me.PimGrupo2.SubTitle = ""
         Me.PimGrupo2.TabIndex = 62
-        Me.PimGrupo2.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.simpleCheck
+        Me.PimGrupo2.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimGrupo2.Title = "DISEÑADA Y DESARROLLADA POR"
         '
         'Fabricantes
@@ -133,7 +133,7 @@ Partial Class Hys_Acerca
         Me.PimGrupo1.Size = New System.Drawing.Size(660, 127)
         Me.PimGrupo1.SubTitle = ""
         Me.PimGrupo1.TabIndex = 61
-        Me.PimGrupo1.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.simpleCheck
+        Me.PimGrupo1.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimGrupo1.Title = "HERRAMIENTA PIM-PRILETEC SOLUCIONES CERÁMICAS"
         '
         'Label2

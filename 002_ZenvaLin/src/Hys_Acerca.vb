@@ -9,7 +9,7 @@ Public Class Hys_Acerca
         InitializeComponent()
 
         ' Created after InitializeComponent so the designer-built controls already exist.
-        Barrasuperior = New BarraSuperior(Me, hkeyReg, False, Nothing, True, True, Nothing)
+        Barrasuperior = New BarraSuperior(Me, hkeyReg, BarraSuperior.tipoForm.Normal, Nothing, True, True, Nothing)
 
     End Sub
 

@@ -180,7 +180,7 @@ Partial Class Hys_Adoquines
         Me.PanelCumpleCTE.Size = New System.Drawing.Size(740, 131)
         Me.PanelCumpleCTE.SubTitle = ""
         Me.PanelCumpleCTE.TabIndex = 97
-        Me.PanelCumpleCTE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Slide
+        Me.PanelCumpleCTE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleCTE.Title = "BUSCAR ADOQUINES PARA EL PREDIMENSIONADO SEGÚN CTE:"
         '
         'PimCteSua
@@ -197,7 +197,7 @@ Partial Class Hys_Adoquines
         Me.PimCteSua.Size = New System.Drawing.Size(729, 100)
         Me.PimCteSua.SubTitle = ""
         Me.PimCteSua.TabIndex = 4
-        Me.PimCteSua.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Check
+        Me.PimCteSua.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteSua.Title = "CTE-SUA"
         '
         'BtnCteSua
@@ -219,7 +219,7 @@ Partial Class Hys_Adoquines
         '
         'CteSUA
         '
-        Me.CteSUA.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.CTTE_SUA
+        Me.CteSUA.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.SUA
         Me.CteSUA.Controls.Add(Me.Label1)
         Me.CteSUA.Controls.Add(Me.SUA_CaracteristicasSuelo)
         Me.CteSUA.Controls.Add(Me.Label7)
@@ -325,7 +325,7 @@ Partial Class Hys_Adoquines
         Me.PanelListado.Size = New System.Drawing.Size(740, 246)
         Me.PanelListado.SubTitle = "14 adoquines encontrados"
         Me.PanelListado.TabIndex = 3
-        Me.PanelListado.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Slide
+        Me.PanelListado.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelListado.Title = "LOS ADOQUINES QUE CUMPLEN LOS CRITERIOS SON:"
         '
         'ButtonLeyendaFamilias
@@ -378,7 +378,7 @@ Partial Class Hys_Adoquines
         Me.PanelBeneficios.Size = New System.Drawing.Size(740, 132)
         Me.PanelBeneficios.SubTitle = ""
         Me.PanelBeneficios.TabIndex = 94
-        Me.PanelBeneficios.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Slide
+        Me.PanelBeneficios.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelBeneficios.Title = "BENEFICIOS DE UTILIZAR ESTOS ADOQUINES EN SU PROYECTO"
         '
         'Ben_Ecologico
@@ -490,7 +490,7 @@ Partial Class Hys_Adoquines
         Me.PimGrupo1.Size = New System.Drawing.Size(740, 100)
         Me.PimGrupo1.SubTitle = ""
         Me.PimGrupo1.TabIndex = 95
-        Me.PimGrupo1.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Slide
+        Me.PimGrupo1.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PimGrupo1.Title = "APLIQUE CERAMIA EN EL PROYECTO"
         '
         'CrearNuevo
@@ -504,7 +504,7 @@ Partial Class Hys_Adoquines
         Me.CrearNuevo.Name = "CrearNuevo"
         Me.CrearNuevo.Size = New System.Drawing.Size(225, 65)
         Me.CrearNuevo.TabIndex = 57
-        Me.CrearNuevo.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.Create
+        Me.CrearNuevo.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.dibujar
         Me.CrearNuevo.Title = "CREAR NUEVO ADOQUÍN"
         '
         'SustituirAuto
@@ -518,7 +518,7 @@ Partial Class Hys_Adoquines
         Me.SustituirAuto.Name = "SustituirAuto"
         Me.SustituirAuto.Size = New System.Drawing.Size(225, 65)
         Me.SustituirAuto.TabIndex = 58
-        Me.SustituirAuto.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.ReplaceAuto
+        Me.SustituirAuto.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.sustituirAuto
         Me.SustituirAuto.Title = "SUSTITUIR AUTOMÁTICAMENTE"
         '
         'SustituirManual
@@ -532,7 +532,7 @@ Partial Class Hys_Adoquines
         Me.SustituirManual.Name = "SustituirManual"
         Me.SustituirManual.Size = New System.Drawing.Size(225, 65)
         Me.SustituirManual.TabIndex = 59
-        Me.SustituirManual.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.ReplaceManual
+        Me.SustituirManual.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.sustituirManual
         Me.SustituirManual.Title = "SUSTITUIR MANUALMENTE"
         '
         'Panel1
@@ -603,7 +603,7 @@ Partial Class Hys_Adoquines
         Me.PanelCumpleCaracteristicas.Size = New System.Drawing.Size(373, 149)
         Me.PanelCumpleCaracteristicas.SubTitle = ""
         Me.PanelCumpleCaracteristicas.TabIndex = 100
-        Me.PanelCumpleCaracteristicas.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Slide
+        Me.PanelCumpleCaracteristicas.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleCaracteristicas.Title = "BUSCAR ADOQUINES DEL TIPO..."
         '
         'InfoButton_Color

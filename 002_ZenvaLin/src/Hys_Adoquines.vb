@@ -83,9 +83,9 @@ Public Class Hys_Adoquines
             Me.createFilter(True)
 
             'TOOLTIP
-            Me.Tooltip = New BIMUtilidades.PIMTooltip(Leyenda, "Leyenda.html", "DEFINICIONES DE LA LEYENDA", TypeObject.Adoquines, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Normal, True, Nothing)
-            Me.TooltipTipoPavimento = New BIMUtilidades.PIMTooltip(InfoButton_TipoPavimento, "info_tipo_pavimento.html", "TIPO DE PAVIMENTO", TypeObject.Adoquines, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Normal, True, C_Tipo)
-            Me.TooltipColor = New BIMUtilidades.PIMTooltip(InfoButton_Color, "info_color.html", "COLOR", TypeObject.Adoquines, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Normal, True, C_Tipo)
+            Me.Tooltip = New BIMUtilidades.PIMTooltip(Leyenda, "Leyenda.html", "DEFINICIONES DE LA LEYENDA", TypeObject.Adoquines, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, Nothing)
+            Me.TooltipTipoPavimento = New BIMUtilidades.PIMTooltip(InfoButton_TipoPavimento, "info_tipo_pavimento.html", "TIPO DE PAVIMENTO", TypeObject.Adoquines, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, C_Tipo)
+            Me.TooltipColor = New BIMUtilidades.PIMTooltip(InfoButton_Color, "info_color.html", "COLOR", TypeObject.Adoquines, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, C_Tipo)
 
             ' CONTROLAR BOTONES
 
@@ -143,9 +143,9 @@ Public Class Hys_Adoquines
             ' previous one.
             If (diccionario.Item("Tipo aparejo".ToUpper()) = C_Aparejo.Text) And (diccionario.Item("Color aparejo".ToUpper().ToUpper()) = C_Color.Text) Then
                 encontrada = True
-                ' A row whose "IMAGEN TRAMA" value is X loads datas\adoquines\Images\tramas\X.jpg
+                ' A row whose "IMAGEN TRAMA" value is X loads datas\Adoquines\Images\tramas\X.jpg
                 ' from the add-in folder.
-                ImagenAdoquin.Image = Image.FromFile(myDatas.PathAddinRevit + "\datas\adoquines\Images\tramas\" + diccionario.Item("Imagen trama".ToUpper()) + ".jpg")
+                ImagenAdoquin.Image = Image.FromFile(myDatas.getImage(TypeObject.Adoquines, "tramas\" + diccionario.Item("Imagen trama".ToUpper()), "jpg"))
                 Exit For
             End If
         Next
@@ -328,7 +328,7 @@ Public Class Hys_Adoquines
         ' import.
         currentRteFile = PimListaFamilias.currentItem.properties.Item("Nombre del archivo".ToUpper)
         'ejecuto la opción elegida menos en el caso de sustituir manualmente
-        If sender.Tipo = PIMButtonAction.typeAction.ReplaceAuto Then
+        If sender.Tipo = PIMButtonAction.typeAction.sustituirAuto Then
             Dim familyName As String = PanelFamilia.Familia
 
             If familyName Is Nothing Then

@@ -197,7 +197,7 @@ Partial Class Hys_Buscador
         Me.PimLogotipo1.Name = "PimLogotipo1"
         Me.PimLogotipo1.Size = New System.Drawing.Size(227, 74)
         Me.PimLogotipo1.TabIndex = 44
-        Me.PimLogotipo1.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Model
+        Me.PimLogotipo1.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Cubiertas
         '
         'Hys_Buscador
         '

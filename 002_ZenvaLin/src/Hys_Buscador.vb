@@ -150,13 +150,17 @@ Public Class Hys_Buscador
     End Sub
 
     ''' <summary>
-    ''' Nothing is copied back here, so the public fields keep their current values.
+    ''' Favourites mix categories, so the family type is copied back from the window too.
     ''' </summary>
     Private Sub Favoritos_Click(sender As Object, e As EventArgs) Handles Favoritos.Click
 
         CloseBuscador()
         Dim _formTabla As New Hys_Favoritos()
         _formTabla.ShowDialog(RevitUtilities.ApplicationRevit.GetRevitWindowHandle)
+        Me.actionToExecute = _formTabla.actionToExecute
+        Me.currentFamily = _formTabla.currentFamily
+        Me.currentRteFile = _formTabla.currentRteFile
+        Me.tipoFamilia = _formTabla.tipoFamilia
 
     End Sub
 

@@ -91,21 +91,21 @@ Partial Public Class Hys_Cubiertas
             createFilter()
 
             ' -- Tooltips
-            Tooltip = New BIMUtilidades.PIMTooltip(Leyenda, "Leyenda.html", "DEFINICIONES DE LA LEYENDA", TypeObject.Cubiertas, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Leyenda, True, C_Tipo)
+            Tooltip = New BIMUtilidades.PIMTooltip(Leyenda, "Leyenda.html", "DEFINICIONES DE LA LEYENDA", TypeObject.Cubiertas, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, C_Tipo)
 
-            TooltipIndiceRuido = New BIMUtilidades.PIMTooltip(InfoButton_Indice_Ruido, "info_indice_ruido.html", "ÍNDICE DE RUIDO DÍA", TypeObject.Cubiertas, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Leyenda, True, C_Tipo)
+            TooltipIndiceRuido = New BIMUtilidades.PIMTooltip(InfoButton_Indice_Ruido, "info_indice_ruido.html", "ÍNDICE DE RUIDO DÍA", TypeObject.Cubiertas, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, C_Tipo)
 
-            TooltipZonaRuido = New BIMUtilidades.PIMTooltip(InfoButton_ZonaRuido, "info_zona_ruido.html", "ZONA DE RUIDO", TypeObject.Cubiertas, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Leyenda, True, C_Tipo)
+            TooltipZonaRuido = New BIMUtilidades.PIMTooltip(InfoButton_ZonaRuido, "info_zona_ruido.html", "ZONA DE RUIDO", TypeObject.Cubiertas, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, C_Tipo)
 
-            TooltipValorHR = New BIMUtilidades.PIMTooltip(InfoButton_ValorHR, "info_valor_hr.html", "VALOR HR", TypeObject.Cubiertas, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Leyenda, True, C_Tipo)
+            TooltipValorHR = New BIMUtilidades.PIMTooltip(InfoButton_ValorHR, "info_valor_hr.html", "VALOR HR", TypeObject.Cubiertas, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, C_Tipo)
 
-            TooltipValorHE = New BIMUtilidades.PIMTooltip(InfoButton_ValorHE, "info_valor_he.html", "VALOR HE", TypeObject.Cubiertas, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Leyenda, True, C_Tipo)
+            TooltipValorHE = New BIMUtilidades.PIMTooltip(InfoButton_ValorHE, "info_valor_he.html", "VALOR HE", TypeObject.Cubiertas, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, C_Tipo)
 
-            TooltipPropagacionExterior = New BIMUtilidades.PIMTooltip(InfoButton_PropagacionExterior, "info_propagacion_exterior.html", "PROPAGACIÓN EXTERIOR", TypeObject.Cubiertas, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Leyenda, True, C_Tipo)
+            TooltipPropagacionExterior = New BIMUtilidades.PIMTooltip(InfoButton_PropagacionExterior, "info_propagacion_exterior.html", "PROPAGACIÓN EXTERIOR", TypeObject.Cubiertas, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, C_Tipo)
 
-            TooltipResistenciaFuego = New BIMUtilidades.PIMTooltip(InfoButton_ResistenciaFuego, "info_resistencia_fuego.html", "RESISTENCIA AL FUEGO", TypeObject.Cubiertas, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Leyenda, True, C_Tipo)
+            TooltipResistenciaFuego = New BIMUtilidades.PIMTooltip(InfoButton_ResistenciaFuego, "info_resistencia_fuego.html", "RESISTENCIA AL FUEGO", TypeObject.Cubiertas, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, C_Tipo)
 
-            TooltipValorHS = New BIMUtilidades.PIMTooltip(InfoButton_ValorHS, "info_valor_hs.html", "VALOR HS", TypeObject.Cubiertas, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Leyenda, True, C_Tipo)
+            TooltipValorHS = New BIMUtilidades.PIMTooltip(InfoButton_ValorHS, "info_valor_hs.html", "VALOR HS", TypeObject.Cubiertas, 100, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, C_Tipo)
 
             Dim ctls As List(Of BIMControlesPriletec.PIMButtonAction) = New List(Of BIMControlesPriletec.PIMButtonAction) From {
                 CrearNuevo, SustituirAuto, SustituirManual}

@@ -91,35 +91,35 @@ Partial Public Class Hys_Cubiertas
     End Sub
 
     Private Sub Btn_VerTipos_Click(sender As Object, e As EventArgs) Handles Btn_VerTipos.Click
-        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.file, "VerTipos.html", "TIPOS DE CUBIERTA", 1560, 800)
+        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Cubiertas, "VerTipos.html", "TIPOS DE CUBIERTA", 1560, 800)
     End Sub
 
     Private Sub BtnCteHr_Click(sender As Object, e As EventArgs) Handles BtnCteHr.Click
-        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.file, "info_cte_hr.html", "CTE-HR", 800, 800)
+        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Cubiertas, "info_cte_hr.html", "CTE-HR", 800, 800)
     End Sub
 
     Private Sub BtnCteSi_Click(sender As Object, e As EventArgs) Handles BtnCteSi.Click
-        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.file, "info_cte_si.html", "CTE-SI", 800, 800)
+        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Cubiertas, "info_cte_si.html", "CTE-SI", 800, 800)
     End Sub
 
     Private Sub BtnCteHe_Click(sender As Object, e As EventArgs) Handles BtnCteHe.Click
-        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.file, "info_cte_he.html", "CTE-HE", 800, 800)
+        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Cubiertas, "info_cte_he.html", "CTE-HE", 800, 800)
     End Sub
 
     Private Sub BtnCteHs_Click(sender As Object, e As EventArgs) Handles BtnCteHs.Click
-        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.file, "info_cte_hs.html", "CTE-HS", 800, 800)
+        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Cubiertas, "info_cte_hs.html", "CTE-HS", 800, 800)
     End Sub
 
     Private Sub BtnZonaClimatica_Click(sender As Object, e As EventArgs) Handles BtnZonaClimatica.Click
-        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.file, "info_zona_climatica.html", "ZONA CLIMÁTICA", 800, 800)
+        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Cubiertas, "info_zona_climatica.html", "ZONA CLIMÁTICA", 800, 800)
     End Sub
 
     Private Sub BtnCteSe_Click(sender As Object, e As EventArgs) Handles BtnCteSe.Click
-        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.file, "info_cte_se.html", "CTE-SE", 800, 800)
+        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Cubiertas, "info_cte_se.html", "CTE-SE", 800, 800)
     End Sub
 
     Private Sub BtnPropagacionInterior_Click(sender As Object, e As EventArgs) Handles BtnPropagacionInterior.Click
-        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.file, "info_propagacion_interior.html", "PROPAGACIÓN INTERIOR", 800, 800)
+        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Cubiertas, "info_propagacion_interior.html", "PROPAGACIÓN INTERIOR", 800, 800)
     End Sub
 
     ''' <summary>
@@ -130,7 +130,7 @@ Partial Public Class Hys_Cubiertas
         currentFamily = Me.PimListaFamilias.current
         currentRteFile = Familias.GetFilenameFromFamilyName(currentFamily, Lista)
 
-        If sender.Tipo = PIMButtonAction.typeAction.SustituirFamilias Then
+        If sender.Tipo = PIMButtonAction.typeAction.sustituirAuto Then
             'El sistema constructivo que va a sustituir
             Dim nuevaFamilia As String = Me.PanelFamilia.Familia
 
@@ -211,7 +211,7 @@ Partial Public Class Hys_Cubiertas
 
     'Parte del FORMULARIO
     Private Sub ButtonLeyendaFamilias_Click(sender As Object, e As EventArgs) Handles ButtonLeyendaFamilias.Click
-        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.file, "info_leyenda_familias.html", "CUBIERTAS", 800, 800)
+        UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Cubiertas, "info_leyenda_familias.html", "CUBIERTAS", 800, 800)
     End Sub
 
     Private Sub HS_TipoCubierta_SelectedIndexChanged(sender As Object, e As EventArgs) Handles HS_TipoCubierta.SelectedIndexChanged

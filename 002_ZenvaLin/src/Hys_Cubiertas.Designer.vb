@@ -230,7 +230,7 @@ Partial Class Hys_Cubiertas
         Me.PanelCumpleCTE.Size = New System.Drawing.Size(740, 416)
         Me.PanelCumpleCTE.SubTitle = ""
         Me.PanelCumpleCTE.TabIndex = 1
-        Me.PanelCumpleCTE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.none
+        Me.PanelCumpleCTE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleCTE.Title = "BUSCAR CUBIERTAS PARA EL PREDIMENSIONADO SEGÚN CTE:"
         '
         'PimGrupo2
@@ -247,7 +247,7 @@ Partial Class Hys_Cubiertas
         Me.PimGrupo2.Size = New System.Drawing.Size(383, 35)
         Me.PimGrupo2.SubTitle = ""
         Me.PimGrupo2.TabIndex = 107
-        Me.PimGrupo2.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.check
+        Me.PimGrupo2.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimGrupo2.Title = "CTE-SE"
         '
         'BtnCteSe
@@ -272,7 +272,7 @@ Partial Class Hys_Cubiertas
         Me.PimPanelCTE1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.PimPanelCTE1.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.CTE_SI
+        Me.PimPanelCTE1.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.SI
         Me.PimPanelCTE1.ControlValor = Nothing
         Me.PimPanelCTE1.Location = New System.Drawing.Point(5, 25)
         Me.PimPanelCTE1.Name = "PimPanelCTE1"
@@ -280,7 +280,7 @@ Partial Class Hys_Cubiertas
         Me.PimPanelCTE1.Operador = ">="
         Me.PimPanelCTE1.Size = New System.Drawing.Size(375, 5)
         Me.PimPanelCTE1.TabIndex = 104
-        Me.PimPanelCTE1.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Lista
+        Me.PimPanelCTE1.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Cubiertas
         Me.PimPanelCTE1.Value = Nothing
         '
         'PimCteHR
@@ -297,7 +297,7 @@ Partial Class Hys_Cubiertas
         Me.PimCteHR.Size = New System.Drawing.Size(383, 232)
         Me.PimCteHR.SubTitle = ""
         Me.PimCteHR.TabIndex = 3
-        Me.PimCteHR.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.check
+        Me.PimCteHR.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteHR.Title = "CTE-HR"
         '
         'BtnCteHr
@@ -322,7 +322,7 @@ Partial Class Hys_Cubiertas
         Me.CteHR.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.CteHR.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.CTE_HR
+        Me.CteHR.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.HR
         Me.CteHR.Controls.Add(Me.InfoButton_ValorHR)
         Me.CteHR.Controls.Add(Me.cteHR_Valor)
         Me.CteHR.Controls.Add(Me.Label7)
@@ -346,7 +346,7 @@ Partial Class Hys_Cubiertas
         Me.CteHR.Size = New System.Drawing.Size(375, 204)
         Me.CteHR.TabIndex = 8
         Me.CteHR.Tag = ""
-        Me.CteHR.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.any
+        Me.CteHR.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Cubiertas
         Me.CteHR.Value = Nothing
         '
         'InfoButton_ValorHR
@@ -555,7 +555,7 @@ Partial Class Hys_Cubiertas
         Me.PimCteHE.Size = New System.Drawing.Size(383, 111)
         Me.PimCteHE.SubTitle = ""
         Me.PimCteHE.TabIndex = 4
-        Me.PimCteHE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.check
+        Me.PimCteHE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteHE.Title = "CTE-HE"
         '
         'BtnCteHe
@@ -580,7 +580,7 @@ Partial Class Hys_Cubiertas
         Me.CteHE.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.CteHE.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.CTE_HE
+        Me.CteHE.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.HE
         Me.CteHE.Controls.Add(Me.BtnZonaClimatica)
         Me.CteHE.Controls.Add(Me.InfoButton_ValorHE)
         Me.CteHE.Controls.Add(Me.Label12)
@@ -594,7 +594,7 @@ Partial Class Hys_Cubiertas
         Me.CteHE.Operador = ">="
         Me.CteHE.Size = New System.Drawing.Size(373, 82)
         Me.CteHE.TabIndex = 3
-        Me.CteHE.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.any
+        Me.CteHE.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Cubiertas
         Me.CteHE.Value = Nothing
         '
         'BtnZonaClimatica
@@ -693,7 +693,7 @@ Partial Class Hys_Cubiertas
         Me.PimCteHS.Size = New System.Drawing.Size(338, 236)
         Me.PimCteHS.SubTitle = ""
         Me.PimCteHS.TabIndex = 5
-        Me.PimCteHS.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.check
+        Me.PimCteHS.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteHS.Title = "CTE-HS"
         '
         'BtnCteHs
@@ -718,7 +718,7 @@ Partial Class Hys_Cubiertas
         Me.CteHS.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.CteHS.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.CTE_HS
+        Me.CteHS.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.HS
         Me.CteHS.Controls.Add(Me.HS_TipoCubierta)
         Me.CteHS.Controls.Add(Me.Label16)
         Me.CteHS.Controls.Add(Me.InfoButton_ValorHS)
@@ -733,7 +733,7 @@ Partial Class Hys_Cubiertas
         Me.CteHS.Operador = "="
         Me.CteHS.Size = New System.Drawing.Size(330, 208)
         Me.CteHS.TabIndex = 104
-        Me.CteHS.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.any
+        Me.CteHS.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Cubiertas
         Me.CteHS.Value = Nothing
         '
         'HS_TipoCubierta
@@ -928,7 +928,7 @@ Partial Class Hys_Cubiertas
         Me.PimCteSI.Size = New System.Drawing.Size(338, 145)
         Me.PimCteSI.SubTitle = ""
         Me.PimCteSI.TabIndex = 6
-        Me.PimCteSI.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.check
+        Me.PimCteSI.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteSI.Title = "CTE-SI"
         '
         'BtnCteSi
@@ -953,7 +953,7 @@ Partial Class Hys_Cubiertas
         Me.CteSI.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.CteSI.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.CTE_SI
+        Me.CteSI.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.SI
         Me.CteSI.Controls.Add(Me.BtnPropagacionInterior)
         Me.CteSI.Controls.Add(Me.Label21)
         Me.CteSI.Controls.Add(Me.InfoButton_ResistenciaFuego)
@@ -969,7 +969,7 @@ Partial Class Hys_Cubiertas
         Me.CteSI.Operador = ">="
         Me.CteSI.Size = New System.Drawing.Size(330, 117)
         Me.CteSI.TabIndex = 104
-        Me.CteSI.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.any
+        Me.CteSI.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Cubiertas
         Me.CteSI.Value = Nothing
         '
         'BtnPropagacionInterior
@@ -1093,7 +1093,7 @@ Partial Class Hys_Cubiertas
         Me.PanelCumpleUsuario.Size = New System.Drawing.Size(740, 168)
         Me.PanelCumpleUsuario.SubTitle = ""
         Me.PanelCumpleUsuario.TabIndex = 2
-        Me.PanelCumpleUsuario.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.none
+        Me.PanelCumpleUsuario.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleUsuario.Title = "BUSCAR CUBIERTAS QUE CUMPLAN LAS SIGUIENTES PRESTACIONES:"
         '
         'PanelFiltros
@@ -1121,7 +1121,7 @@ Partial Class Hys_Cubiertas
         Me.PanelListado.Size = New System.Drawing.Size(740, 246)
         Me.PanelListado.SubTitle = "14 cubiertas encontradas."
         Me.PanelListado.TabIndex = 3
-        Me.PanelListado.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.none
+        Me.PanelListado.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelListado.Title = "LAS CUBIERTAS QUE CUMPLEN LOS CRITERIOS SON:"
         '
         'ButtonLeyendaFamilias
@@ -1153,7 +1153,7 @@ Partial Class Hys_Cubiertas
         Me.PimListaFamilias.Size = New System.Drawing.Size(734, 214)
         Me.PimListaFamilias.sortField = "NAME"
         Me.PimListaFamilias.TabIndex = 3
-        Me.PimListaFamilias.TipoObjeto = BIMControlesPriletec.BIMUtilidades.TypeObject.any
+        Me.PimListaFamilias.TipoObjeto = BIMControlesPriletec.BIMUtilidades.TypeObject.Cubiertas
         '
         'PanelBeneficios
         '
@@ -1174,7 +1174,7 @@ Partial Class Hys_Cubiertas
         Me.PanelBeneficios.Size = New System.Drawing.Size(740, 132)
         Me.PanelBeneficios.SubTitle = ""
         Me.PanelBeneficios.TabIndex = 94
-        Me.PanelBeneficios.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.none
+        Me.PanelBeneficios.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelBeneficios.Title = "BENEFICIOS DE UTILIZAR ESTA CUBIERTA EN SU PROYECTO"
         '
         'Ben_Ecologico
@@ -1188,7 +1188,7 @@ Partial Class Hys_Cubiertas
         Me.Ben_Ecologico.Name = "Ben_Ecologico"
         Me.Ben_Ecologico.Size = New System.Drawing.Size(115, 98)
         Me.Ben_Ecologico.TabIndex = 6
-        Me.Ben_Ecologico.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.any
+        Me.Ben_Ecologico.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Cubiertas
         Me.Ben_Ecologico.Title = "CUBIERTA MICROVENTILADA"
         '
         'Ben_resistenciaFuego
@@ -1202,7 +1202,7 @@ Partial Class Hys_Cubiertas
         Me.Ben_resistenciaFuego.Name = "Ben_resistenciaFuego"
         Me.Ben_resistenciaFuego.Size = New System.Drawing.Size(115, 98)
         Me.Ben_resistenciaFuego.TabIndex = 4
-        Me.Ben_resistenciaFuego.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.any
+        Me.Ben_resistenciaFuego.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Cubiertas
         Me.Ben_resistenciaFuego.Title = "MANTENIMIENTO   Y DURABILIDAD"
         '
         'Ben_ResistenciaHeladas
@@ -1216,7 +1216,7 @@ Partial Class Hys_Cubiertas
         Me.Ben_ResistenciaHeladas.Name = "Ben_ResistenciaHeladas"
         Me.Ben_ResistenciaHeladas.Size = New System.Drawing.Size(115, 98)
         Me.Ben_ResistenciaHeladas.TabIndex = 3
-        Me.Ben_ResistenciaHeladas.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.any
+        Me.Ben_ResistenciaHeladas.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Cubiertas
         Me.Ben_ResistenciaHeladas.Title = "SOSTENIBLE SALUDABLE"
         '
         'Ben_Termico
@@ -1230,7 +1230,7 @@ Partial Class Hys_Cubiertas
         Me.Ben_Termico.Name = "Ben_Termico"
         Me.Ben_Termico.Size = New System.Drawing.Size(115, 98)
         Me.Ben_Termico.TabIndex = 2
-        Me.Ben_Termico.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.any
+        Me.Ben_Termico.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Cubiertas
         Me.Ben_Termico.Title = "EFICIENCIA ENERGÉTICA"
         '
         'Bnf_Estanqueidad
@@ -1244,7 +1244,7 @@ Partial Class Hys_Cubiertas
         Me.Bnf_Estanqueidad.Name = "Bnf_Estanqueidad"
         Me.Bnf_Estanqueidad.Size = New System.Drawing.Size(115, 98)
         Me.Bnf_Estanqueidad.TabIndex = 1
-        Me.Bnf_Estanqueidad.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.any
+        Me.Bnf_Estanqueidad.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Cubiertas
         Me.Bnf_Estanqueidad.Title = "DISEÑO Y ACABADO"
         '
         'PimItemBeneficio5
@@ -1258,7 +1258,7 @@ Partial Class Hys_Cubiertas
         Me.PimItemBeneficio5.Name = "PimItemBeneficio5"
         Me.PimItemBeneficio5.Size = New System.Drawing.Size(115, 98)
         Me.PimItemBeneficio5.TabIndex = 5
-        Me.PimItemBeneficio5.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.any
+        Me.PimItemBeneficio5.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Cubiertas
         Me.PimItemBeneficio5.Title = "CONFORT Y HABITABILIDAD"
         '
         'PanelFamilia
@@ -1268,7 +1268,7 @@ Partial Class Hys_Cubiertas
         Me.PanelFamilia.Name = "PanelFamilia"
         Me.PanelFamilia.Size = New System.Drawing.Size(740, 83)
         Me.PanelFamilia.TabIndex = 96
-        Me.PanelFamilia.tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.any
+        Me.PanelFamilia.tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Cubiertas
         '
         'PimGrupo1
         '
@@ -1286,7 +1286,7 @@ Partial Class Hys_Cubiertas
         Me.PimGrupo1.Size = New System.Drawing.Size(740, 100)
         Me.PimGrupo1.SubTitle = ""
         Me.PimGrupo1.TabIndex = 95
-        Me.PimGrupo1.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.none
+        Me.PimGrupo1.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PimGrupo1.Title = "APLIQUE PRILETEC EN EL PROYECTO"
         '
         'CrearNuevo
@@ -1300,7 +1300,7 @@ Partial Class Hys_Cubiertas
         Me.CrearNuevo.Name = "CrearNuevo"
         Me.CrearNuevo.Size = New System.Drawing.Size(225, 65)
         Me.CrearNuevo.TabIndex = 57
-        Me.CrearNuevo.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.crearNuevo
+        Me.CrearNuevo.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.dibujar
         Me.CrearNuevo.Title = "CREAR NUEVA CUBIERTA"
         '
         'SustituirAuto
@@ -1399,7 +1399,7 @@ Partial Class Hys_Cubiertas
         Me.PanelCumpleCaracteristicas.Size = New System.Drawing.Size(373, 179)
         Me.PanelCumpleCaracteristicas.SubTitle = ""
         Me.PanelCumpleCaracteristicas.TabIndex = 100
-        Me.PanelCumpleCaracteristicas.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.none
+        Me.PanelCumpleCaracteristicas.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleCaracteristicas.Title = "BUSCAR CUBIERTAS DEL TIPO:"
         '
         'H_Acabado
@@ -1711,7 +1711,7 @@ Partial Class Hys_Cubiertas
         Me.Logo.Name = "Logo"
         Me.Logo.Size = New System.Drawing.Size(226, 70)
         Me.Logo.TabIndex = 74
-        Me.Logo.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.any
+        Me.Logo.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Cubiertas
         '
         'Hys_Cubiertas
         '

@@ -39,7 +39,6 @@ Partial Public Class Hys_Cubiertas
     'Requerido por el Diseñador de Windows Forms
     Private components As System.ComponentModel.IContainer
 
-    Public tipoVentana As Ventana
     Public actionToExecute As String
     Public currentFamily As String
     Public currentRteFile As String

@@ -62,7 +62,7 @@ Partial Public Class Hys_Fachadas
 
         Dim rutaImagen As String = PimListaFamilias.currentItem.getProperty("Imagen")
 
-        rutaImagen = myDatas.getImage(BIMUtilidades.TypeObject.Wall, rutaImagen, "png")
+        rutaImagen = myDatas.getImage(BIMUtilidades.TypeObject.Fachadas, rutaImagen, "png")
 
         ' A missing image shows the placeholder text instead.
         If rutaImagen IsNot Nothing Then
@@ -522,10 +522,25 @@ Partial Public Class Hys_Fachadas
     TooltipIndiceRuido.setDimensions,
     TooltipZonaRuido.setDimensions,
     TooltipValorHR.setDimensions,
-    TooltipEntornoEdificio.setDimensions
+    TooltipEntornoEdificio.setDimensions,
+    TooltipValorHE.setDimensions,
+    TooltipPropagacionExterior.setDimensions,
+    TooltipFachadaSustentante.setDimensions
 
         ancho = 800
         alto = 800
+        Anchor = AnchorStyles.Bottom Or AnchorStyles.Left
+    End Sub
+
+    ''' <summary>
+    ''' Use-of-sector and evacuation-height tooltips get the small layout, as in the other CTE forms.
+    ''' </summary>
+    Private Sub CTE_Tooltip_setDimensionsSmall(ByRef ancho As Object, ByRef alto As Object, ByRef _titulo As Object, ByRef Anchor As AnchorStyles, ByRef FlyContent As String) Handles _
+    TooltipUsoSector.setDimensions,
+    TooltipAlturaEvacuacion.setDimensions
+
+        ancho = 600
+        alto = 200
         Anchor = AnchorStyles.Bottom Or AnchorStyles.Left
     End Sub
 
@@ -534,31 +549,31 @@ Partial Public Class Hys_Fachadas
 #Region "Acciones sobre Familia"
 
     Private Sub Btn_VerTipos_Click(sender As Object, e As EventArgs) Handles Btn_VerTipos.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Wall, "VerTipos.html", "TIPOS DE FACHADA", 1340, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Fachadas, "VerTipos.html", "TIPOS DE FACHADA", 1340, 800)
     End Sub
 
     Private Sub BtnCteHr_Click(sender As Object, e As EventArgs) Handles BtnCteHr.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Wall, "info_cte_hr.html", "CTE-HR", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Fachadas, "info_cte_hr.html", "CTE-HR", 800, 800)
     End Sub
 
     Private Sub BtnCteHe_Click(sender As Object, e As EventArgs) Handles BtnCteHe.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Wall, "info_cte_he.html", "CTE-HE", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Fachadas, "info_cte_he.html", "CTE-HE", 800, 800)
     End Sub
 
     Private Sub BtnCteHs_Click(sender As Object, e As EventArgs) Handles BtnCteHs.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Wall, "info_cte_hs.html", "CTE-HS", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Fachadas, "info_cte_hs.html", "CTE-HS", 800, 800)
     End Sub
 
     Private Sub BtnCteSe_Click(sender As Object, e As EventArgs) Handles BtnCteSe.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Wall, "info_cte_se.html", "CTE-SE", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Fachadas, "info_cte_se.html", "CTE-SE", 800, 800)
     End Sub
 
     Private Sub BtnCteSi_Click(sender As Object, e As EventArgs) Handles BtnCteSi.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Wall, "info_cte_si.html", "CTE-SI", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Fachadas, "info_cte_si.html", "CTE-SI", 800, 800)
     End Sub
 
     Private Sub InfoButtonValorHS_Click(sender As Object, e As EventArgs) Handles InfoButtonValorHS.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Wall, "info_valor_hs.html", "VALOR HS", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Fachadas, "info_valor_hs.html", "VALOR HS", 800, 800)
     End Sub
 
     Private Sub clickBotonAction(sender As PIMButtonAction, e As EventArgs, _actionToExecute As String)
@@ -566,7 +581,7 @@ Partial Public Class Hys_Fachadas
         currentFamily = PimListaFamilias.current
         currentRteFile = Familias.GetFilenameFromFamilyName(currentFamily, Lista)
 
-        If sender.Tipo = PIMButtonAction.typeAction.Sustituir Then
+        If sender.Tipo = PIMButtonAction.typeAction.sustituirAuto Then
 
             Dim currentWallFamily As String = PanelFamilia.Familia
 
@@ -685,23 +700,23 @@ Partial Public Class Hys_Fachadas
 #Region "Info"
 
     Private Sub BtnZonaClimatica_Click(sender As Object, e As EventArgs) Handles BtnZonaClimatica.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Wall, "info_zona_climatica.html", "ZONA CLIMÁTICA", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Fachadas, "info_zona_climatica.html", "ZONA CLIMÁTICA", 800, 800)
     End Sub
 
     Private Sub ButtonLeyendaFamilias_Click(sender As Object, e As EventArgs) Handles ButtonLeyendaFamilias.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Wall, "info_leyenda_familias.html", "FACHADAS", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Fachadas, "info_leyenda_familias.html", "FACHADAS", 800, 800)
     End Sub
 
     Private Sub InfoButton_CondicionEstructural_Click(sender As Object, e As EventArgs) Handles InfoButton_CondicionEstructural.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Wall, "info_condicion_estructural.html", "CONDICIÓN ESTRUCTURAL", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Fachadas, "info_condicion_estructural.html", "CONDICIÓN ESTRUCTURAL", 800, 800)
     End Sub
 
     Private Sub InfoButton_ZonaPluviometrica_Click(sender As Object, e As EventArgs) Handles InfoButton_ZonaPluviometrica.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Wall, "info_zona_pluviometrica.html", "ZONA PLUVIOMÉTRICA", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Fachadas, "info_zona_pluviometrica.html", "ZONA PLUVIOMÉTRICA", 800, 800)
     End Sub
 
     Private Sub InfoButton_ZonaEolica_Click(sender As Object, e As EventArgs) Handles InfoButton_ZonaEolica.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Wall, "info_zona_eolica.html", "ZONA EÓLICA", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Fachadas, "info_zona_eolica.html", "ZONA EÓLICA", 800, 800)
     End Sub
 
 #End Region

@@ -241,7 +241,7 @@ Partial Class Hys_Fachadas
         Me.PanelCumpleCTE.Size = New System.Drawing.Size(740, 435)
         Me.PanelCumpleCTE.SubTitle = ""
         Me.PanelCumpleCTE.TabIndex = 1
-        Me.PanelCumpleCTE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.sin
+        Me.PanelCumpleCTE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleCTE.Title = "BUSCAR FACHADAS PARA EL PREDIMENSIONADO SEGÚN CTE:"
         '
         'PimCteHE
@@ -258,7 +258,7 @@ Partial Class Hys_Fachadas
         Me.PimCteHE.Size = New System.Drawing.Size(363, 98)
         Me.PimCteHE.SubTitle = ""
         Me.PimCteHE.TabIndex = 4
-        Me.PimCteHE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.check
+        Me.PimCteHE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteHE.Title = "CTE-HE"
         '
         'BtnCteHe
@@ -394,7 +394,7 @@ Partial Class Hys_Fachadas
         Me.PimCteSE.Size = New System.Drawing.Size(363, 75)
         Me.PimCteSE.SubTitle = ""
         Me.PimCteSE.TabIndex = 7
-        Me.PimCteSE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.check
+        Me.PimCteSE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteSE.Title = "CTE-SE"
         '
         'BtnCteSe
@@ -486,7 +486,7 @@ Partial Class Hys_Fachadas
         Me.PimCteHR.Size = New System.Drawing.Size(356, 214)
         Me.PimCteHR.SubTitle = ""
         Me.PimCteHR.TabIndex = 3
-        Me.PimCteHR.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.check
+        Me.PimCteHR.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteHR.Title = "CTE-HR"
         '
         'BtnCteHr
@@ -742,7 +742,7 @@ Partial Class Hys_Fachadas
         Me.PimCteSI.Size = New System.Drawing.Size(363, 216)
         Me.PimCteSI.SubTitle = ""
         Me.PimCteSI.TabIndex = 5
-        Me.PimCteSI.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.check
+        Me.PimCteSI.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteSI.Title = "CTE-SI"
         '
         'BtnCteSi
@@ -1027,7 +1027,7 @@ Partial Class Hys_Fachadas
         Me.PimCteHS.Size = New System.Drawing.Size(356, 184)
         Me.PimCteHS.SubTitle = ""
         Me.PimCteHS.TabIndex = 6
-        Me.PimCteHS.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.check
+        Me.PimCteHS.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteHS.Title = "CTE-HS"
         '
         'BtnCteHs
@@ -1272,7 +1272,7 @@ Partial Class Hys_Fachadas
         Me.PanelCumpleUsuario.Size = New System.Drawing.Size(740, 168)
         Me.PanelCumpleUsuario.SubTitle = ""
         Me.PanelCumpleUsuario.TabIndex = 2
-        Me.PanelCumpleUsuario.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.sin
+        Me.PanelCumpleUsuario.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleUsuario.Title = "BUSCAR FACHADAS QUE CUMPLAN LAS SIGUIENTES PRESTACIONES:"
         '
         'PanelFiltros
@@ -1301,7 +1301,7 @@ Partial Class Hys_Fachadas
         Me.PanelListado.Size = New System.Drawing.Size(740, 246)
         Me.PanelListado.SubTitle = "14 fachadas encontradas."
         Me.PanelListado.TabIndex = 3
-        Me.PanelListado.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.sin
+        Me.PanelListado.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelListado.Title = "LAS FACHADAS QUE CUMPLEN LOS CRITERIOS SON:"
         '
         'ButtonLeyendaFamilias
@@ -1354,7 +1354,7 @@ Partial Class Hys_Fachadas
         Me.PanelBeneficios.Size = New System.Drawing.Size(740, 132)
         Me.PanelBeneficios.SubTitle = ""
         Me.PanelBeneficios.TabIndex = 94
-        Me.PanelBeneficios.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.sin
+        Me.PanelBeneficios.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelBeneficios.Title = "BENEFICIOS DE UTILIZAR ESTA FACHADA EN SU PROYECTO"
         '
         'Ben_Ecologico
@@ -1466,7 +1466,7 @@ Partial Class Hys_Fachadas
         Me.PimGrupo1.Size = New System.Drawing.Size(740, 100)
         Me.PimGrupo1.SubTitle = ""
         Me.PimGrupo1.TabIndex = 95
-        Me.PimGrupo1.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.sin
+        Me.PimGrupo1.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PimGrupo1.Title = "APLIQUE PRILETEC EN EL PROYECTO"
         '
         'CrearNuevo
@@ -1480,7 +1480,7 @@ Partial Class Hys_Fachadas
         Me.CrearNuevo.Name = "CrearNuevo"
         Me.CrearNuevo.Size = New System.Drawing.Size(225, 65)
         Me.CrearNuevo.TabIndex = 57
-        Me.CrearNuevo.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.Crear
+        Me.CrearNuevo.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.dibujar
         Me.CrearNuevo.Title = "CREAR NUEVA FACHADA"
         '
         'SustituirAuto
@@ -1494,7 +1494,7 @@ Partial Class Hys_Fachadas
         Me.SustituirAuto.Name = "SustituirAuto"
         Me.SustituirAuto.Size = New System.Drawing.Size(225, 65)
         Me.SustituirAuto.TabIndex = 58
-        Me.SustituirAuto.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.Sustitucion_Auto
+        Me.SustituirAuto.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.sustituirAuto
         Me.SustituirAuto.Title = "SUSTITUIR AUTOMÁTICAMENTE"
         '
         'SustituirManual
@@ -1508,7 +1508,7 @@ Partial Class Hys_Fachadas
         Me.SustituirManual.Name = "SustituirManual"
         Me.SustituirManual.Size = New System.Drawing.Size(225, 65)
         Me.SustituirManual.TabIndex = 59
-        Me.SustituirManual.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.Sustitucion_Man
+        Me.SustituirManual.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.sustituirManual
         Me.SustituirManual.Title = "SUSTITUIR MANUALMENTE"
         '
         'Panel1
@@ -1581,7 +1581,7 @@ Partial Class Hys_Fachadas
         Me.PanelCumpleCaracteristicas.Size = New System.Drawing.Size(373, 209)
         Me.PanelCumpleCaracteristicas.SubTitle = ""
         Me.PanelCumpleCaracteristicas.TabIndex = 100
-        Me.PanelCumpleCaracteristicas.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.sin
+        Me.PanelCumpleCaracteristicas.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleCaracteristicas.Title = "BUSCAR FACHADAS DEL TIPO..."
         '
         'C_PosicionCamara

@@ -67,7 +67,7 @@ Partial Class Hys_Favoritos
         Me.PanelListado.Size = New System.Drawing.Size(740, 468)
         Me.PanelListado.SubTitle = ""
         Me.PanelListado.TabIndex = 17
-        Me.PanelListado.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Selection
+        Me.PanelListado.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelListado.Title = "LAS CUBIERTAS QUE CUMPLEN LOS CRITERIOS SON:"
         '
         'PimListaFamiliasFavoritas
@@ -122,7 +122,7 @@ Partial Class Hys_Favoritos
         Me.PimGrupo1.Size = New System.Drawing.Size(740, 100)
         Me.PimGrupo1.SubTitle = ""
         Me.PimGrupo1.TabIndex = 97
-        Me.PimGrupo1.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Selection
+        Me.PimGrupo1.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PimGrupo1.Title = "APLIQUE PRILETEC EN EL PROYECTO"
         '
         'CrearNuevo
@@ -136,7 +136,7 @@ Partial Class Hys_Favoritos
         Me.CrearNuevo.Name = "CrearNuevo"
         Me.CrearNuevo.Size = New System.Drawing.Size(225, 65)
         Me.CrearNuevo.TabIndex = 57
-        Me.CrearNuevo.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.nuevo
+        Me.CrearNuevo.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.dibujar
         Me.CrearNuevo.Title = "CREAR NUEVO FORJADO"
         '
         'SustituirAuto
@@ -150,7 +150,7 @@ Partial Class Hys_Favoritos
         Me.SustituirAuto.Name = "SustituirAuto"
         Me.SustituirAuto.Size = New System.Drawing.Size(225, 65)
         Me.SustituirAuto.TabIndex = 58
-        Me.SustituirAuto.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.clicAuto
+        Me.SustituirAuto.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.sustituirAuto
         Me.SustituirAuto.Title = "SUSTITUIR AUTOMÁTICAMENTE"
         '
         'SustituirManual
@@ -164,7 +164,7 @@ Partial Class Hys_Favoritos
         Me.SustituirManual.Name = "SustituirManual"
         Me.SustituirManual.Size = New System.Drawing.Size(225, 65)
         Me.SustituirManual.TabIndex = 59
-        Me.SustituirManual.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.clicManual
+        Me.SustituirManual.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.sustituirManual
         Me.SustituirManual.Title = "SUSTITUIR MANUALMENTE"
         '
         'PanelBotones

@@ -123,7 +123,7 @@ Public Class Hys_Favoritos
                     tipoFamilia = Familias.FamilyType.Walls
 
                 Case "BtnTabiques"
-                    ty = TypeObject.Tabiques
+                    ty = TypeObject.Tabiqueria
                     NmFich = "tabiqueria.csv"
                     nmtitulo = nmtitulo.Replace("%", "TABIQUES")
 
@@ -242,7 +242,7 @@ Public Class Hys_Favoritos
 
         ' Only automatic replacement stays inside this window. The other actions import the
         ' family, leave the action and the imported family in public fields, and close the window.
-        If sender.Tipo = PIMButtonAction.typeAction.clicAuto Then
+        If sender.Tipo = PIMButtonAction.typeAction.sustituirAuto Then
             Dim nmFamilyToChange As String = PanelFamilia.Familia
             If nmFamilyToChange Is Nothing Then
                 msgError.showError("Debe seleccionar la familia a sustituir.", "Esta opción permite sustituir una familia de su proyecto, por una familia de Priletec. Por favor, elija la familia a sustituir.")
@@ -301,7 +301,7 @@ Public Class Hys_Favoritos
                 txt = "CREAR NUEVO FORJADO"
             Case BIMUtilidades.TypeObject.Medianerias
                 txt = "CREAR NUEVA MEDIANERÍA"
-            Case BIMUtilidades.TypeObject.Tabiques
+            Case BIMUtilidades.TypeObject.Tabiqueria
                 txt = "CREAR NUEVO TABIQUE"
         End Select
 

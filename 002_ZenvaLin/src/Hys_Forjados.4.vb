@@ -388,23 +388,23 @@ Partial Public Class Hys_Forjados
 #Region "ComboBox"
 
     Private Sub BtnCteHr_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCteHr.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.html_file, "info_cte_hr.html", "CTE-HR", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Forjados, "info_cte_hr.html", "CTE-HR", 800, 800)
     End Sub
 
     Private Sub BtnCteSe_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCteSe.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.html_file, "info_cte_se.html", "CTE-SE", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Forjados, "info_cte_se.html", "CTE-SE", 800, 800)
     End Sub
 
     Private Sub BtnCteSua_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCteSua.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.html_file, "info_cte_sua.html", "CTE-SUA", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Forjados, "info_cte_sua.html", "CTE-SUA", 800, 800)
     End Sub
 
     Private Sub BtnCteSi_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCteSi.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.html_file, "info_cte_si.html", "CTE-SI", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Forjados, "info_cte_si.html", "CTE-SI", 800, 800)
     End Sub
 
     Private Sub BtnCteHe_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCteHe.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.html_file, "info_cte_he.html", "CTE-HE", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Forjados, "info_cte_he.html", "CTE-HE", 800, 800)
     End Sub
 
 #End Region
@@ -419,7 +419,7 @@ Partial Public Class Hys_Forjados
         ' In replace mode the window closes only when at least one floor was replaced, so after
         ' zero replacements the user can pick another family. Exiting on a missing selection also
         ' skips the thickness warning.
-        If sender.Tipo = PIMButtonAction.typeAction.sustituir Then
+        If sender.Tipo = PIMButtonAction.typeAction.sustituirAuto Then
             Dim familia_sustituir As String = PanelFamilia.Familia
             If familia_sustituir Is Nothing Then
                 msgError.showError("Debe seleccionar la familia a sustituir.", "Esta opción permite sustituir una familia de su proyecto, por una familia de Priletec. Por favor, elija la familia a sustituir.")
@@ -646,7 +646,7 @@ Partial Public Class Hys_Forjados
     Private Sub B_Silensis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Silensis.Click
 
 
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.html_file, "info_silensis.html", "HERRAMIENTA SILENSIS", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Forjados, "info_silensis.html", "HERRAMIENTA SILENSIS", 800, 800)
 
     End Sub
 
@@ -658,11 +658,11 @@ Partial Public Class Hys_Forjados
     End Sub
 
     Private Sub BtnZonaClimatica_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnZonaClimatica.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.html_file, "info_zona_climatica.html", "ZONA CLIMÁTICA", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Forjados, "info_zona_climatica.html", "ZONA CLIMÁTICA", 800, 800)
     End Sub
 
     Private Sub ButtonLeyendaFamilias_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLeyendaFamilias.Click
-        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.html_file, "info_leyenda_familias.html", "FORJADOS", 800, 800)
+        BIMUtilidades.UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Forjados, "info_leyenda_familias.html", "FORJADOS", 800, 800)
     End Sub
 
 

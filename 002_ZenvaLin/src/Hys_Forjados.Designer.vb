@@ -250,7 +250,7 @@ Partial Class Hys_Forjados
         Me.PanelCumpleCTE.Size = New System.Drawing.Size(740, 539)
         Me.PanelCumpleCTE.SubTitle = ""
         Me.PanelCumpleCTE.TabIndex = 1
-        Me.PanelCumpleCTE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Individual
+        Me.PanelCumpleCTE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleCTE.Title = "BUSCAR FORJADOS PARA EL PREDIMENSIONADO SEGÚN CTE:"
         '
         'PimGrupo3
@@ -267,7 +267,7 @@ Partial Class Hys_Forjados
         Me.PimGrupo3.Size = New System.Drawing.Size(383, 35)
         Me.PimGrupo3.SubTitle = ""
         Me.PimGrupo3.TabIndex = 107
-        Me.PimGrupo3.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Toggle
+        Me.PimGrupo3.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimGrupo3.Title = "CTE-SUA"
         '
         'BtnCteSua
@@ -292,7 +292,7 @@ Partial Class Hys_Forjados
         Me.PimPanelCTE2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.PimPanelCTE2.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.VarSUA
+        Me.PimPanelCTE2.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.SUA
         Me.PimPanelCTE2.ControlValor = Nothing
         Me.PimPanelCTE2.Location = New System.Drawing.Point(5, 25)
         Me.PimPanelCTE2.Name = "PimPanelCTE2"
@@ -300,7 +300,7 @@ Partial Class Hys_Forjados
         Me.PimPanelCTE2.Operador = ">="
         Me.PimPanelCTE2.Size = New System.Drawing.Size(375, 5)
         Me.PimPanelCTE2.TabIndex = 104
-        Me.PimPanelCTE2.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.PIM_Propiedades
+        Me.PimPanelCTE2.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Forjados
         Me.PimPanelCTE2.Value = Nothing
         '
         'PimGrupo2
@@ -317,7 +317,7 @@ Partial Class Hys_Forjados
         Me.PimGrupo2.Size = New System.Drawing.Size(383, 35)
         Me.PimGrupo2.SubTitle = ""
         Me.PimGrupo2.TabIndex = 106
-        Me.PimGrupo2.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Toggle
+        Me.PimGrupo2.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimGrupo2.Title = "CTE-SE"
         '
         'BtnCteSe
@@ -342,7 +342,7 @@ Partial Class Hys_Forjados
         Me.PimPanelCTE1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.PimPanelCTE1.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.VarSUA
+        Me.PimPanelCTE1.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.SUA
         Me.PimPanelCTE1.ControlValor = Nothing
         Me.PimPanelCTE1.Location = New System.Drawing.Point(5, 25)
         Me.PimPanelCTE1.Name = "PimPanelCTE1"
@@ -350,7 +350,7 @@ Partial Class Hys_Forjados
         Me.PimPanelCTE1.Operador = ">="
         Me.PimPanelCTE1.Size = New System.Drawing.Size(375, 5)
         Me.PimPanelCTE1.TabIndex = 104
-        Me.PimPanelCTE1.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.PIM_Propiedades
+        Me.PimPanelCTE1.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Forjados
         Me.PimPanelCTE1.Value = Nothing
         '
         'PimCteHR
@@ -367,7 +367,7 @@ Partial Class Hys_Forjados
         Me.PimCteHR.Size = New System.Drawing.Size(383, 432)
         Me.PimCteHR.SubTitle = ""
         Me.PimCteHR.TabIndex = 3
-        Me.PimCteHR.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Toggle
+        Me.PimCteHR.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteHR.Title = "CTE-HR"
         '
         'BtnCteHr
@@ -436,7 +436,7 @@ Partial Class Hys_Forjados
         Me.CteHR.Operador = "="
         Me.CteHR.Size = New System.Drawing.Size(375, 404)
         Me.CteHR.TabIndex = 8
-        Me.CteHR.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.PIM_Propiedades
+        Me.CteHR.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Forjados
         Me.CteHR.Value = Nothing
         '
         'H_HR_Otras
@@ -965,12 +965,12 @@ Partial Class Hys_Forjados
         Me.PimCteSI.Size = New System.Drawing.Size(338, 385)
         Me.PimCteSI.SubTitle = ""
         Me.PimCteSI.TabIndex = 5
-        Me.PimCteSI.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Toggle
+        Me.PimCteSI.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteSI.Title = "CTE-SI"
         '
         'CteSI
         '
-        Me.CteSI.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.VarSUA
+        Me.CteSI.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.SUA
         Me.CteSI.Controls.Add(Me.Label33)
         Me.CteSI.Controls.Add(Me.InfoButton_AlturaEvacuacion_2)
         Me.CteSI.Controls.Add(Me.InfoButton_UsoSector_2)
@@ -1006,7 +1006,7 @@ Partial Class Hys_Forjados
         Me.CteSI.Operador = "="
         Me.CteSI.Size = New System.Drawing.Size(331, 357)
         Me.CteSI.TabIndex = 199
-        Me.CteSI.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.PIM_Propiedades
+        Me.CteSI.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Forjados
         Me.CteSI.Value = Nothing
         '
         'Label33
@@ -1430,7 +1430,7 @@ Partial Class Hys_Forjados
         Me.PimCteHE.Size = New System.Drawing.Size(338, 122)
         Me.PimCteHE.SubTitle = ""
         Me.PimCteHE.TabIndex = 6
-        Me.PimCteHE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Toggle
+        Me.PimCteHE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteHE.Title = "CTE-HE"
         '
         'BtnCteHe
@@ -1472,7 +1472,7 @@ Partial Class Hys_Forjados
         Me.CteHE.Operador = "="
         Me.CteHE.Size = New System.Drawing.Size(330, 94)
         Me.CteHE.TabIndex = 104
-        Me.CteHE.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.PIM_Propiedades
+        Me.CteHE.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Forjados
         Me.CteHE.Value = Nothing
         '
         'InfoButton_ValorHE
@@ -1603,7 +1603,7 @@ Partial Class Hys_Forjados
         Me.PanelCumpleUsuario.Size = New System.Drawing.Size(740, 168)
         Me.PanelCumpleUsuario.SubTitle = ""
         Me.PanelCumpleUsuario.TabIndex = 2
-        Me.PanelCumpleUsuario.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Individual
+        Me.PanelCumpleUsuario.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleUsuario.Title = "BUSCAR FORJADOS QUE CUMPLAN LAS SIGUIENTES PRESTACIONES:"
         '
         'PanelFiltros
@@ -1632,7 +1632,7 @@ Partial Class Hys_Forjados
         Me.PanelListado.Size = New System.Drawing.Size(740, 246)
         Me.PanelListado.SubTitle = "14 forjados encontrados"
         Me.PanelListado.TabIndex = 3
-        Me.PanelListado.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Individual
+        Me.PanelListado.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelListado.Title = "LOS FORJADOS QUE CUMPLEN LOS CRITERIOS SON:"
         '
         'ButtonLeyendaFamilias
@@ -1664,7 +1664,7 @@ Partial Class Hys_Forjados
         Me.PimListaFamilias.Size = New System.Drawing.Size(734, 214)
         Me.PimListaFamilias.sortField = "NAME"
         Me.PimListaFamilias.TabIndex = 3
-        Me.PimListaFamilias.TipoObjeto = BIMControlesPriletec.BIMUtilidades.TypeObject.PIM_Propiedades
+        Me.PimListaFamilias.TipoObjeto = BIMControlesPriletec.BIMUtilidades.TypeObject.Forjados
         '
         'PanelBeneficios
         '
@@ -1685,7 +1685,7 @@ Partial Class Hys_Forjados
         Me.PanelBeneficios.Size = New System.Drawing.Size(740, 132)
         Me.PanelBeneficios.SubTitle = ""
         Me.PanelBeneficios.TabIndex = 94
-        Me.PanelBeneficios.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Individual
+        Me.PanelBeneficios.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelBeneficios.Title = "BENEFICIOS DE UTILIZAR ESTOS FORJADOS EN SU PROYECTO"
         '
         'Ben_Termico
@@ -1699,7 +1699,7 @@ Partial Class Hys_Forjados
         Me.Ben_Termico.Name = "Ben_Termico"
         Me.Ben_Termico.Size = New System.Drawing.Size(115, 98)
         Me.Ben_Termico.TabIndex = 2
-        Me.Ben_Termico.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.PIM_Propiedades
+        Me.Ben_Termico.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Forjados
         Me.Ben_Termico.Title = "EFICIENCIA ENERGÉTICA"
         '
         'Ben_Ecologico
@@ -1713,7 +1713,7 @@ Partial Class Hys_Forjados
         Me.Ben_Ecologico.Name = "Ben_Ecologico"
         Me.Ben_Ecologico.Size = New System.Drawing.Size(115, 98)
         Me.Ben_Ecologico.TabIndex = 6
-        Me.Ben_Ecologico.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.PIM_Propiedades
+        Me.Ben_Ecologico.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Forjados
         Me.Ben_Ecologico.Title = "RESISTENCIA A INCENDIOS"
         '
         'Ben_resistenciaFuego
@@ -1727,7 +1727,7 @@ Partial Class Hys_Forjados
         Me.Ben_resistenciaFuego.Name = "Ben_resistenciaFuego"
         Me.Ben_resistenciaFuego.Size = New System.Drawing.Size(115, 98)
         Me.Ben_resistenciaFuego.TabIndex = 4
-        Me.Ben_resistenciaFuego.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.PIM_Propiedades
+        Me.Ben_resistenciaFuego.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Forjados
         Me.Ben_resistenciaFuego.Title = "AHORRO ECONÓMICO"
         '
         'Ben_ResistenciaHeladas
@@ -1741,7 +1741,7 @@ Partial Class Hys_Forjados
         Me.Ben_ResistenciaHeladas.Name = "Ben_ResistenciaHeladas"
         Me.Ben_ResistenciaHeladas.Size = New System.Drawing.Size(115, 98)
         Me.Ben_ResistenciaHeladas.TabIndex = 3
-        Me.Ben_ResistenciaHeladas.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.PIM_Propiedades
+        Me.Ben_ResistenciaHeladas.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Forjados
         Me.Ben_ResistenciaHeladas.Title = "SOSTENIBILIDAD"
         '
         'Bnf_Estanqueidad
@@ -1755,7 +1755,7 @@ Partial Class Hys_Forjados
         Me.Bnf_Estanqueidad.Name = "Bnf_Estanqueidad"
         Me.Bnf_Estanqueidad.Size = New System.Drawing.Size(115, 98)
         Me.Bnf_Estanqueidad.TabIndex = 1
-        Me.Bnf_Estanqueidad.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.PIM_Propiedades
+        Me.Bnf_Estanqueidad.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Forjados
         Me.Bnf_Estanqueidad.Title = "DISEÑO"
         '
         'PimItemBeneficio5
@@ -1769,7 +1769,7 @@ Partial Class Hys_Forjados
         Me.PimItemBeneficio5.Name = "PimItemBeneficio5"
         Me.PimItemBeneficio5.Size = New System.Drawing.Size(115, 98)
         Me.PimItemBeneficio5.TabIndex = 5
-        Me.PimItemBeneficio5.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.PIM_Propiedades
+        Me.PimItemBeneficio5.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Forjados
         Me.PimItemBeneficio5.Title = "AISLAMIENTO ACÚSTICO"
         '
         'PanelFamilia
@@ -1779,7 +1779,7 @@ Partial Class Hys_Forjados
         Me.PanelFamilia.Name = "PanelFamilia"
         Me.PanelFamilia.Size = New System.Drawing.Size(740, 83)
         Me.PanelFamilia.TabIndex = 96
-        Me.PanelFamilia.tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.PIM_Propiedades
+        Me.PanelFamilia.tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Forjados
         '
         'PimGrupo1
         '
@@ -1797,7 +1797,7 @@ Partial Class Hys_Forjados
         Me.PimGrupo1.Size = New System.Drawing.Size(740, 100)
         Me.PimGrupo1.SubTitle = ""
         Me.PimGrupo1.TabIndex = 95
-        Me.PimGrupo1.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Individual
+        Me.PimGrupo1.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PimGrupo1.Title = "APLIQUE PRILETEC EN EL PROYECTO"
         '
         'CrearNuevo
@@ -1811,7 +1811,7 @@ Partial Class Hys_Forjados
         Me.CrearNuevo.Name = "CrearNuevo"
         Me.CrearNuevo.Size = New System.Drawing.Size(225, 65)
         Me.CrearNuevo.TabIndex = 57
-        Me.CrearNuevo.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.CrearFamilia
+        Me.CrearNuevo.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.dibujar
         Me.CrearNuevo.Title = "CREAR NUEVO FORJADO"
         '
         'SustituirAuto
@@ -1825,7 +1825,7 @@ Partial Class Hys_Forjados
         Me.SustituirAuto.Name = "SustituirAuto"
         Me.SustituirAuto.Size = New System.Drawing.Size(225, 65)
         Me.SustituirAuto.TabIndex = 58
-        Me.SustituirAuto.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.SustiutirAutomaticamente
+        Me.SustituirAuto.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.sustituirAuto
         Me.SustituirAuto.Title = "SUSTITUIR AUTOMÁTICAMENTE"
         '
         'SustituirManual
@@ -1839,7 +1839,7 @@ Partial Class Hys_Forjados
         Me.SustituirManual.Name = "SustituirManual"
         Me.SustituirManual.Size = New System.Drawing.Size(225, 65)
         Me.SustituirManual.TabIndex = 59
-        Me.SustituirManual.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.SustiutirManualmente
+        Me.SustituirManual.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.sustituirManual
         Me.SustituirManual.Title = "SUSTITUIR MANUALMENTE"
         '
         'Panel1
@@ -1888,7 +1888,7 @@ Partial Class Hys_Forjados
         Me.PanelCumpleCaracteristicas.Size = New System.Drawing.Size(373, 95)
         Me.PanelCumpleCaracteristicas.SubTitle = ""
         Me.PanelCumpleCaracteristicas.TabIndex = 100
-        Me.PanelCumpleCaracteristicas.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Individual
+        Me.PanelCumpleCaracteristicas.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleCaracteristicas.Title = "BUSCAR FORJADOS DEL TIPO..."
         '
         'InfoButton_TipoForjado
@@ -2100,7 +2100,7 @@ Partial Class Hys_Forjados
         Me.Logo.Name = "Logo"
         Me.Logo.Size = New System.Drawing.Size(226, 70)
         Me.Logo.TabIndex = 74
-        Me.Logo.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.PIM_Propiedades
+        Me.Logo.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Forjados
         '
         'Hys_Forjados
         '

@@ -18,7 +18,7 @@ Partial Public Class Hys_Medianerias
             myDatas = New BIMUtilidades.Datas
             filtro = New Dictionary(Of String, Object)
 
-            Lista = myDatas.readExcelFile(TypeObject.Priletec, "medianerias.csv")
+            Lista = myDatas.readExcelFile(TypeObject.Medianerias, "medianerias.csv")
 
             For Each item In Lista
                 ' Keeps the catalogue thickness and U under a "#ORIGINAL" key so they can be
@@ -62,7 +62,7 @@ Partial Public Class Hys_Medianerias
             ' tooltips, buttons and wall types from loading.
             Try
                 Dim myFiltrados As New Filtrados
-                myFiltrados.FillFiltrosUsuario(TypeObject.Priletec, PanelFiltros, myDatas, PimListaFamilias)
+                myFiltrados.FillFiltrosUsuario(TypeObject.Medianerias, PanelFiltros, myDatas, PimListaFamilias)
                 ' Every control in PanelFiltros must be a PIMFiltro, because the loop casts each
                 ' one.
                 For Each Ctl As PIMFiltro In PanelFiltros.Controls
@@ -77,15 +77,15 @@ Partial Public Class Hys_Medianerias
             filtro.Clear()
             createFilter()
 
-            Tooltip = New BIMUtilidades.PIMTooltip(Leyenda, "Leyenda.html", "DEFINICIONES DE LA LEYENDA", TypeObject.Priletec, 100.0F, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Normal, True, Nothing)
+            Tooltip = New BIMUtilidades.PIMTooltip(Leyenda, "Leyenda.html", "DEFINICIONES DE LA LEYENDA", TypeObject.Medianerias, 100.0F, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, Nothing)
 
-            TooltipValorHR = New BIMUtilidades.PIMTooltip(InfoButton_ValorHR, "info_valor_hr.html", "VALOR HR", TypeObject.Priletec, 100.0F, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Normal, True, Nothing)
-            TooltipValorHE = New BIMUtilidades.PIMTooltip(InfoButton_ValorHE, "info_valor_he.html", "VALOR HE", TypeObject.Priletec, 100.0F, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Normal, True, Nothing)
-            TooltipCondicionEstructural = New BIMUtilidades.PIMTooltip(InfoButton_CondicionEstructural, "info_condicion_estructural.html", "CONDICIÓN ESTRUCTURAL", TypeObject.Priletec, 100.0F, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Normal, True, Nothing)
-            TooltipPropagacionExterior = New BIMUtilidades.PIMTooltip(InfoButton_PropagacionExterior, "info_propagacion_exterior.html", "PROPAGACIÓN EXTERIOR", TypeObject.Priletec, 100.0F, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Normal, True, Nothing)
-            TooltipMedianeriaSustentante = New BIMUtilidades.PIMTooltip(InfoButton_MedianeriaSustentante, "info_medianeria_sustentante.html", "MEDIANERÍA SUSTENTANTE", TypeObject.Priletec, 100.0F, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Normal, True, Nothing)
-            TooltipUsoSector = New BIMUtilidades.PIMTooltip(InfoButton_UsoSector, "info_uso_sector.html", "USO DEL SECTOR", TypeObject.Priletec, 100.0F, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Normal, True, Nothing)
-            TooltipAlturaEvacuacion = New BIMUtilidades.PIMTooltip(InfoButton_AlturaEvacuacion, "info_altura_evacuacion.html", "ALTURA DE EVACUACIÓN", TypeObject.Priletec, 100.0F, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.Normal, True, Nothing)
+            TooltipValorHR = New BIMUtilidades.PIMTooltip(InfoButton_ValorHR, "info_valor_hr.html", "VALOR HR", TypeObject.Medianerias, 100.0F, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, Nothing)
+            TooltipValorHE = New BIMUtilidades.PIMTooltip(InfoButton_ValorHE, "info_valor_he.html", "VALOR HE", TypeObject.Medianerias, 100.0F, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, Nothing)
+            TooltipCondicionEstructural = New BIMUtilidades.PIMTooltip(InfoButton_CondicionEstructural, "info_condicion_estructural.html", "CONDICIÓN ESTRUCTURAL", TypeObject.Medianerias, 100.0F, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, Nothing)
+            TooltipPropagacionExterior = New BIMUtilidades.PIMTooltip(InfoButton_PropagacionExterior, "info_propagacion_exterior.html", "PROPAGACIÓN EXTERIOR", TypeObject.Medianerias, 100.0F, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, Nothing)
+            TooltipMedianeriaSustentante = New BIMUtilidades.PIMTooltip(InfoButton_MedianeriaSustentante, "info_medianeria_sustentante.html", "MEDIANERÍA SUSTENTANTE", TypeObject.Medianerias, 100.0F, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, Nothing)
+            TooltipUsoSector = New BIMUtilidades.PIMTooltip(InfoButton_UsoSector, "info_uso_sector.html", "USO DEL SECTOR", TypeObject.Medianerias, 100.0F, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, Nothing)
+            TooltipAlturaEvacuacion = New BIMUtilidades.PIMTooltip(InfoButton_AlturaEvacuacion, "info_altura_evacuacion.html", "ALTURA DE EVACUACIÓN", TypeObject.Medianerias, 100.0F, Nothing, BIMUtilidades.PIMTooltip.claseToolTip.popup, True, Nothing)
 
             Dim myBotones As New List(Of PIMButtonAction)
             myBotones.Add(CrearNuevo)
@@ -123,7 +123,7 @@ Partial Public Class Hys_Medianerias
 
     Private Sub InicializarPanelCteSI()
 
-        CteSI.parameters = myDatas.readExcelFile(TypeObject.Priletec, "CTE-SI.csv")
+        CteSI.parameters = myDatas.readExcelFile(TypeObject.Medianerias, "CTE-SI.csv")
 
         Dim caracteristicas As New List(Of KeyValuePair(Of System.Windows.Forms.ComboBox, String))
         caracteristicas.Add(New KeyValuePair(Of System.Windows.Forms.ComboBox, String)(SI_Uso_Edificio, "USO EDIFICIO".ToUpper))
@@ -212,7 +212,7 @@ Partial Public Class Hys_Medianerias
 
         Dim imagename = PimListaFamilias.currentItem.getProperty("Imagen")
         ' getImage returns a file path, or Nothing when no image is found.
-        imagename = myDatas.getImage(TypeObject.Priletec, imagename, "png")
+        imagename = myDatas.getImage(TypeObject.Medianerias, imagename, "png")
 
         If imagename IsNot Nothing Then
             Imagen.Image = System.Drawing.Image.FromFile(imagename)

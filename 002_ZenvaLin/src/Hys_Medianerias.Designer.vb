@@ -207,7 +207,7 @@ Partial Class Hys_Medianerias
         Me.PanelCumpleCTE.Size = New System.Drawing.Size(740, 296)
         Me.PanelCumpleCTE.SubTitle = ""
         Me.PanelCumpleCTE.TabIndex = 1
-        Me.PanelCumpleCTE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.GroupSelection
+        Me.PanelCumpleCTE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleCTE.Title = "BUSCAR MEDIANERÍAS PARA EL PREDIMENSIONADO SEGÚN CTE:"
         '
         'PimCteSI
@@ -224,7 +224,7 @@ Partial Class Hys_Medianerias
         Me.PimCteSI.Size = New System.Drawing.Size(363, 264)
         Me.PimCteSI.SubTitle = ""
         Me.PimCteSI.TabIndex = 6
-        Me.PimCteSI.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Check
+        Me.PimCteSI.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteSI.Title = "CTE-SI"
         '
         'BtnCteSi
@@ -249,7 +249,7 @@ Partial Class Hys_Medianerias
         Me.CteSI.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.CteSI.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.CTE_SI
+        Me.CteSI.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.SI
         Me.CteSI.Controls.Add(Me.InfoButton_MedianeriaSustentante)
         Me.CteSI.Controls.Add(Me.InfoButton_PropagacionExterior)
         Me.CteSI.Controls.Add(Me.PanelMedianeria)
@@ -264,7 +264,7 @@ Partial Class Hys_Medianerias
         Me.CteSI.Operador = "="
         Me.CteSI.Size = New System.Drawing.Size(355, 236)
         Me.CteSI.TabIndex = 104
-        Me.CteSI.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Seleccion
+        Me.CteSI.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Medianerias
         Me.CteSI.Value = Nothing
         '
         'InfoButton_MedianeriaSustentante
@@ -516,7 +516,7 @@ Partial Class Hys_Medianerias
         Me.PimCteHR.Size = New System.Drawing.Size(356, 91)
         Me.PimCteHR.SubTitle = ""
         Me.PimCteHR.TabIndex = 3
-        Me.PimCteHR.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Check
+        Me.PimCteHR.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteHR.Title = "CTE-HR"
         '
         'BtnCteHr
@@ -541,7 +541,7 @@ Partial Class Hys_Medianerias
         Me.CteHR.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.CteHR.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.CTE_HR
+        Me.CteHR.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.HR
         Me.CteHR.Controls.Add(Me.InfoButton_ValorHR)
         Me.CteHR.Controls.Add(Me.cteHR_ValorHR)
         Me.CteHR.Controls.Add(Me.Label7)
@@ -554,7 +554,7 @@ Partial Class Hys_Medianerias
         Me.CteHR.Operador = "="
         Me.CteHR.Size = New System.Drawing.Size(348, 63)
         Me.CteHR.TabIndex = 8
-        Me.CteHR.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Seleccion
+        Me.CteHR.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Medianerias
         Me.CteHR.Value = Nothing
         '
         'InfoButton_ValorHR
@@ -639,7 +639,7 @@ Partial Class Hys_Medianerias
         Me.PimCteHE.Size = New System.Drawing.Size(356, 94)
         Me.PimCteHE.SubTitle = ""
         Me.PimCteHE.TabIndex = 4
-        Me.PimCteHE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Check
+        Me.PimCteHE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteHE.Title = "CTE-HE"
         '
         'BtnCteHe
@@ -664,7 +664,7 @@ Partial Class Hys_Medianerias
         Me.CteHE.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.CteHE.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.CTE_HE
+        Me.CteHE.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.HE
         Me.CteHE.Controls.Add(Me.BtnZonaClimatica)
         Me.CteHE.Controls.Add(Me.InfoButton_ValorHE)
         Me.CteHE.Controls.Add(Me.Label16)
@@ -678,7 +678,7 @@ Partial Class Hys_Medianerias
         Me.CteHE.Operador = "<="
         Me.CteHE.Size = New System.Drawing.Size(346, 65)
         Me.CteHE.TabIndex = 3
-        Me.CteHE.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Seleccion
+        Me.CteHE.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Medianerias
         Me.CteHE.Value = Nothing
         '
         'BtnZonaClimatica
@@ -775,7 +775,7 @@ Partial Class Hys_Medianerias
         Me.PimCteSE.Size = New System.Drawing.Size(356, 67)
         Me.PimCteSE.SubTitle = ""
         Me.PimCteSE.TabIndex = 5
-        Me.PimCteSE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.Check
+        Me.PimCteSE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteSE.Title = "CTE-SE F"
         '
         'BtnCteSe
@@ -800,7 +800,7 @@ Partial Class Hys_Medianerias
         Me.CteSE.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.CteSE.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.CTE_SE
+        Me.CteSE.ClaseCTE = BIMControlesPriletec.BIMUtilidades.claseCTE.SE
         Me.CteSE.Controls.Add(Me.InfoButton_CondicionEstructural)
         Me.CteSE.Controls.Add(Me.Label17)
         Me.CteSE.Controls.Add(Me.SE_Condicion_Estructural)
@@ -811,7 +811,7 @@ Partial Class Hys_Medianerias
         Me.CteSE.Operador = "="
         Me.CteSE.Size = New System.Drawing.Size(348, 39)
         Me.CteSE.TabIndex = 104
-        Me.CteSE.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Seleccion
+        Me.CteSE.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Medianerias
         Me.CteSE.Value = Nothing
         '
         'InfoButton_CondicionEstructural
@@ -865,7 +865,7 @@ Partial Class Hys_Medianerias
         Me.PanelCumpleUsuario.Size = New System.Drawing.Size(740, 168)
         Me.PanelCumpleUsuario.SubTitle = ""
         Me.PanelCumpleUsuario.TabIndex = 2
-        Me.PanelCumpleUsuario.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.GroupSelection
+        Me.PanelCumpleUsuario.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleUsuario.Title = "BUSCAR MEDIANERÍAS QUE CUMPLAN LAS SIGUIENTES PRESTACIONES:"
         '
         'PanelFiltros
@@ -894,7 +894,7 @@ Partial Class Hys_Medianerias
         Me.PanelListado.Size = New System.Drawing.Size(740, 246)
         Me.PanelListado.SubTitle = "14 medianerías encontradas."
         Me.PanelListado.TabIndex = 3
-        Me.PanelListado.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.GroupSelection
+        Me.PanelListado.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelListado.Title = "LAS MEDIANERÍAS QUE CUMPLEN LOS CRITERIOS SON:"
         '
         'ButtonLeyendaFamilias
@@ -926,7 +926,7 @@ Partial Class Hys_Medianerias
         Me.PimListaFamilias.Size = New System.Drawing.Size(734, 214)
         Me.PimListaFamilias.sortField = "Unique ref"
         Me.PimListaFamilias.TabIndex = 3
-        Me.PimListaFamilias.TipoObjeto = BIMControlesPriletec.BIMUtilidades.TypeObject.Seleccion
+        Me.PimListaFamilias.TipoObjeto = BIMControlesPriletec.BIMUtilidades.TypeObject.Medianerias
         '
         'PanelBeneficios
         '
@@ -947,7 +947,7 @@ Partial Class Hys_Medianerias
         Me.PanelBeneficios.Size = New System.Drawing.Size(740, 132)
         Me.PanelBeneficios.SubTitle = ""
         Me.PanelBeneficios.TabIndex = 94
-        Me.PanelBeneficios.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.GroupSelection
+        Me.PanelBeneficios.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelBeneficios.Title = "BENEFICIOS DE UTILIZAR ESTA MEDIANERÍA EN SU PROYECTO"
         '
         'Ben_Ecologico
@@ -961,7 +961,7 @@ Partial Class Hys_Medianerias
         Me.Ben_Ecologico.Name = "Ben_Ecologico"
         Me.Ben_Ecologico.Size = New System.Drawing.Size(115, 98)
         Me.Ben_Ecologico.TabIndex = 6
-        Me.Ben_Ecologico.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Seleccion
+        Me.Ben_Ecologico.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Medianerias
         Me.Ben_Ecologico.Title = "RESISTENCIA A INCENDIOS"
         '
         'Ben_resistenciaFuego
@@ -975,7 +975,7 @@ Partial Class Hys_Medianerias
         Me.Ben_resistenciaFuego.Name = "Ben_resistenciaFuego"
         Me.Ben_resistenciaFuego.Size = New System.Drawing.Size(115, 98)
         Me.Ben_resistenciaFuego.TabIndex = 4
-        Me.Ben_resistenciaFuego.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Seleccion
+        Me.Ben_resistenciaFuego.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Medianerias
         Me.Ben_resistenciaFuego.Title = "AISLAMIENTO ACÚSTICO"
         '
         'Ben_ResistenciaHeladas
@@ -989,7 +989,7 @@ Partial Class Hys_Medianerias
         Me.Ben_ResistenciaHeladas.Name = "Ben_ResistenciaHeladas"
         Me.Ben_ResistenciaHeladas.Size = New System.Drawing.Size(115, 98)
         Me.Ben_ResistenciaHeladas.TabIndex = 3
-        Me.Ben_ResistenciaHeladas.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Seleccion
+        Me.Ben_ResistenciaHeladas.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Medianerias
         Me.Ben_ResistenciaHeladas.Title = "SOSTENIBILIDAD"
         '
         'Ben_Termico
@@ -1003,7 +1003,7 @@ Partial Class Hys_Medianerias
         Me.Ben_Termico.Name = "Ben_Termico"
         Me.Ben_Termico.Size = New System.Drawing.Size(115, 98)
         Me.Ben_Termico.TabIndex = 2
-        Me.Ben_Termico.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Seleccion
+        Me.Ben_Termico.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Medianerias
         Me.Ben_Termico.Title = "INCERCIA TÉRMICA"
         '
         'Bnf_Estanqueidad
@@ -1017,7 +1017,7 @@ Partial Class Hys_Medianerias
         Me.Bnf_Estanqueidad.Name = "Bnf_Estanqueidad"
         Me.Bnf_Estanqueidad.Size = New System.Drawing.Size(115, 98)
         Me.Bnf_Estanqueidad.TabIndex = 1
-        Me.Bnf_Estanqueidad.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Seleccion
+        Me.Bnf_Estanqueidad.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Medianerias
         Me.Bnf_Estanqueidad.Title = "RESISTENCIA CARGAS SUSPENDIDAS"
         '
         'PimItemBeneficio5
@@ -1031,7 +1031,7 @@ Partial Class Hys_Medianerias
         Me.PimItemBeneficio5.Name = "PimItemBeneficio5"
         Me.PimItemBeneficio5.Size = New System.Drawing.Size(115, 98)
         Me.PimItemBeneficio5.TabIndex = 5
-        Me.PimItemBeneficio5.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Seleccion
+        Me.PimItemBeneficio5.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Medianerias
         Me.PimItemBeneficio5.Title = "RESISTENCIA IMPACTOS"
         '
         'PanelFamilia
@@ -1041,7 +1041,7 @@ Partial Class Hys_Medianerias
         Me.PanelFamilia.Name = "PanelFamilia"
         Me.PanelFamilia.Size = New System.Drawing.Size(740, 83)
         Me.PanelFamilia.TabIndex = 96
-        Me.PanelFamilia.tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Seleccion
+        Me.PanelFamilia.tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Medianerias
         '
         'PimGrupo1
         '
@@ -1059,7 +1059,7 @@ Partial Class Hys_Medianerias
         Me.PimGrupo1.Size = New System.Drawing.Size(740, 100)
         Me.PimGrupo1.SubTitle = ""
         Me.PimGrupo1.TabIndex = 95
-        Me.PimGrupo1.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.GroupSelection
+        Me.PimGrupo1.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PimGrupo1.Title = "APLIQUE CERALIA EN EL PROYECTO"
         '
         'CrearNuevo
@@ -1073,7 +1073,7 @@ Partial Class Hys_Medianerias
         Me.CrearNuevo.Name = "CrearNuevo"
         Me.CrearNuevo.Size = New System.Drawing.Size(225, 65)
         Me.CrearNuevo.TabIndex = 57
-        Me.CrearNuevo.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.Creador
+        Me.CrearNuevo.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.dibujar
         Me.CrearNuevo.Title = "CREAR NUEVA MEDIANERÍA"
         '
         'SustituirAuto
@@ -1087,7 +1087,7 @@ Partial Class Hys_Medianerias
         Me.SustituirAuto.Name = "SustituirAuto"
         Me.SustituirAuto.Size = New System.Drawing.Size(225, 65)
         Me.SustituirAuto.TabIndex = 58
-        Me.SustituirAuto.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.Automatico
+        Me.SustituirAuto.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.sustituirAuto
         Me.SustituirAuto.Title = "SUSTITUIR AUTOMÁTICAMENTE"
         '
         'SustituirManual
@@ -1101,7 +1101,7 @@ Partial Class Hys_Medianerias
         Me.SustituirManual.Name = "SustituirManual"
         Me.SustituirManual.Size = New System.Drawing.Size(225, 65)
         Me.SustituirManual.TabIndex = 59
-        Me.SustituirManual.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.Manual
+        Me.SustituirManual.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.sustituirManual
         Me.SustituirManual.Title = "SUSTITUIR MANUALMENTE"
         '
         'Panel1
@@ -1168,7 +1168,7 @@ Partial Class Hys_Medianerias
         Me.PanelCumpleCaracteristicas.Size = New System.Drawing.Size(373, 122)
         Me.PanelCumpleCaracteristicas.SubTitle = ""
         Me.PanelCumpleCaracteristicas.TabIndex = 100
-        Me.PanelCumpleCaracteristicas.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.GroupSelection
+        Me.PanelCumpleCaracteristicas.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleCaracteristicas.Title = "BUSCAR MEDIANERÍAS DEL TIPO..."
         '
         'H_HojaPrincipal
@@ -1402,7 +1402,7 @@ Partial Class Hys_Medianerias
         Me.Logo.Name = "Logo"
         Me.Logo.Size = New System.Drawing.Size(226, 70)
         Me.Logo.TabIndex = 74
-        Me.Logo.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Logotipo
+        Me.Logo.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Medianerias
         '
         'Hys_Medianerias
         '

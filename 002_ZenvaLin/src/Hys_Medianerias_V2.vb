@@ -53,19 +53,19 @@ Partial Public Class Hys_Medianerias
 
     End Sub
     Private Sub Btn_VerTipos_Click(sender As Object, e As EventArgs) Handles Btn_VerTipos.Click
-        UtilitiesBIM.ModalBrowser(TypeObject.URI, "VerTipos.html", "TIPOS DE MEDIANERÍAS", 1040, 430)
+        UtilitiesBIM.ModalBrowser(TypeObject.Medianerias, "VerTipos.html", "TIPOS DE MEDIANERÍAS", 1040, 430)
     End Sub
     Private Sub BtnCteHr_Click(sender As Object, e As EventArgs) Handles BtnCteHr.Click
-        UtilitiesBIM.ModalBrowser(TypeObject.URI, "info_cte_hr.html", "CTE-HR", 800, 800)
+        UtilitiesBIM.ModalBrowser(TypeObject.Medianerias, "info_cte_hr.html", "CTE-HR", 800, 800)
     End Sub
     Private Sub BtnCteHe_Click(sender As Object, e As EventArgs) Handles BtnCteHe.Click
-        UtilitiesBIM.ModalBrowser(TypeObject.URI, "info_cte_he.html", "CTE-HE", 800, 800)
+        UtilitiesBIM.ModalBrowser(TypeObject.Medianerias, "info_cte_he.html", "CTE-HE", 800, 800)
     End Sub
     Private Sub BtnCteSe_Click(sender As Object, e As EventArgs) Handles BtnCteSe.Click
-        UtilitiesBIM.ModalBrowser(TypeObject.URI, "info_cte_se.html", "CTE-SE", 800, 800)
+        UtilitiesBIM.ModalBrowser(TypeObject.Medianerias, "info_cte_se.html", "CTE-SE", 800, 800)
     End Sub
     Private Sub BtnCteSi_Click(sender As Object, e As EventArgs) Handles BtnCteSi.Click
-        UtilitiesBIM.ModalBrowser(TypeObject.URI, "info_cte_si.html", "CTE-SI", 800, 800)
+        UtilitiesBIM.ModalBrowser(TypeObject.Medianerias, "info_cte_si.html", "CTE-SI", 800, 800)
     End Sub
 
     ''' <summary>
@@ -76,7 +76,7 @@ Partial Public Class Hys_Medianerias
         currentFamily = PimListaFamilias.current
         currentRteFile = RevitUtilities.Familias.GetFilenameFromFamilyName(currentFamily, Me.Lista)
 
-        If sender.Tipo = PIMButtonAction.typeAction.ChangeFamily Then
+        If sender.Tipo = PIMButtonAction.typeAction.sustituirAuto Then
             Dim familia = PanelFamilia.Familia
 
             ' A replace needs a project family to replace. Without one the user is told and
@@ -167,11 +167,11 @@ Partial Public Class Hys_Medianerias
     End Sub
 
     Private Sub BtnZonaClimatica_Click(sender As Object, e As EventArgs) Handles BtnZonaClimatica.Click
-        UtilitiesBIM.ModalBrowser(TypeObject.URI, "info_zona_climatica.html", "ZONA CLIMÁTICA", 800, 800)
+        UtilitiesBIM.ModalBrowser(TypeObject.Medianerias, "info_zona_climatica.html", "ZONA CLIMÁTICA", 800, 800)
     End Sub
 
     Private Sub ButtonLeyendaFamilias_Click(sender As Object, e As EventArgs) Handles ButtonLeyendaFamilias.Click
-        UtilitiesBIM.ModalBrowser(TypeObject.URI, "info_leyenda_familias.html", "MEDIANERÍAS", 800, 800)
+        UtilitiesBIM.ModalBrowser(TypeObject.Medianerias, "info_leyenda_familias.html", "MEDIANERÍAS", 800, 800)
     End Sub
 
     Private Sub filtroCaracteristicas_CaracteristicaCambiada(sender As Object, e As EventArgs) Handles filtroCaracteristicas.CaracteristicaCambiada

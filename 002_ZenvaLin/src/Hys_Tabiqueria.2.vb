@@ -17,7 +17,7 @@ Partial Public Class Hys_Tabiqueria
 
     End Sub
 
-    Private tipoVentana As Ventana = Ventana.Avanzada
+    Public tipoVentana As Ventana = Ventana.Avanzada
 
     Dim cambiando As Boolean = False
     ''' <summary>
@@ -31,23 +31,10 @@ Partial Public Class Hys_Tabiqueria
     ''' </summary>
     Private msgError As New Working(Me)
 
-    Private WithEvents filtroCteSI_pared As FiltroCte = Nothing
-    Private WithEvents filtroCteHE As FiltroCte = Nothing
-
 
     Dim filtrando As Boolean = False
 
     Dim debugCounter As Integer = 0
 
-    Private WithEvents TooltipTipoPared As PIMTooltip = Nothing
-    Private WithEvents TooltipExigenciaHR As PIMTooltip = Nothing
-    Private WithEvents TooltipTipoParedHR As PIMTooltip = Nothing
-    Private WithEvents TooltipTipoParedHE As PIMTooltip = Nothing
-    Private WithEvents TooltipValorHE As PIMTooltip = Nothing
-    Private WithEvents TooltipPropagacionInterior As PIMTooltip = Nothing
-    Private WithEvents TooltipParedSustentante As PIMTooltip = Nothing
-    Private WithEvents TooltipUsoSector1 As PIMTooltip = Nothing
-    Private WithEvents TooltipUsoSector2 As PIMTooltip = Nothing
-    Private WithEvents TooltipAlturaEvacuacion2 As PIMTooltip = Nothing
 
 End Class

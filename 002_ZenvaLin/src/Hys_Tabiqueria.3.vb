@@ -22,7 +22,7 @@ Partial Public Class Hys_Tabiqueria
 
             filtro = New Dictionary(Of String, Object)
 
-            Lista = myDatas.readExcelFile(TypeObject.Tabique, "tabiqueria.csv")
+            Lista = myDatas.readExcelFile(TypeObject.Tabiqueria, "tabiqueria.csv")
 
             PimListaFamilias.SetListaItems(Lista)
 
@@ -56,7 +56,7 @@ Partial Public Class Hys_Tabiqueria
             Try
                 Dim gestorFiltros As New Filtrados
 
-                gestorFiltros.FillFiltrosUsuario(TypeObject.Tabique, PanelFiltros, myDatas, PimListaFamilias)
+                gestorFiltros.FillFiltrosUsuario(TypeObject.Tabiqueria, PanelFiltros, myDatas, PimListaFamilias)
                 For Each filtrUser As PIMFiltro In PanelFiltros.Controls
                     AddHandler filtrUser.valueChanged, AddressOf PanelPrestacionesChanged
                 Next
@@ -69,19 +69,19 @@ Partial Public Class Hys_Tabiqueria
             filtro.Clear()
             createFilter()
 
-            Tooltip = New PIMTooltip(Leyenda, "Leyenda.html", "DEFINICIONES DE LA LEYENDA", TypeObject.Tabique)
-            TooltipTipoPared = New PIMTooltip(InfoButton_TipoPared, "info_tipo_pared.html", "TIPO PARED", TypeObject.Tabique)
-            TooltipTipoParedHR = New PIMTooltip(InfoButton_TipoParedHR, "info_tipo_pared.html", "TIPO PARED", TypeObject.Tabique)
-            TooltipTipoParedHE = New PIMTooltip(InfoButton_TipoParedHE, "info_tipo_pared_he.html", "TIPO PARED", TypeObject.Tabique)
-            TooltipExigenciaHR = New PIMTooltip(InfoButton_ExigenciaHR, "info_exigencia_hr.html", "EXIGENCIA HR", TypeObject.Tabique)
-            TooltipCondicionEstructural = New PIMTooltip(InfoButton_CondicionEstructural, "info_condicion_estructural.html", "CONDICIÓN ESTRUCTURAL", TypeObject.Tabique)
-            TooltipValorHE = New PIMTooltip(InfoButton_ValorHE, "info_valor_he.html", "VALOR HE", TypeObject.Tabique)
-            TooltipPropagacionInterior = New PIMTooltip(InfoButton_PropagacionInterior, "info_propagacion_interior.html", "PROPAGACIÓN EXTERIOR", TypeObject.Tabique)
-            TooltipParedSustentante = New PIMTooltip(InfoButton_ParedSustentante, "info_pared_sustentante.html", "PARED SUSTENTANTE", TypeObject.Tabique)
-            TooltipUsoSector1 = New PIMTooltip(InfoButton_UsoSector_1, "info_uso_sector.html", "USO DEL SECTOR", TypeObject.Tabique)
-            TooltipUsoSector2 = New PIMTooltip(InfoButton_UsoSector_2, "info_uso_sector.html", "USO DEL SECTOR", TypeObject.Tabique)
-            TooltipAlturaEvacuacion1 = New PIMTooltip(InfoButton_AlturaEvacuacion_1, "info_altura_evacuacion.html", "ALTURA DE EVACUACIÓN", TypeObject.Tabique)
-            TooltipAlturaEvacuacion2 = New PIMTooltip(InfoButton_AlturaEvacuacion_2, "info_altura_evacuacion.html", "ALTURA DE EVACUACIÓN", TypeObject.Tabique)
+            Tooltip = New PIMTooltip(Leyenda, "Leyenda.html", "DEFINICIONES DE LA LEYENDA", TypeObject.Tabiqueria)
+            TooltipTipoPared = New PIMTooltip(InfoButton_TipoPared, "info_tipo_pared.html", "TIPO PARED", TypeObject.Tabiqueria)
+            TooltipTipoParedHR = New PIMTooltip(InfoButton_TipoParedHR, "info_tipo_pared.html", "TIPO PARED", TypeObject.Tabiqueria)
+            TooltipTipoParedHE = New PIMTooltip(InfoButton_TipoParedHE, "info_tipo_pared_he.html", "TIPO PARED", TypeObject.Tabiqueria)
+            TooltipExigenciaHR = New PIMTooltip(InfoButton_ExigenciaHR, "info_exigencia_hr.html", "EXIGENCIA HR", TypeObject.Tabiqueria)
+            TooltipCondicionEstructural = New PIMTooltip(InfoButton_CondicionEstructural, "info_condicion_estructural.html", "CONDICIÓN ESTRUCTURAL", TypeObject.Tabiqueria)
+            TooltipValorHE = New PIMTooltip(InfoButton_ValorHE, "info_valor_he.html", "VALOR HE", TypeObject.Tabiqueria)
+            TooltipPropagacionInterior = New PIMTooltip(InfoButton_PropagacionInterior, "info_propagacion_interior.html", "PROPAGACIÓN EXTERIOR", TypeObject.Tabiqueria)
+            TooltipParedSustentante = New PIMTooltip(InfoButton_ParedSustentante, "info_pared_sustentante.html", "PARED SUSTENTANTE", TypeObject.Tabiqueria)
+            TooltipUsoSector1 = New PIMTooltip(InfoButton_UsoSector_1, "info_uso_sector.html", "USO DEL SECTOR", TypeObject.Tabiqueria)
+            TooltipUsoSector2 = New PIMTooltip(InfoButton_UsoSector_2, "info_uso_sector.html", "USO DEL SECTOR", TypeObject.Tabiqueria)
+            TooltipAlturaEvacuacion1 = New PIMTooltip(InfoButton_AlturaEvacuacion_1, "info_altura_evacuacion.html", "ALTURA DE EVACUACIÓN", TypeObject.Tabiqueria)
+            TooltipAlturaEvacuacion2 = New PIMTooltip(InfoButton_AlturaEvacuacion_2, "info_altura_evacuacion.html", "ALTURA DE EVACUACIÓN", TypeObject.Tabiqueria)
 
             Dim botones As New List(Of PIMButtonAction) From {CrearNuevo, SustituirAuto, SustituirManual}
             For Each boton In botones
@@ -119,7 +119,7 @@ Partial Public Class Hys_Tabiqueria
     Private Sub InicializarFiltrosSI()
         ' Both fire panels read the same CTE-SI table; they differ only in the combos that filter
         ' it.
-        CteSI_incendio.parameters = myDatas.readExcelFile(TypeObject.Tabique, "CTE-SI.csv")
+        CteSI_incendio.parameters = myDatas.readExcelFile(TypeObject.Tabiqueria, "CTE-SI.csv")
         CteSI_pared.parameters = CteSI_incendio.parameters
         ' The SI table must yield at least three TIPO values, since indexes 1 and 2 are read
         ' below; fewer throws and the outer catch ends the load.
@@ -160,7 +160,7 @@ Partial Public Class Hys_Tabiqueria
     ''' Crea las instancias de los filtros de los CTE de Ahorro de Energía
     ''' </summary>
     Private Sub InicializarFiltroHE()
-        CteHE.parameters = myDatas.readExcelFile(TypeObject.Tabique, "CTE-HE.csv")
+        CteHE.parameters = myDatas.readExcelFile(TypeObject.Tabiqueria, "CTE-HE.csv")
         Dim filtrosAhorroEnergia As New List(Of KeyValuePair(Of ComboBox, String)) From {
             New KeyValuePair(Of ComboBox, String)(HE_Tipo, "TIPO".ToUpper()),
             New KeyValuePair(Of ComboBox, String)(HE_Zona_Climatica, "ZONA".ToUpper())
@@ -393,7 +393,7 @@ Partial Public Class Hys_Tabiqueria
             Exit Sub
         End If
         Dim filename As String = PimListaFamilias.currentItem.getProperty("Imagen")
-        filename = myDatas.getImage(TypeObject.Tabique, filename, "png")
+        filename = myDatas.getImage(TypeObject.Tabiqueria, filename, "png")
         ' No image file found shows the placeholder text instead.
         If Not filename Is Nothing Then
             Imagen.Image = System.Drawing.Image.FromFile(filename)

@@ -342,27 +342,27 @@ Partial Public Class Hys_Tabiqueria
 
   Private Sub Btn_VerTipos_Click(sender As Object, e As EventArgs) Handles Btn_VerTipos.Click
     Dim url As String = "VerTipos.html"
-    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.MessageBox, url, "TIPOS DE TABIQUERÍA", 1040, 430)
+    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Tabiqueria, url, "TIPOS DE TABIQUERÍA", 1040, 430)
   End Sub
 
   Private Sub BtnCteHr_Click(sender As Object, e As EventArgs) Handles BtnCteHr.Click
     Dim url As String = "info_cte_hr.html"
-    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.MessageBox, url, "CTE-HR", 800, 800)
+    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Tabiqueria, url, "CTE-HR", 800, 800)
   End Sub
 
   Private Sub BtnCteHe_Click(sender As Object, e As EventArgs) Handles BtnCteHe.Click
     Dim url As String = "info_cte_he.html"
-    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.MessageBox, url, "CTE-HE", 800, 800)
+    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Tabiqueria, url, "CTE-HE", 800, 800)
   End Sub
 
   Private Sub BtnCteSe_Click(sender As Object, e As EventArgs) Handles BtnCteSe.Click
     Dim url As String = "info_cte_se.html"
-    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.MessageBox, url, "CTE-SE", 800, 800)
+    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Tabiqueria, url, "CTE-SE", 800, 800)
   End Sub
 
   Private Sub BtnCteSi_Click(sender As Object, e As EventArgs) Handles BtnCteSi.Click
     Dim url As String = "info_cte_si.html"
-    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.MessageBox, url, "CTE-SI", 800, 800)
+    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Tabiqueria, url, "CTE-SI", 800, 800)
   End Sub
 
 #End Region
@@ -428,7 +428,7 @@ Partial Public Class Hys_Tabiqueria
     currentFamily = PimListaFamilias.current
     currentRteFile = RevitUtilities.Familias.GetFilenameFromFamilyName(currentFamily, Me.Lista)
 
-    If sender.Tipo = PIMButtonAction.typeAction.changeFamily Then
+    If sender.Tipo = PIMButtonAction.typeAction.sustituirAuto Then
       Dim _family As String = PanelFamilia.Familia
       If _family Is Nothing Then
         msgError.showError("Debe seleccionar la familia a sustituir.",
@@ -446,7 +446,7 @@ Partial Public Class Hys_Tabiqueria
           Exit Sub
         Else
           f.Show("La solución Priletec elegida ha sido aplicada a [" & checksChanged & "] tabiques de su proyecto.", Nothing, True)
-          Barrasuperior.CerrarVentana(1, False, "")
+          Barrasuperior.CerrarVentana(InterfaceControls.BarraSuperior.BotonMarcado.Detalle, False, "")
           Exit Sub
         End If
       End If
@@ -455,7 +455,7 @@ Partial Public Class Hys_Tabiqueria
       actionToExecute = _actionToExecute
       currentFamily = RevitUtilities.Familias.ImportElementFamily(RevitUtilities.ApplicationRevit.getCurrentDocument(), currentRteFile,
                                                                   RevitUtilities.Familias.FamilyType.Walls)
-      Barrasuperior.CerrarVentana(1, False, "")
+      Barrasuperior.CerrarVentana(InterfaceControls.BarraSuperior.BotonMarcado.Detalle, False, "")
     End If
   End Sub
 
@@ -485,7 +485,7 @@ Partial Public Class Hys_Tabiqueria
 
 
   Private Sub BtnAceptar_Click(sender As Object, e As EventArgs) Handles BtnAceptar.Click
-    Barrasuperior.CerrarVentana(1, False, "")
+    Barrasuperior.CerrarVentana(InterfaceControls.BarraSuperior.BotonMarcado.Detalle, False, "")
   End Sub
 
   ''' <summary>
@@ -493,7 +493,7 @@ Partial Public Class Hys_Tabiqueria
   ''' </summary>
   Private Sub BtnAtras_Click(sender As Object, e As EventArgs) Handles BtnAtras.Click
     Try
-      Barrasuperior.CerrarVentana(1, False, "")
+      Barrasuperior.CerrarVentana(InterfaceControls.BarraSuperior.BotonMarcado.Detalle, False, "")
       Me.Visible = False
       Me.Close()
     Catch ex As Exception
@@ -508,12 +508,12 @@ Partial Public Class Hys_Tabiqueria
 
   Private Sub BtnSilensis_Click(sender As Object, e As EventArgs) Handles BtnSilensis.Click
     Dim url As String = "info_silensis.html"
-    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.MessageBox, url, "PAREDES HERRAMIENTA SILENSIS", 800, 800)
+    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Tabiqueria, url, "PAREDES HERRAMIENTA SILENSIS", 800, 800)
   End Sub
 
   Private Sub BtnZonaClimatica_Click(sender As Object, e As EventArgs) Handles BtnZonaClimatica.Click
     Dim url As String = "info_zona_climatica.html"
-    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.MessageBox, url, "ZONA CLIMÁTICA", 800, 800)
+    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Tabiqueria, url, "ZONA CLIMÁTICA", 800, 800)
   End Sub
 
   Private Sub TextBox_HR_M_TextChanged(sender As Object, e As EventArgs) Handles TextBox_HR_RA.TextChanged, TextBox_HR_M.TextChanged
@@ -522,19 +522,19 @@ Partial Public Class Hys_Tabiqueria
 
   Private Sub ButtonLeyendaFamilias_Click(sender As Object, e As EventArgs) Handles ButtonLeyendaFamilias.Click
     Dim url = "info_leyenda_familias.html"
-    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.MessageBox, url, "PARTICIONES INTERIORES VERTICALES", 800, 800)
+    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Tabiqueria, url, "PARTICIONES INTERIORES VERTICALES", 800, 800)
   End Sub
 
   Private Sub InfoButton_ValoresHR_Click(sender As Object, e As EventArgs) Handles InfoButton_ValoresHR.Click
     Dim url = "info_valores_hr.html"
-    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.MessageBox, url, "VALOR HR SEGÚN MÉTODO DE VERIFICACIÓN ACÚSTICA", 800,
+    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Tabiqueria, url, "VALOR HR SEGÚN MÉTODO DE VERIFICACIÓN ACÚSTICA", 800,
                               800)
   End Sub
 
   Private Sub InfoButton_OpcionSimplificada_Click(sender As Object, e As EventArgs) _
       Handles InfoButton_OpcionSimplificada.Click
     Dim url = "info_opcion_simplificada.html"
-    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.MessageBox, url, "OPCIÓN SIMPLIFICADA", 800, 800)
+    UtilitiesBIM.ModalBrowser(BIMUtilidades.TypeObject.Tabiqueria, url, "OPCIÓN SIMPLIFICADA", 800, 800)
   End Sub
 
 End Class

@@ -9,11 +9,11 @@ Partial Public Class Hys_Tabiqueria
 
     Private Sub BtnCondicionesMinimas_Click(sender As Object, e As EventArgs) Handles BtnCondicionesMinimas.Click
         ' Opens the reference page in an 800 by 800 modal browser window.
-        UtilitiesBIM.ModalBrowser(TypeObject.Form, "info_condiciones_minimas.html", "CONDICIONES MÍNIMAS DE LA FACHADA", 800, 800)
+        UtilitiesBIM.ModalBrowser(TypeObject.Tabiqueria, "info_condiciones_minimas.html", "CONDICIONES MÍNIMAS DE LA FACHADA", 800, 800)
     End Sub
 
     Private Sub InfoButton_TiposTabique_Click(sender As Object, e As EventArgs)
-        UtilitiesBIM.ModalBrowser(TypeObject.Form, "info_tipos_soluciones.html", "TIPOS DE SOLUCIONES SIMPLIFICADAS", 800, 800)
+        UtilitiesBIM.ModalBrowser(TypeObject.Tabiqueria, "info_tipos_soluciones.html", "TIPOS DE SOLUCIONES SIMPLIFICADAS", 800, 800)
     End Sub
 
     Private Sub CteHR_Tipo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cteHR_Tipo.SelectedIndexChanged

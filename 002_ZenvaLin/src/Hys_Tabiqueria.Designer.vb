@@ -250,7 +250,7 @@ Partial Class Hys_Tabiqueria
         Me.PanelCumpleCTE.Size = New System.Drawing.Size(740, 564)
         Me.PanelCumpleCTE.SubTitle = ""
         Me.PanelCumpleCTE.TabIndex = 1
-        Me.PanelCumpleCTE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck._multiple
+        Me.PanelCumpleCTE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleCTE.Title = "BUSCAR TABIQUES PARA EL PREDIMENSIONADO SEGÚN CTE:"
         'PimCteHE
         Me.PimCteHE.Checked = False
@@ -265,7 +265,7 @@ Partial Class Hys_Tabiqueria
         Me.PimCteHE.Size = New System.Drawing.Size(359, 118)
         Me.PimCteHE.SubTitle = ""
         Me.PimCteHE.TabIndex = 8
-        Me.PimCteHE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck._independent
+        Me.PimCteHE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteHE.Title = "CTE-HE"
         'BtnCteHe
         Me.BtnCteHe.BackColor = System.Drawing.Color.Transparent
@@ -303,7 +303,7 @@ Partial Class Hys_Tabiqueria
         Me.CteHE.Operador = ">="
         Me.CteHE.Size = New System.Drawing.Size(351, 91)
         Me.CteHE.TabIndex = 104
-        Me.CteHE.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject._label
+        Me.CteHE.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Tabiqueria
         Me.CteHE.Value = Nothing
         'BtnZonaClimatica
         Me.BtnZonaClimatica.Cursor = System.Windows.Forms.Cursors.Help
@@ -425,7 +425,7 @@ Partial Class Hys_Tabiqueria
         Me.PimCteSI.Size = New System.Drawing.Size(359, 412)
         Me.PimCteSI.SubTitle = ""
         Me.PimCteSI.TabIndex = 7
-        Me.PimCteSI.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck._independent
+        Me.PimCteSI.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteSI.Title = "CTE-SI"
         'InfoButton_ParedSustentante
         Me.InfoButton_ParedSustentante.BackColor = System.Drawing.Color.Transparent
@@ -524,7 +524,7 @@ Partial Class Hys_Tabiqueria
         Me.CteSI1.Operador = ">="
         Me.CteSI1.Size = New System.Drawing.Size(282, 37)
         Me.CteSI1.TabIndex = 106
-        Me.CteSI1.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject._label
+        Me.CteSI1.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Tabiqueria
         Me.CteSI1.Value = Nothing
         'Label12
         Me.Label12.AutoSize = True
@@ -570,7 +570,7 @@ Partial Class Hys_Tabiqueria
         Me.CteSI_incendio.Operador = "="
         Me.CteSI_incendio.Size = New System.Drawing.Size(322, 115)
         Me.CteSI_incendio.TabIndex = 104
-        Me.CteSI_incendio.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject._label
+        Me.CteSI_incendio.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Tabiqueria
         Me.CteSI_incendio.ValoresFijos.Add("TIPO#Propagación entre viviendas. Delimitación sectores de incendio")
         Me.CteSI_incendio.Value = Nothing
         'InfoButton_AlturaEvacuacion_1
@@ -692,7 +692,7 @@ Partial Class Hys_Tabiqueria
         Me.CteSI_pared.Operador = "="
         Me.CteSI_pared.Size = New System.Drawing.Size(322, 115)
         Me.CteSI_pared.TabIndex = 151
-        Me.CteSI_pared.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject._label
+        Me.CteSI_pared.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Tabiqueria
         Me.CteSI_pared.ValoresFijos.Add("TIPO#Resistencia a fuego de la estructura")
         Me.CteSI_pared.Value = Nothing
         'InfoButton_AlturaEvacuacion_2
@@ -855,7 +855,7 @@ Partial Class Hys_Tabiqueria
         Me.PimCteHR.Size = New System.Drawing.Size(359, 464)
         Me.PimCteHR.SubTitle = ""
         Me.PimCteHR.TabIndex = 3
-        Me.PimCteHR.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck._independent
+        Me.PimCteHR.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteHR.Title = "CTE-HR"
         'LabelHRBandas
         Me.LabelHRBandas.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
@@ -1166,7 +1166,7 @@ Partial Class Hys_Tabiqueria
         Me.CteHR.Operador = "="
         Me.CteHR.Size = New System.Drawing.Size(194, 53)
         Me.CteHR.TabIndex = 143
-        Me.CteHR.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject._label
+        Me.CteHR.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Tabiqueria
         Me.CteHR.Value = Nothing
         'TextBox_HR_RA
         Me.TextBox_HR_RA.Enabled = False
@@ -1269,7 +1269,7 @@ Partial Class Hys_Tabiqueria
         Me.PimCteSE.Size = New System.Drawing.Size(359, 65)
         Me.PimCteSE.SubTitle = ""
         Me.PimCteSE.TabIndex = 4
-        Me.PimCteSE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck._independent
+        Me.PimCteSE.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.CheckBox
         Me.PimCteSE.Title = "CTE-SE F"
         'BtnCteSe
         Me.BtnCteSe.BackColor = System.Drawing.Color.Transparent
@@ -1301,7 +1301,7 @@ Partial Class Hys_Tabiqueria
         Me.CteSE.Operador = "<="
         Me.CteSE.Size = New System.Drawing.Size(349, 36)
         Me.CteSE.TabIndex = 3
-        Me.CteSE.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject._label
+        Me.CteSE.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Tabiqueria
         Me.CteSE.Value = Nothing
         'InfoButton_CondicionEstructural
         Me.InfoButton_CondicionEstructural.BackColor = System.Drawing.Color.Transparent
@@ -1345,7 +1345,7 @@ Partial Class Hys_Tabiqueria
         Me.PanelCumpleUsuario.Size = New System.Drawing.Size(740, 168)
         Me.PanelCumpleUsuario.SubTitle = ""
         Me.PanelCumpleUsuario.TabIndex = 2
-        Me.PanelCumpleUsuario.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck._multiple
+        Me.PanelCumpleUsuario.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleUsuario.Title = "BUSCAR TABIQUES QUE CUMPLAN LAS SIGUIENTES PRESTACIONES:"
         'PanelFiltros
         Me.PanelFiltros.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
@@ -1370,7 +1370,7 @@ Partial Class Hys_Tabiqueria
         Me.PanelListado.Size = New System.Drawing.Size(740, 246)
         Me.PanelListado.SubTitle = "14 tabiques encontrados"
         Me.PanelListado.TabIndex = 3
-        Me.PanelListado.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck._multiple
+        Me.PanelListado.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelListado.Title = "LOS TABIQUES QUE CUMPLEN LOS CRITERIOS SON:"
         'ButtonLeyendaFamilias
         Me.ButtonLeyendaFamilias.BackColor = System.Drawing.Color.Transparent
@@ -1398,7 +1398,7 @@ Partial Class Hys_Tabiqueria
         Me.PimListaFamilias.Size = New System.Drawing.Size(734, 214)
         Me.PimListaFamilias.sortField = "Unique ref"
         Me.PimListaFamilias.TabIndex = 3
-        Me.PimListaFamilias.TipoObjeto = BIMControlesPriletec.BIMUtilidades.TypeObject._label
+        Me.PimListaFamilias.TipoObjeto = BIMControlesPriletec.BIMUtilidades.TypeObject.Tabiqueria
         'PanelBeneficios
         Me.PanelBeneficios.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.PanelBeneficios.Checked = False
@@ -1417,7 +1417,7 @@ Partial Class Hys_Tabiqueria
         Me.PanelBeneficios.Size = New System.Drawing.Size(740, 132)
         Me.PanelBeneficios.SubTitle = ""
         Me.PanelBeneficios.TabIndex = 94
-        Me.PanelBeneficios.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck._multiple
+        Me.PanelBeneficios.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelBeneficios.Title = "BENEFICIOS DE UTILIZAR ESTA TABIQUERÍA EN SU PROYECTO"
         'Ben_Ecologico
         Me.Ben_Ecologico.AltoTooltip = 200
@@ -1429,7 +1429,7 @@ Partial Class Hys_Tabiqueria
         Me.Ben_Ecologico.Name = "Ben_Ecologico"
         Me.Ben_Ecologico.Size = New System.Drawing.Size(115, 98)
         Me.Ben_Ecologico.TabIndex = 6
-        Me.Ben_Ecologico.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject._label
+        Me.Ben_Ecologico.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Tabiqueria
         Me.Ben_Ecologico.Title = "RESISTENCIA A INCENDIOS"
         'Ben_ResistenciaHeladas
         Me.Ben_ResistenciaHeladas.AltoTooltip = 300
@@ -1441,7 +1441,7 @@ Partial Class Hys_Tabiqueria
         Me.Ben_ResistenciaHeladas.Name = "Ben_ResistenciaHeladas"
         Me.Ben_ResistenciaHeladas.Size = New System.Drawing.Size(115, 98)
         Me.Ben_ResistenciaHeladas.TabIndex = 3
-        Me.Ben_ResistenciaHeladas.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject._label
+        Me.Ben_ResistenciaHeladas.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Tabiqueria
         Me.Ben_ResistenciaHeladas.Title = "SOSTENIBILIDAD Y DURABILIDAD"
         'Ben_resistenciaFuego
         Me.Ben_resistenciaFuego.AltoTooltip = 300
@@ -1453,7 +1453,7 @@ Partial Class Hys_Tabiqueria
         Me.Ben_resistenciaFuego.Name = "Ben_resistenciaFuego"
         Me.Ben_resistenciaFuego.Size = New System.Drawing.Size(115, 98)
         Me.Ben_resistenciaFuego.TabIndex = 4
-        Me.Ben_resistenciaFuego.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject._label
+        Me.Ben_resistenciaFuego.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Tabiqueria
         Me.Ben_resistenciaFuego.Title = "RESISTENCIA A IMPACTOS"
         'Ben_Termico
         Me.Ben_Termico.AltoTooltip = 200
@@ -1465,7 +1465,7 @@ Partial Class Hys_Tabiqueria
         Me.Ben_Termico.Name = "Ben_Termico"
         Me.Ben_Termico.Size = New System.Drawing.Size(115, 98)
         Me.Ben_Termico.TabIndex = 2
-        Me.Ben_Termico.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject._label
+        Me.Ben_Termico.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Tabiqueria
         Me.Ben_Termico.Title = "INERCIA TÉRMICA"
         'Bnf_Estanqueidad
         Me.Bnf_Estanqueidad.AltoTooltip = 300
@@ -1477,7 +1477,7 @@ Partial Class Hys_Tabiqueria
         Me.Bnf_Estanqueidad.Name = "Bnf_Estanqueidad"
         Me.Bnf_Estanqueidad.Size = New System.Drawing.Size(115, 98)
         Me.Bnf_Estanqueidad.TabIndex = 1
-        Me.Bnf_Estanqueidad.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject._label
+        Me.Bnf_Estanqueidad.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Tabiqueria
         Me.Bnf_Estanqueidad.Title = "AISLAMIENTO ACÚSTICO"
         'PimItemBeneficio5
         Me.PimItemBeneficio5.AltoTooltip = 650
@@ -1489,7 +1489,7 @@ Partial Class Hys_Tabiqueria
         Me.PimItemBeneficio5.Name = "PimItemBeneficio5"
         Me.PimItemBeneficio5.Size = New System.Drawing.Size(115, 98)
         Me.PimItemBeneficio5.TabIndex = 5
-        Me.PimItemBeneficio5.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject._label
+        Me.PimItemBeneficio5.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Tabiqueria
         Me.PimItemBeneficio5.Title = "PAREDES SILENSIS-CERAPY"
         'PanelFamilia
         Me.PanelFamilia.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
@@ -1497,7 +1497,7 @@ Partial Class Hys_Tabiqueria
         Me.PanelFamilia.Name = "PanelFamilia"
         Me.PanelFamilia.Size = New System.Drawing.Size(740, 83)
         Me.PanelFamilia.TabIndex = 96
-        Me.PanelFamilia.tipo = BIMControlesPriletec.BIMUtilidades.TypeObject._label
+        Me.PanelFamilia.tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Tabiqueria
         'PimGrupo1
         Me.PimGrupo1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.PimGrupo1.Checked = False
@@ -1513,7 +1513,7 @@ Partial Class Hys_Tabiqueria
         Me.PimGrupo1.Size = New System.Drawing.Size(740, 100)
         Me.PimGrupo1.SubTitle = ""
         Me.PimGrupo1.TabIndex = 95
-        Me.PimGrupo1.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck._multiple
+        Me.PimGrupo1.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PimGrupo1.Title = "APLIQUE PRILETEC EN EL PROYECTO"
         'CrearNuevo
         Me.CrearNuevo.BackColor = System.Drawing.Color.FromArgb(CType(CType(76, Byte), Integer), CType(CType(76, Byte), Integer), CType(CType(76, Byte), Integer))
@@ -1525,7 +1525,7 @@ Partial Class Hys_Tabiqueria
         Me.CrearNuevo.Name = "CrearNuevo"
         Me.CrearNuevo.Size = New System.Drawing.Size(225, 65)
         Me.CrearNuevo.TabIndex = 57
-        Me.CrearNuevo.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction._create
+        Me.CrearNuevo.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.dibujar
         Me.CrearNuevo.Title = "CREAR NUEVO TABIQUE"
         'SustituirAuto
         Me.SustituirAuto.BackColor = System.Drawing.Color.FromArgb(CType(CType(76, Byte), Integer), CType(CType(76, Byte), Integer), CType(CType(76, Byte), Integer))
@@ -1537,7 +1537,7 @@ Partial Class Hys_Tabiqueria
         Me.SustituirAuto.Name = "SustituirAuto"
         Me.SustituirAuto.Size = New System.Drawing.Size(225, 65)
         Me.SustituirAuto.TabIndex = 58
-        Me.SustituirAuto.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction._swap
+        Me.SustituirAuto.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.sustituirAuto
         Me.SustituirAuto.Title = "SUSTITUIR AUTOMÁTICAMENTE"
         'SustituirManual
         Me.SustituirManual.BackColor = System.Drawing.Color.FromArgb(CType(CType(76, Byte), Integer), CType(CType(76, Byte), Integer), CType(CType(76, Byte), Integer))
@@ -1549,7 +1549,7 @@ Partial Class Hys_Tabiqueria
         Me.SustituirManual.Name = "SustituirManual"
         Me.SustituirManual.Size = New System.Drawing.Size(225, 65)
         Me.SustituirManual.TabIndex = 59
-        Me.SustituirManual.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction._manual
+        Me.SustituirManual.Tipo = BIMControlesPriletec.PIMButtonAction.typeAction.sustituirManual
         Me.SustituirManual.Title = "SUSTITUIR MANUALMENTE"
         'Panel1
         Me.Panel1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
@@ -1612,7 +1612,7 @@ Partial Class Hys_Tabiqueria
         Me.PanelCumpleCaracteristicas.Size = New System.Drawing.Size(373, 204)
         Me.PanelCumpleCaracteristicas.SubTitle = ""
         Me.PanelCumpleCaracteristicas.TabIndex = 100
-        Me.PanelCumpleCaracteristicas.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck._multiple
+        Me.PanelCumpleCaracteristicas.TipoCheck = BIMControlesPriletec.PIMGrupo.typeCheck.radioButton
         Me.PanelCumpleCaracteristicas.Title = "BUSCAR TABIQUES DEL TIPO:"
         'InfoButton_TipoPared
         Me.InfoButton_TipoPared.BackColor = System.Drawing.Color.Transparent
@@ -1903,7 +1903,7 @@ Partial Class Hys_Tabiqueria
         Me.Logo.Name = "Logo"
         Me.Logo.Size = New System.Drawing.Size(226, 70)
         Me.Logo.TabIndex = 74
-        Me.Logo.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject._label
+        Me.Logo.Tipo = BIMControlesPriletec.BIMUtilidades.TypeObject.Tabiqueria
         'Label20
         Me.Label20.AutoSize = True
         Me.Label20.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

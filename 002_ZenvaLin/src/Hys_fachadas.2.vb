@@ -73,7 +73,7 @@ Partial Public Class Hys_Fachadas
             'se leen los datos de la tabla excel
             '--------------------------------------------------
 
-            Lista = myDatas.readExcelFile(TypeObject.Fachada, "fachadas.csv")
+            Lista = myDatas.readExcelFile(TypeObject.Fachadas, "fachadas.csv")
             ' Each row gets a copy of its read thickness and U value under a separate "#ORIGINAL"
             ' key, so the working key can change while the read value stays available. Add throws
             ' if a row already has that key, and the indexer throws if the column is missing;
@@ -116,7 +116,7 @@ Partial Public Class Hys_Fachadas
 
             Try
                 Dim filtros As New BIMUtilidades.Filtrados
-                filtros.FillFiltrosUsuario(TypeObject.Fachada, PanelFiltros, myDatas, PimListaFamilias)
+                filtros.FillFiltrosUsuario(TypeObject.Fachadas, PanelFiltros, myDatas, PimListaFamilias)
                 ' Every control in PanelFiltros must be a PIMFiltro; the first one that isn't
                 ' throws, and the remaining filters get no handler.
                 For Each ctl As PIMFiltro In Me.PanelFiltros.Controls
@@ -133,18 +133,18 @@ Partial Public Class Hys_Fachadas
             createFilter(True)
 
 
-            Tooltip = New BIMUtilidades.PIMTooltip(Leyenda, "Leyenda.html", "DEFINICIONES DE LA LEYENDA", TypeObject.Fachada, 100, Nothing, PIMTooltip.claseToolTip.Normal, True, Nothing)
-            TooltipIndiceRuido = New BIMUtilidades.PIMTooltip(Me.InfoButton_Indice_Ruido, "info_indice_ruido.html", "ÍNDICE DE RUIDO DÍA", TypeObject.Fachada, 100, Nothing, PIMTooltip.claseToolTip.Normal, True, Nothing)
-            TooltipZonaRuido = New BIMUtilidades.PIMTooltip(Me.InfoButton_ZonaRuido, "info_zona_ruido.html", "ZONA DE RUIDO", TypeObject.Fachada, 100, Nothing, PIMTooltip.claseToolTip.Normal, True, Nothing)
-            TooltipValorHR = New BIMUtilidades.PIMTooltip(Me.InfoButton_ValorHR, "info_valor_hr.html", "VALOR HR", TypeObject.Fachada, 100, Nothing, PIMTooltip.claseToolTip.Normal, True, Nothing)
+            Tooltip = New BIMUtilidades.PIMTooltip(Leyenda, "Leyenda.html", "DEFINICIONES DE LA LEYENDA", TypeObject.Fachadas, 100, Nothing, PIMTooltip.claseToolTip.popup, True, Nothing)
+            TooltipIndiceRuido = New BIMUtilidades.PIMTooltip(Me.InfoButton_Indice_Ruido, "info_indice_ruido.html", "ÍNDICE DE RUIDO DÍA", TypeObject.Fachadas, 100, Nothing, PIMTooltip.claseToolTip.popup, True, Nothing)
+            TooltipZonaRuido = New BIMUtilidades.PIMTooltip(Me.InfoButton_ZonaRuido, "info_zona_ruido.html", "ZONA DE RUIDO", TypeObject.Fachadas, 100, Nothing, PIMTooltip.claseToolTip.popup, True, Nothing)
+            TooltipValorHR = New BIMUtilidades.PIMTooltip(Me.InfoButton_ValorHR, "info_valor_hr.html", "VALOR HR", TypeObject.Fachadas, 100, Nothing, PIMTooltip.claseToolTip.popup, True, Nothing)
 
-            TooltipEntornoEdificio = New BIMUtilidades.PIMTooltip(Me.InfoButton_EntornoEdificio, "info_entorno_edificio.html", "ENTORNO DEL EDIFICIO", TypeObject.Fachada, 100, Nothing, PIMTooltip.claseToolTip.Normal, True, Nothing)
-            TooltipValorHE = New BIMUtilidades.PIMTooltip(Me.InfoButton_ValorHE, "info_valor_he.html", "VALOR HE", TypeObject.Fachada, 100, Nothing, PIMTooltip.claseToolTip.Normal, True, Nothing)
-            TooltipPropagacionExterior = New BIMUtilidades.PIMTooltip(Me.InfoButton_PropagacionExterior, "info_propagacion_exterior.html", "PROPAGACIÓN EXTERIOR", TypeObject.Fachada, 100, Nothing, PIMTooltip.claseToolTip.Normal, True, Me.InfoButton_PropagacionExterior)
-            TooltipFachadaSustentante = New BIMUtilidades.PIMTooltip(Me.InfoButton_FachadaSustentante, "info_fachada_sustentante.html", "FACHADA SUSTENTANTE", TypeObject.Fachada, 100, Nothing, PIMTooltip.claseToolTip.Normal, True, Me.InfoButton_FachadaSustentante)
+            TooltipEntornoEdificio = New BIMUtilidades.PIMTooltip(Me.InfoButton_EntornoEdificio, "info_entorno_edificio.html", "ENTORNO DEL EDIFICIO", TypeObject.Fachadas, 100, Nothing, PIMTooltip.claseToolTip.popup, True, Nothing)
+            TooltipValorHE = New BIMUtilidades.PIMTooltip(Me.InfoButton_ValorHE, "info_valor_he.html", "VALOR HE", TypeObject.Fachadas, 100, Nothing, PIMTooltip.claseToolTip.popup, True, Nothing)
+            TooltipPropagacionExterior = New BIMUtilidades.PIMTooltip(Me.InfoButton_PropagacionExterior, "info_propagacion_exterior.html", "PROPAGACIÓN EXTERIOR", TypeObject.Fachadas, 100, Nothing, PIMTooltip.claseToolTip.popup, True, Me.InfoButton_PropagacionExterior)
+            TooltipFachadaSustentante = New BIMUtilidades.PIMTooltip(Me.InfoButton_FachadaSustentante, "info_fachada_sustentante.html", "FACHADA SUSTENTANTE", TypeObject.Fachadas, 100, Nothing, PIMTooltip.claseToolTip.popup, True, Me.InfoButton_FachadaSustentante)
 
-            TooltipUsoSector = New BIMUtilidades.PIMTooltip(Me.InfoButton_UsoSector, "info_uso_sector.html", "USO DEL SECTOR", TypeObject.Fachada, 100, Nothing, PIMTooltip.claseToolTip.Normal, True, Me.InfoButton_UsoSector)
-            TooltipAlturaEvacuacion = New BIMUtilidades.PIMTooltip(Me.InfoButton_AlturaEvacuacion, "info_altura_evacuacion.html", "ALTURA DE EVACUACIÓN", TypeObject.Fachada, 100, Nothing, PIMTooltip.claseToolTip.Normal, True, Me.InfoButton_AlturaEvacuacion)
+            TooltipUsoSector = New BIMUtilidades.PIMTooltip(Me.InfoButton_UsoSector, "info_uso_sector.html", "USO DEL SECTOR", TypeObject.Fachadas, 100, Nothing, PIMTooltip.claseToolTip.popup, True, Me.InfoButton_UsoSector)
+            TooltipAlturaEvacuacion = New BIMUtilidades.PIMTooltip(Me.InfoButton_AlturaEvacuacion, "info_altura_evacuacion.html", "ALTURA DE EVACUACIÓN", TypeObject.Fachadas, 100, Nothing, PIMTooltip.claseToolTip.popup, True, Me.InfoButton_AlturaEvacuacion)
 
             Dim listaBotones As List(Of PIMButtonAction) = New List(Of PIMButtonAction) From {
                 Me.CrearNuevo,
@@ -181,7 +181,7 @@ Partial Public Class Hys_Fachadas
     End Sub
 
     Private Sub InicializarPanelCteHS()
-        CteHS.parameters = myDatas.readExcelFile(TypeObject.Fachada, "CTE-HS.csv")
+        CteHS.parameters = myDatas.readExcelFile(TypeObject.Fachadas, "CTE-HS.csv")
 
         ' Each combo is paired with the uppercase CSV column it filters; the HS and SI tables both
         ' have an evacuation-height column, each with its own combo.
@@ -198,7 +198,7 @@ Partial Public Class Hys_Fachadas
     End Sub
 
     Private Sub InicializarPanelCteHR()
-        CteHR.parameters = myDatas.readExcelFile(TypeObject.Fachada, "CTE-HR.csv")
+        CteHR.parameters = myDatas.readExcelFile(TypeObject.Fachadas, "CTE-HR.csv")
         Dim comboBoxes As New List(Of KeyValuePair(Of ComboBox, String)) From {
             New KeyValuePair(Of ComboBox, String)(HR_Tipo_Edificio, "TIPO EDIFICIO".ToUpper),
             New KeyValuePair(Of ComboBox, String)(HR_Indice_Ruido, "ÍNDICE RUIDO DÍA".ToUpper),
@@ -212,7 +212,7 @@ Partial Public Class Hys_Fachadas
     End Sub
 
     Private Sub InicializarPanelCteSI()
-        CteSI.parameters = myDatas.readExcelFile(TypeObject.Fachada, "CTE-SI.csv")
+        CteSI.parameters = myDatas.readExcelFile(TypeObject.Fachadas, "CTE-SI.csv")
 
         Dim comboBoxes As New List(Of KeyValuePair(Of ComboBox, String)) From {
             New KeyValuePair(Of ComboBox, String)(SI_Uso_Edificio, "USO EDIFICIO".ToUpper),

@@ -263,7 +263,7 @@ Namespace RevitAddin
 		Public Function Execute(ByVal commandData As Autodesk.Revit.UI.ExternalCommandData, ByRef message As String, ByVal elements As Autodesk.Revit.DB.ElementSet) As Autodesk.Revit.UI.Result Implements Autodesk.Revit.UI.IExternalCommand.Execute
 
 			Dim infoDatas As New Datas
-			Dim contacto As String = infoDatas.GetPriletecInfo(Datas.PriletecInfo.Sugerencias)
+			Dim contacto As String = infoDatas.GetPriletecInfo(Datas.PriletecInfo.EMAIL)
 
 			' Only the subject is percent-encoded. The contact value is inserted as it comes from
 			' GetPriletecInfo, so it has to be a plain address for the mailto link to parse.
@@ -319,7 +319,7 @@ Namespace RevitAddin
 		Public Function Execute(ByVal commandData As Autodesk.Revit.UI.ExternalCommandData, ByRef message As String, ByVal elements As Autodesk.Revit.DB.ElementSet) As Autodesk.Revit.UI.Result Implements Autodesk.Revit.UI.IExternalCommand.Execute
 
 			Dim infoDatas As New Datas
-			Dim contacto As String = infoDatas.GetPriletecInfo(Datas.PriletecInfo.Tabiquería)
+			Dim contacto As String = infoDatas.GetPriletecInfo(Datas.PriletecInfo.URL_ESTADISTICAS)
 			' Usage is reported every time the command opens, before the form is shown, whether or
 			' not anything is inserted afterwards.
 			StatsManager.Report("tabiqueria", contacto)
@@ -352,7 +352,7 @@ Namespace RevitAddin
 		Public Function Execute(ByVal commandData As Autodesk.Revit.UI.ExternalCommandData, ByRef message As String, ByVal elements As Autodesk.Revit.DB.ElementSet) As Autodesk.Revit.UI.Result Implements Autodesk.Revit.UI.IExternalCommand.Execute
 
 			Dim infoDatas As New Datas
-			Dim contacto As String = infoDatas.GetPriletecInfo(Datas.PriletecInfo.Tabiquería)
+			Dim contacto As String = infoDatas.GetPriletecInfo(Datas.PriletecInfo.URL_ESTADISTICAS)
 			' Usage is reported under "fachadas", before the form opens.
 			StatsManager.Report("fachadas", contacto)
 
@@ -383,7 +383,7 @@ Namespace RevitAddin
 		''' </summary>
 		Public Function Execute(ByVal commandData As Autodesk.Revit.UI.ExternalCommandData, ByRef message As String, ByVal elements As Autodesk.Revit.DB.ElementSet) As Autodesk.Revit.UI.Result Implements Autodesk.Revit.UI.IExternalCommand.Execute
 			Dim infoDatas As New Datas
-			Dim contacto As String = infoDatas.GetPriletecInfo(Datas.PriletecInfo.Tabiquería)
+			Dim contacto As String = infoDatas.GetPriletecInfo(Datas.PriletecInfo.URL_ESTADISTICAS)
 			' Usage is reported under "cubiertas", before the form opens.
 			StatsManager.Report("cubiertas", contacto)
 
@@ -446,7 +446,7 @@ Namespace RevitAddin
 		Public Function Execute(ByVal commandData As Autodesk.Revit.UI.ExternalCommandData, ByRef message As String, ByVal elements As Autodesk.Revit.DB.ElementSet) As Autodesk.Revit.UI.Result Implements Autodesk.Revit.UI.IExternalCommand.Execute
 
 			Dim infoDatas As New Datas
-			Dim contacto As String = infoDatas.GetPriletecInfo(Datas.PriletecInfo.Tabiquería)
+			Dim contacto As String = infoDatas.GetPriletecInfo(Datas.PriletecInfo.URL_ESTADISTICAS)
 			' Usage is reported under "forjados", before the form opens.
 			StatsManager.Report("forjados", contacto)
 

@@ -21,7 +21,7 @@ Namespace RevitAddin
             Dim datos = New Datas()
             ' Trailing slashes are trimmed so that appending "/0" gives one separator: "base/"
             ' becomes "base", then "base/0".
-            Dim strUpdateUri = datos.GetPriletecInfo(Datas.PriletecInfo.UpdateInfo).TrimEnd("/".ToCharArray)
+            Dim strUpdateUri = datos.GetPriletecInfo(Datas.PriletecInfo.URL_UPDATE_SERVICE).TrimEnd("/".ToCharArray)
 
             'Revise my files and see if I have an update available.
             Dim updateRevision As Integer
@@ -56,9 +56,9 @@ Namespace RevitAddin
 
                         Dim frmActualizar = New FrmUpdater()
 
-                        ' Files are downloaded from DownloadUpdateInfo, a different address from
-                        ' the UpdateInfo used for listing.
-                        frmActualizar.UPDATE_URL = datos.GetPriletecInfo(Datas.PriletecInfo.DownloadUpdateInfo)
+                        ' Files are downloaded from URL_UPDATE_ROOT, a different address from
+                        ' the URL_UPDATE_SERVICE used for listing.
+                        frmActualizar.UPDATE_URL = datos.GetPriletecInfo(Datas.PriletecInfo.URL_UPDATE_ROOT)
                         frmActualizar.TARGET_PATH = RevitUtilities.Directories.PathAddinRevit
                         frmActualizar.TEMP_SUBFOLDER = "PriletecUpdate"
                         frmActualizar.Filelist = filesChanged

@@ -25,7 +25,7 @@ Namespace RevitAddin
         ''' </summary>
         Public Function Execute(commandData As ExternalCommandData, ByRef message As String, elements As ElementSet) As Result Implements IExternalCommand.Execute
 
-            Dim path = New BIMControlesPriletec.BIMUtilidades.Datas().GetPriletecInfo(BIMControlesPriletec.BIMUtilidades.Datas.PriletecInfo.AdoquinesCteInfo)
+            Dim path = New BIMControlesPriletec.BIMUtilidades.Datas().GetPriletecInfo(BIMControlesPriletec.BIMUtilidades.Datas.PriletecInfo.URL_ESTADISTICAS)
             StatsManager.Report("adoquines", path)
 
             RevitUtilities.ApplicationRevit.Asignar(commandData, message, elements)

@@ -21,7 +21,7 @@ Namespace RevitAddin
 
         Public Function Execute(commandData As ExternalCommandData, ByRef message As String, elements As ElementSet) As Result Implements IExternalCommand.Execute
 
-            Dim path = New BIMControlesPriletec.BIMUtilidades.Datas().GetPriletecInfo(BIMControlesPriletec.BIMUtilidades.Datas.PriletecInfo.AdoquinesCteInfo)
+            Dim path = New BIMControlesPriletec.BIMUtilidades.Datas().GetPriletecInfo(BIMControlesPriletec.BIMUtilidades.Datas.PriletecInfo.URL_ESTADISTICAS)
             ' Reported under the "medianerias" tag, so party-wall use is counted apart from
             ' paving, even if the dialog is then closed.
             StatsManager.Report("medianerias", path)

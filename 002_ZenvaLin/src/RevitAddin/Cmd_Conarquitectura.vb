@@ -16,7 +16,7 @@ Namespace RevitAddin
         ''' </summary>
         Public Function Execute(commandData As ExternalCommandData, ByRef message As String, elements As ElementSet) As Result Implements IExternalCommand.Execute
 
-            Dim path = New Datas().GetPriletecInfo(Datas.PriletecInfo.CominterInfo)
+            Dim path = New Datas().GetPriletecInfo(Datas.PriletecInfo.URL_CONARQUITECTURA)
 
             ' An empty path means unavailable, so Process.Start is never given an empty string.
             If path = "" Then

@@ -19,7 +19,7 @@ Namespace RevitAddin
 
             ApplicationRevit.Asignar(commandData, message, elements)
 
-            Dim path = New Datas().GetPriletecInfo(Datas.PriletecInfo.MurosDeCargaInfo)
+            Dim path = New Datas().GetPriletecInfo(Datas.PriletecInfo.URL_MUROS_CARGA)
 
             ' An empty configured path means the guide is unavailable, so the notice form is shown
             ' instead of starting a process.
