@@ -258,7 +258,7 @@ Public Class BIMUtilidades
                 ' if that file exists.
                 ' Returned with the platform's separator, which Image.FromFile needs off Windows.
                 If My.Computer.FileSystem.FileExists(file & "." & extension) Then
-                    Return (file & "." & extension).Replace("", IO.Path.DirectorySeparatorChar)
+                    Return (file & "." & extension).Replace("\", IO.Path.DirectorySeparatorChar)
                 End If
             End If
             Return Nothing
