@@ -243,8 +243,9 @@ Public Class FrmUpdater
     End Function
 
     Public Shared Function RemoveFiles(fileList As FileCollection, filter As List(Of String)) As FileCollection
+        ' the filter's paths are joined with "\"; the lists use the platform's separator
         For Each entry In filter
-            fileList.Remove(entry.ToUpper())
+            fileList.Remove(entry.Replace("\", Path.DirectorySeparatorChar).ToUpper())
         Next
 
         Return fileList
