@@ -119,6 +119,8 @@ Public Class UpdaterTests
 
     <Fact>
     Public Sub UsageReportReachesTheServer()
+        ' Earlier commands' report threads may still be writing the stats file.
+        Threading.Thread.Sleep(1500)
         Dim before = Usage()("tabiqueria")
         ' A report is due: no LastReport in the registry.
         Microsoft.Win32.Registry.CurrentUser.CreateSubKey(StatsManager.registryPath).DeleteValue("LastReport", False)
