@@ -22,6 +22,8 @@ Public Class UpdaterTests
         server.Start()
         server.BeginOutputReadLine()
         Assert.True(listening.Wait(TimeSpan.FromSeconds(20)), "the server did not start")
+        ' A first request, so that the add-in's short timeouts don't meet a server still compiling.
+        Call New Net.WebClient().DownloadString("http://127.0.0.1:8765/update/0")
         Return server
     End Function
 
