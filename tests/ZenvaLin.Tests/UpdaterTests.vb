@@ -123,9 +123,14 @@ Public Class UpdaterTests
     Public Sub UsageReportReachesTheServer()
         ' Earlier commands' report threads may still be writing the stats file.
         Threading.Thread.Sleep(1500)
-        Dim before = Usage()("tabiqueria")
-        ' A report is due: no LastReport in the registry.
-        Microsoft.Win32.Registry.CurrentUser.CreateSubKey(StatsManager.registryPath).DeleteValue("LastReport", False)
+        Dim usado = Usage()
+        While usado Is Nothing
+            usado = Usage()
+        End While
+        Dim before = usado("tabiqueria")
+        ' A report is due: the last one was two days ago (written as StatsManager writes it: Mono
+        ' keeps this key apart from one opened with CreateSubKey).
+        Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\" & StatsManager.registryPath, "LastReport", Date.Now.AddDays(-2).ToString())
         Dim served = NewFolder()
         Dim informes = Path.Combine(served, "_estadisticas")
         Dim server = StartServer(served)
@@ -148,10 +153,12 @@ Public Class UpdaterTests
             End While
             StatsManager.Report(StatsManager.TABIQUERIA, "http://127.0.0.1:8765/stats")
             limite = DateTime.Now.AddSeconds(10)
-            While (Usage() Is Nothing OrElse Usage()("tabiqueria") Is Nothing) AndAlso DateTime.Now < limite
+            usado = Nothing
+            While (usado Is Nothing OrElse usado("tabiqueria") Is Nothing) AndAlso DateTime.Now < limite
                 Threading.Thread.Sleep(100)
+                usado = Usage()
             End While
-            Assert.Equal("{""tabiqueria"":1}", Usage().ToString(Newtonsoft.Json.Formatting.None))
+            Assert.Equal("{""tabiqueria"":1}", usado.ToString(Newtonsoft.Json.Formatting.None))
             Assert.Single(Directory.GetFiles(informes))
         Finally
             StopServer(server)
