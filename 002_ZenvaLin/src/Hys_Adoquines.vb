@@ -258,6 +258,9 @@ Public Class Hys_Adoquines
         End If
     End Sub
     Private Sub AplicarFiltrosCte(ByRef parametros As Dictionary(Of String, String))
+        If PimCteSua.Checked Then
+            parametros.Add("Clase".ToUpper, "#>=" & valorSUA)
+        End If
     End Sub
 
     Private Sub UpdateCteValues()

@@ -73,14 +73,17 @@ Public Class CategoryTests2
                 vistos.Add(Refs(f.PimListaFamilias))
                 f.H_Tipo.Checked = True
                 vistos.Add(f.C_Tipo.Text & ": " & Refs(f.PimListaFamilias))
-                ' SUA: the slip class the floor needs, from CTE-SUA; the form shows it, it filters nothing.
+                ' SUA: the floor needs a class of at least the CTE-SUA value; ADQ-01 is of class 2.
                 Marcar(f.PimCteSua)
                 f.SUA_CaracteristicasSuelo.SelectedItem = "Zonas exteriores"
+                vistos.Add(f.cteSUA_ValorSUA.Text & ": " & Refs(f.PimListaFamilias))
+                f.SUA_CaracteristicasSuelo.SelectedItem = "Zonas interiores secas"
+                f.SUA_LocalizacionSuelo.SelectedItem = "Pendiente menor que el 6%"
                 vistos.Add(f.cteSUA_ValorSUA.Text & ": " & Refs(f.PimListaFamilias))
                 Pulsar(f.CrearNuevo)
             End Sub)))
         Dim host = Ui.RunCommand("Cmd_CTEAdoquines", Modelo())
-        Assert.Equal({"ADQ-02,ADQ-01,ADQ-04,ADQ-03", "Peatonal: ADQ-02,ADQ-01", "Clase = 3: ADQ-02,ADQ-01"}, vistos)
+        Assert.Equal({"ADQ-02,ADQ-01,ADQ-04,ADQ-03", "Peatonal: ADQ-02,ADQ-01", "Clase = 3: ADQ-02", "Clase = 1: ADQ-02,ADQ-01"}, vistos)
         Assert.Equal(Autodesk.Revit.UI.Result.Succeeded, host.CommandResult)
         Assert.Equal("Priletec Adoquín Marrón 20x10x5", host.PlacedElement?.Name)
 
