@@ -6,12 +6,6 @@ Imports BIMControlesPriletec.BIMUtilidades
 ' files and the favourites kept in the registry.
 Public Class ControlLibraryTests
 
-    Private Shared Function NewFolder() As String
-        Dim folder = Path.Combine(Path.GetTempPath(), "zenvalin-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
-        Return folder
-    End Function
-
     <Fact>
     Public Sub UpdaterOffersNewerAndMissingFilesOnly()
         Dim local = NewFolder()

@@ -133,6 +133,13 @@ Public Module Ui
         metodo.Invoke(control, {control, EventArgs.Empty})
     End Sub
 
+    ' A new empty folder under the temporary folder.
+    Public Function NewFolder() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "zenvalin-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+
     ''' <summary>
     ''' Starts a command as Revit does: through the host stand-in, with the add-in's manifest, a
     ''' copy of the model file and the command's class name. Picks are read from the input given.

@@ -7,12 +7,6 @@ Imports ZenvaLin
 ' server stand-in, started here on the port webPriletec.json names.
 Public Class UpdaterTests
 
-    Private Shared Function NewFolder() As String
-        Dim folder = Path.Combine(Path.GetTempPath(), "zenvalin-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
-        Return folder
-    End Function
-
     ' mono PriletecServer.exe 8765 <folder> [<revision>], waited for until it listens.
     Private Shared Function StartServer(folder As String, Optional revision As String = "") As Process
         Dim server = New Process With {.StartInfo = New ProcessStartInfo("mono", """" & Path.Combine(Ui.AddinFolder, "PriletecServer.exe") & """ 8765 """ & folder & """ " & revision) With {
