@@ -149,6 +149,7 @@ Public Class BIMUtilidades
         Public Function readExcelFile(ByVal typeObj As BIMUtilidades.TypeObject, ByVal file As String) As List(Of Dictionary(Of String, String))
 
             Dim CacheExcelFile As New List(Of Dictionary(Of String, String))
+            Dim fs As System.IO.FileStream = Nothing
 
             Try
 
@@ -162,7 +163,7 @@ Public Class BIMUtilidades
                     Dim ExcelFileHead As New Dictionary(Of Integer, String)
                     ' FileShare.ReadWrite lets the file be read while another program has it open
                     ' for writing.
-                    Dim fs As System.IO.FileStream = New System.IO.FileStream(file, _
+                    fs = New System.IO.FileStream(file, _
                            System.IO.FileMode.Open, System.IO.FileAccess.Read, _
                            System.IO.FileShare.ReadWrite)
                     Dim file_reader As System.IO.StreamReader = New System.IO.StreamReader(fs, System.Text.Encoding.GetEncoding("utf-8"))
@@ -187,8 +188,8 @@ Public Class BIMUtilidades
                                     End If
                                 Else
                                     ' Row
-                                    Dim header As String = ExcelFileHead(indColumn)
-                                    If Not mydict.ContainsKey(header) Then
+                                    Dim header As String = Nothing
+                                    If ExcelFileHead.TryGetValue(indColumn, header) AndAlso Not mydict.ContainsKey(header) Then
                                         mydict.Add(header, data)
                                     End If
                                 End If
@@ -214,6 +215,7 @@ Public Class BIMUtilidades
                 End If
 
             Catch ex As Exception
+                If fs IsNot Nothing Then fs.Close()
                 Return Nothing
             End Try
 
@@ -638,6 +640,7 @@ Public Class BIMUtilidades
 
             ' Blocks until the user closes the window.
             modalWeb.ShowDialog()
+            modalWeb.Dispose()
 
         End Sub
 
@@ -662,6 +665,7 @@ Public Class BIMUtilidades
             browser.Navigate(path)
 
             modalWeb.ShowDialog()
+            modalWeb.Dispose()
 
         End Sub
 
@@ -797,7 +801,7 @@ Public Class BIMUtilidades
             RaiseEvent changeToolTip(True)
             Try
 
-                Dim ContentHtmlObj As Object = Nothing
+                Static ContentHtmlObj As Object = Nothing
 
                 RelojTooltip.Stop()
                 mouseOverCtl = True
