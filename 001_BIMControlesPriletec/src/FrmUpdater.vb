@@ -16,7 +16,7 @@ Public Class FrmUpdater
     Private downloadProgressString = "{0} MB / {1} MB"
     Private currentDownloadFilename = ""
     Private currentDownloadedFiles As Integer = 0
-    Private currentDownloadedSize As Integer = 0
+    Private currentDownloadedSize As Long = 0
 
     ' list of files to be updated
     Private _filelist As FileCollection
@@ -203,7 +203,7 @@ Public Class FrmUpdater
         Try
             For Each _SingleFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories)
                 ' remove the root folder to get a relative path
-                Dim relativePath As String = _SingleFile.Substring(path.Count() + 1)
+                Dim relativePath As String = _SingleFile.Substring(path.TrimEnd("\"c, "/"c).Count() + 1)
 
                 ' get the last modification date
                 Dim modifiedDate As DateTime = File.GetLastWriteTime(_SingleFile)
@@ -212,6 +212,7 @@ Public Class FrmUpdater
                 folderFiles.Add(relativePath, modifiedDate, fileSize)
             Next
         Catch ex As Exception
+            Throw
         End Try
 
         Return folderFiles
