@@ -182,8 +182,8 @@ Public Class PIMButtonAction
 
     Private Sub titulo_Click(sender As Object, e As System.EventArgs) Handles titulo.Click
 
-        ' Only dibujar and sustituirManual set an action. Otherwise the action from the previous
-        ' click, or Nothing, is passed on.
+        ' Only dibujar and sustituirManual set an action. Otherwise Nothing is passed on.
+        actionToExecute = Nothing
         If Not _family Is Nothing Then
             Select Case Tipo
                 Case Is = typeAction.dibujar
