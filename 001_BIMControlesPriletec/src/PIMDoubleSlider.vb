@@ -53,7 +53,7 @@ Public Class PIMDoubleSlider
         End Get
         Set(value As Boolean)
             _isdouble = value
-            ' The setters only store the value; at run time nothing is repainted or laid out
+            ' This setter only stores the value; at run time nothing is repainted or laid out
             ' again.
             If DesignMode Then Invalidate()
 
@@ -98,7 +98,8 @@ Public Class PIMDoubleSlider
         End Get
         Set(value As Single)
             _valueMax = value
-            If DesignMode Then Invalidate()
+            Actualizar()
+            Invalidate()
         End Set
     End Property
 
@@ -108,7 +109,8 @@ Public Class PIMDoubleSlider
         End Get
         Set(value As Single)
             _valueMin = value
-            If DesignMode Then Invalidate()
+            Actualizar()
+            Invalidate()
         End Set
     End Property
 
@@ -122,7 +124,8 @@ Public Class PIMDoubleSlider
             _minimum = value
             ' Keeps AnchoTotalSlider equal to the range width, whichever bound changes last.
             AnchoTotalSlider = _maximum - _minimum
-            If DesignMode Then Invalidate()
+            Actualizar()
+            Invalidate()
         End Set
     End Property
 
@@ -133,7 +136,8 @@ Public Class PIMDoubleSlider
         Set(value As Single)
             _maximum = value
             AnchoTotalSlider = _maximum - _minimum
-            If DesignMode Then Invalidate()
+            Actualizar()
+            Invalidate()
         End Set
     End Property
 
@@ -165,8 +169,11 @@ Public Class PIMDoubleSlider
     End Sub
 
     Private Sub PIMDoubleSlider_HandleCreated(sender As System.Object, e As System.EventArgs) Handles MyBase.HandleCreated
-        ' Handle rectangles are laid out only here. Values and size set before the handle exists
-        ' place them, and later changes do not move them.
+        ' Handle rectangles are laid out here, on resize, and whenever a value or bound changes.
+        Actualizar()
+    End Sub
+
+    Private Sub PIMDoubleSlider_Resize(sender As System.Object, e As System.EventArgs) Handles MyBase.Resize
         Actualizar()
     End Sub
 
