@@ -60,6 +60,7 @@ Public Class PIMFamilies
                     cadena = "ADOQUINES"
             End Select
             Grupo.Title = "SUSTITUIR " & cadena & " DE SU PROYECTO POR PRILETEC"
+            Return True
 
         Catch ex As Exception
 
