@@ -16,6 +16,9 @@ Public Class PIMFavoritosSeccion
     Public Sub SetFavorites(ByVal itemList As List(Of BasicSolution))
         ' Clearing discards earlier items, including removed ones, so each call starts from the
         ' new list.
+        For Each ctrl In PanelItems.Controls.Cast(Of Control)().ToList()
+            ctrl.Dispose()
+        Next
         PanelItems.Controls.Clear()
 
         For Each itemSrc In itemList
