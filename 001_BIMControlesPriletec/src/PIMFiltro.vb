@@ -228,12 +228,9 @@ Public Class PIMFiltro
 
     Private Sub multiplyControl(ByVal Value As Decimal)
         Try
-            Dim r As Decimal = 0
-            Decimal.TryParse(Valor.Text, r)
-            r *= Value
-            Valor.Text = CInt(r)
-            Minimo *= CSng(r)
-            Maximo *= CSng(r)
+            Minimo *= CSng(Value)
+            Maximo *= CSng(Value)
+            setTitle()
         Catch ex As Exception
 
         End Try
