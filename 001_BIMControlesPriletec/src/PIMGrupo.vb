@@ -34,7 +34,8 @@ Public Class PIMGrupo
     Private _title As String = ""
     Private _subTitle As String = ""
     ''' <summary>
-    ''' Expanding restores the height recorded at handle creation. Until then this value is 0.
+    ''' Expanding restores the height recorded at handle creation or on collapsing. Until then this
+    ''' value is 0.
     ''' </summary>
     Private _extendedHeight As Integer = 0
     Private _collapsed As Boolean = False
@@ -158,17 +159,24 @@ Public Class PIMGrupo
         Actualizar()
     End Sub
     ''' <summary>
-    ''' Runs on every handle creation, and each run records the current height as the expanded
-    ''' height.
+    ''' Runs on every handle creation. Each run records the current height as the expanded height,
+    ''' or collapses the group when Collapsed is set.
     ''' </summary>
     Private Sub PIMGrupo_HandleCreated(sender As Object, e As EventArgs) Handles Me.HandleCreated
         Try
-            _extendedHeight = Me.Height
+            If _collapsed Then
+                setCollapsed()
+            Else
+                _extendedHeight = Me.Height
+            End If
             ' Clicks anywhere on the panel or its labels come here, and Title_Click keeps only
             ' those inside the title bar.
+            RemoveHandler MyBase.MouseDown, AddressOf Title_Click
             AddHandler MyBase.MouseDown, AddressOf Title_Click
 
+            RemoveHandler titulo.MouseDown, AddressOf Title_Click
             AddHandler titulo.MouseDown, AddressOf Title_Click
+            RemoveHandler subtitulo.MouseDown, AddressOf Title_Click
             AddHandler subtitulo.MouseDown, AddressOf Title_Click
 
             updateSizeSubTitle()
@@ -252,8 +260,11 @@ Public Class PIMGrupo
     Public Sub setCollapsed()
         Try
             If Collapsed Then
+                If Me.Height <> AlturaTitulo Then
+                    _extendedHeight = Me.Height
+                End If
                 Me.Height = AlturaTitulo
-            Else
+            ElseIf _extendedHeight > 0 Then
                 Me.Height = _extendedHeight
 
             End If
