@@ -74,7 +74,7 @@ Public Class PIMItemBeneficio
                 Tooltip = New PIMTooltip(Me, Html & ".html", "BENEFICIOS DE ESTA SOLUCIÓN: " & Title, _tipo, 200, controlesDisparadores, PIMTooltip.claseToolTip.popup, False, Me)
             End If
         Catch ex As Exception
-
+            System.Diagnostics.Trace.TraceError(ex.ToString())
         End Try
     End Sub
     Private Sub Actualizar()
@@ -106,7 +106,7 @@ Public Class PIMItemBeneficio
             Dim color = Beneficio
             ' The hover colour follows the popup's mouse state, and the changeToolTip handler
             ' repaints when that state changes.
-            If Tooltip.mouseOverCtl Then color = BeneficioOver
+            If Tooltip IsNot Nothing AndAlso Tooltip.mouseOverCtl Then color = BeneficioOver
             Dim b As New SolidBrush(color)
             e.Graphics.FillRectangle(b, rc)
             b.Dispose()
