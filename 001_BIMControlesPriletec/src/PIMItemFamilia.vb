@@ -14,6 +14,7 @@ Public Class PIMItemFamilia
 
     Dim listaControles As List(Of Control) = Nothing
     Const TOOLTIP_WIDTH As Integer = 60
+    Dim tooltipInfo As ToolTip = Nothing
 
 #Region "PROPIEDADES"
 
@@ -74,7 +75,11 @@ Public Class PIMItemFamilia
         Try
             Dim i As Integer = 0
 
+            While PanelOpciones.Controls.Count > 0
+                PanelOpciones.Controls(0).Dispose()
+            End While
             PanelOpciones.Controls.Clear()
+            controlesParametros.Clear()
             IconAddToProject.Visible = False
 
             ' With no parameters the panel is left empty and the title, icon, tooltip and click
@@ -141,14 +146,20 @@ Public Class PIMItemFamilia
             Dim img_icono As String = dm.getImage(TipoObjeto, _parameters("ICONO").item("VALOR"), "png")
             ' If no image path is found, the designer's icon stays in place.
             If img_icono IsNot Nothing Then
-                Me.Icono.Image = Image.FromFile(img_icono)
+                Dim oldIcono As Image = Me.Icono.Image
+                Using src As Image = Image.FromFile(img_icono)
+                    Me.Icono.Image = New Bitmap(src)
+                End Using
+                If oldIcono IsNot Nothing Then oldIcono.Dispose()
             End If
 
             tituloA.Text = getValue(_parameters("TITULO").item("VALOR"))
             descripcionA.Text = getValue(_parameters("DESCRIPCION").item("VALOR"))
 
             If _parameters.ContainsKey("TOOLTIP") Then
+                If tooltipInfo IsNot Nothing Then tooltipInfo.Dispose()
                 Dim tt As ToolTip = New ToolTip()
+                tooltipInfo = tt
                 tt.AutoPopDelay = 5000
                 tt.InitialDelay = 500
                 tt.ReshowDelay = 200
@@ -179,6 +190,7 @@ Public Class PIMItemFamilia
             Next
             ' Se añade evento de Click para detectar Click en PIMItem
             For Each c As Control In listaControles
+                RemoveHandler c.Click, AddressOf ClickControl
                 AddHandler c.Click, AddressOf ClickControl
             Next
             ' Panel1 and Panel2 are added after the handlers are attached, so they get recoloured
