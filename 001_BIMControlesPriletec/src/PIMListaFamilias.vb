@@ -238,12 +238,20 @@ Public Class PIMListaFamilias
                         If valorItem = val Then
                             visible = True
                         End If
-                    Case ">", ">="
+                    Case ">"
+                        If valorItem > val Then
+                            visible = True
+                        End If
+                    Case ">="
                         If valorItem >= val Then
                             visible = True
                         End If
-                    Case "<", "<="
+                    Case "<"
                         If valorItem < val Then
+                            visible = True
+                        End If
+                    Case "<="
+                        If valorItem <= val Then
                             visible = True
                         End If
                 End Select
