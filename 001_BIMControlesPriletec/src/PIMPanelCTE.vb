@@ -165,8 +165,11 @@ Public Class PIMPanelCTE
                                 myCombo.Text = myList.Item(0)
                             End If
 
-                            ' Handlers are added on every FillOptions call, so each call adds
-                            ' another OptionChanged per change.
+                            ' Handlers are removed before being added, so repeated FillOptions
+                            ' calls keep one OptionChanged per change.
+                            RemoveHandler myCombo.SelectedIndexChanged, AddressOf OptionsTextChanged
+                            RemoveHandler myCombo.TextChanged, AddressOf OptionsTextChanged
+                            RemoveHandler myCombo.DropDown, AddressOf AdjustComboBoxWidth
                             AddHandler myCombo.SelectedIndexChanged, AddressOf OptionsTextChanged
                             AddHandler myCombo.TextChanged, AddressOf OptionsTextChanged
                             AddHandler myCombo.DropDown, AddressOf AdjustComboBoxWidth
@@ -180,6 +183,7 @@ Public Class PIMPanelCTE
             End If
             ' Recalculates whenever the enclosing PIMGrupo's check state changes.
             If TypeOf (Me.Parent) Is PIMGrupo Then
+                RemoveHandler DirectCast(Me.Parent, PIMGrupo).checkedChange, AddressOf PanelCTE_checkedChange
                 AddHandler DirectCast(Me.Parent, PIMGrupo).checkedChange, AddressOf PanelCTE_checkedChange
             End If
 
@@ -248,11 +252,12 @@ Public Class PIMPanelCTE
 
         For Each s As String In DirectCast(sender, ComboBox).Items
             ' e.g. a widest item of 180 px with 12 items, MaxDropDownItems 8 and a 17 px scroll
-            ' bar gives 197, set as 202 when wider than the current width.
-            newWidth = CInt(g.MeasureString(s, font).Width) + vertScrollBarWidth
+            ' bar gives 202, set when wider than the current width.
+            newWidth = CInt(g.MeasureString(s, font).Width) + vertScrollBarWidth + 5
             If width < newWidth Then width = newWidth
         Next
-        senderComboBox.DropDownWidth = width + 5
+        g.Dispose()
+        senderComboBox.DropDownWidth = width
     End Sub
 
     ''' <summary>
