@@ -6,7 +6,7 @@ Public Class TrioComboBox
     Inherits ComboBox
 
     Private Const SEPARADOR_PREDETERMINADO As String = " - "
-    Private separator As String = Nothing
+    Private separator As String = SEPARADOR_PREDETERMINADO
 
     Public Property Separador As String
         Get
