@@ -64,10 +64,6 @@ Partial Public Class FormUtilities
                             .SelectedIndex = 0
                         End If
                     End With
-                Else
-                    With caract.Combo
-                        .Items.AddRange(RevitUtilities.Familias.GetValues(familias, caract.columna.ToUpper, Nothing).ToArray)
-                    End With
                 End If
             Next
             actualizando = False
