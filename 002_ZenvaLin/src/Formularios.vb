@@ -8,9 +8,10 @@ Partial Public Class FormUtilities
 
         Public Shared Sub DimensionarDialogo(ByVal formulario As Windows.Forms.Form, ByVal controles As List(Of Windows.Forms.Control), altoMin As Integer, altoMax As Integer, ByVal estado As Ventana)
             Try
-                ' Raise the maximum first so that a previous size lock does not clamp the new
-                ' Height.
+                ' Raise the maximum and clear the minimum first so that a previous size lock does
+                ' not clamp the new Height.
                 formulario.MaximumSize = New System.Drawing.Size(formulario.Width, 10000)
+                formulario.MinimumSize = New System.Drawing.Size(formulario.Width, 0)
 
                 For Each control In controles
                     If estado = Ventana.Express Then
@@ -31,9 +32,9 @@ Partial Public Class FormUtilities
                 formulario.MaximumSize = New System.Drawing.Size(formulario.Width, formulario.Height)
                 formulario.MinimumSize = New System.Drawing.Size(formulario.Width, formulario.Height)
 
-                ' Centres vertically on the screen height, e.g. a height of 1080 and a form of 600
-                ' give Top = 240.
-                Dim top As Integer = CInt((System.Windows.Forms.Screen.FromControl(formulario).Bounds.Height - formulario.Height) / 2)
+                ' Centres vertically on the screen, e.g. a screen at 0 with a height of 1080 and a
+                ' form of 600 give Top = 240.
+                Dim top As Integer = System.Windows.Forms.Screen.FromControl(formulario).Bounds.Top + CInt((System.Windows.Forms.Screen.FromControl(formulario).Bounds.Height - formulario.Height) / 2)
                 formulario.Top = top
             Catch ex As Exception
 
