@@ -143,7 +143,7 @@ Partial Public Class Hys_Cubiertas
 
 
         Catch ex As Exception
-
+            msgError.showError("Error FamiliaSeleccionada", ex.Message)
         End Try
     End Sub
 
@@ -233,7 +233,9 @@ Partial Public Class Hys_Cubiertas
             imagePath = myDatas.getImage(TypeObject.Cubiertas, imagePath, "png")
             If imagePath IsNot Nothing Then
                 ' Image.FromFile keeps the file open for as long as the image exists.
+                Dim imagenAnterior As Image = Imagen.Image
                 Imagen.Image = Image.FromFile(imagePath)
+                If imagenAnterior IsNot Nothing Then imagenAnterior.Dispose()
                 ' The Tag keeps the raw Imagen property, not the resolved path.
                 Imagen.Tag = PimListaFamilias.currentItem.getProperty("Imagen")
                 TextoSin.SendToBack()
@@ -474,7 +476,7 @@ Partial Public Class Hys_Cubiertas
                 PimListaFamilias.UpdateLista(Lista)
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
