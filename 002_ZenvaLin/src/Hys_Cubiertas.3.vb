@@ -176,12 +176,13 @@ Partial Public Class Hys_Cubiertas
                 Dim revitDoc As Document = ApplicationRevit.getCurrentDocument
                 ' The family is loaded first so that the type named familyName exists in the
                 ' document when it is made current. Any exception in these steps ends the insert
-                ' with no message.
+                ' and is shown to the user.
                 Dim fileFamily = Familias.GetFilenameFromFamilyName(familyName, Lista)
                 Familias.ImportElementFamily(revitDoc, fileFamily, Familias.FamilyType.Roofs)
                 Familias.setCurrentElementType(revitDoc, familyName, Familias.FamilyType.Roofs)
             End If
         Catch ex As Exception
+            msgError.showError("No se ha podido insertar el tipo de cubierta.", ex.Message)
         End Try
     End Sub
 
