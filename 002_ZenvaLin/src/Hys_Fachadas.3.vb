@@ -34,7 +34,7 @@ Partial Public Class Hys_Fachadas
 
     Private Sub PimListaFamilias_ItemsFiltrados(items As List(Of PIMItemFamilia)) Handles PimListaFamilias.ItemsFiltrados
 
-        Dim numero As Integer = IIf(items Is Nothing, 0, items.Count)
+        Dim numero As Integer = If(items Is Nothing, 0, items.Count)
         PanelListado.SubTitle = numero & " fachadas encontradas."
         ButtonLeyendaFamilias.BringToFront()
 
@@ -67,7 +67,9 @@ Partial Public Class Hys_Fachadas
         ' A missing image shows the placeholder text instead.
         If rutaImagen IsNot Nothing Then
 
+            Dim imagenAnterior As System.Drawing.Image = Me.Imagen.Image
             Me.Imagen.Image = System.Drawing.Image.FromFile(rutaImagen)
+            If imagenAnterior IsNot Nothing Then imagenAnterior.Dispose()
             ' The raw image property is stored rather than the resolved path. The tooltip builds
             ' its legend page name from it.
             Me.Imagen.Tag = PimListaFamilias.currentItem.getProperty("Imagen")
@@ -651,7 +653,7 @@ Partial Public Class Hys_Fachadas
             End If
 
         Catch ex As Exception
-
+            msgError.showError("Error insertando familia", ex.Message)
         End Try
 
     End Sub
