@@ -226,6 +226,7 @@ Public Class Hys_Favoritos
                 Familias.setCurrentElementType(doc, nmfamilia, Me.tipoFamilia)
             End If
         Catch ex As Exception
+            msgError.showError("No se ha podido insertar la familia.", ex.Message)
 
         End Try
 
