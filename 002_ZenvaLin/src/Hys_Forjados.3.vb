@@ -179,7 +179,7 @@ Partial Public Class Hys_Forjados
             PanelFamilia.setInformacion(idFili, longitud, area)
 
         Catch ex As Exception
-
+            msgError.showError("Error FamiliaSeleccionada", ex.Message)
         End Try
 
     End Sub
@@ -252,7 +252,9 @@ Partial Public Class Hys_Forjados
         ' getImage returns Nothing when no matching image exists, and the placeholder text is
         ' shown instead.
         If Not nameImagen Is Nothing Then
+            Dim anterior As Image = Imagen.Image
             Imagen.Image = Image.FromFile(nameImagen)
+            If anterior IsNot Nothing Then anterior.Dispose()
             Imagen.Tag = PimListaFamilias.currentItem.getProperty("Imagen")
             TextoSin.SendToBack()
         Else

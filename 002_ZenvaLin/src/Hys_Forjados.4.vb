@@ -307,7 +307,7 @@ Partial Public Class Hys_Forjados
 
     ''' <summary>
     ''' Each manual HR field is rewritten as a plain integer. Text that does not parse as an
-    ''' integer, decimals included, becomes "0".
+    ''' integer, decimals included, becomes "0", or "99" for Ln, which then sets no limit.
     ''' </summary>
     Private Sub ValidateHR()
         Dim m As Integer
@@ -329,7 +329,7 @@ Partial Public Class Hys_Forjados
         If Integer.TryParse(Me.cteHR_L.Text, L) Then
             Me.cteHR_L.Text = L.ToString
         Else
-            Me.cteHR_L.Text = "0"
+            Me.cteHR_L.Text = "99"
         End If
     End Sub
 #End Region

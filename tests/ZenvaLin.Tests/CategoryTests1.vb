@@ -72,10 +72,16 @@ Public Class CategoryTests1
                 vistas.Add(Refs(f.PimListaFamilias))
                 f.SI_Altura_Evacuacion.SelectedItem = "Más de 28 m"
                 vistas.Add(Refs(f.PimListaFamilias))
+                ' HR "Otras": an Ln,w box left empty sets no Ln,w limit (99), so FOR-03 (74) stays.
+                Pulsar(f.PimCteHR, "CambioCheck")
+                f.H_HR_Otras.Checked = True
+                f.cteHR_L.Text = ""
+                Pulsar(f, "ButtonBuscarHR_Click", f.ButtonBuscarHR, EventArgs.Empty)
+                vistas.Add(f.cteHR_L.Text & ": " & Refs(f.PimListaFamilias))
                 Accion(f.PimListaFamilias, "FOR-03", f.CrearNuevo)
             End Sub)))
         Dim host = Ui.RunCommand("Cmd_CTEForjados")
-        Assert.Equal({"FOR-01,FOR-02,FOR-03,FOR-04", "FOR-01,FOR-02", "FOR-02,FOR-03", "FOR-03"}, vistas)
+        Assert.Equal({"FOR-01,FOR-02,FOR-03,FOR-04", "FOR-01,FOR-02", "FOR-02,FOR-03", "FOR-03", "99: FOR-03"}, vistas)
         Colocado(host, GetType(Floor), "Forjado reticular 30")
     End Sub
 
