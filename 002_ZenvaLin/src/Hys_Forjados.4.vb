@@ -136,8 +136,8 @@ Partial Public Class Hys_Forjados
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub ActualizarEspesores()
-        ' An exception outside the per-item Try ends the method silently and the list is not
-        ' refreshed. One example is a valorHE that is not a number while PimCteHE is checked.
+        ' An exception outside the per-item Try ends the method with an error message and the list
+        ' is not refreshed. One example is a valorHE that is not a number while PimCteHE is checked.
         Try
             Dim u As Single = 99999.9
             Dim uReal As PIMFiltro = Nothing
@@ -223,7 +223,7 @@ Partial Public Class Hys_Forjados
                 PimListaFamilias.UpdateLista(Me.Lista)
             End If
         Catch ex As Exception
-
+            msgError.showError("No se han podido actualizar los espesores.", ex.Message)
         End Try
 
     End Sub
@@ -457,7 +457,7 @@ Partial Public Class Hys_Forjados
     End Sub
     ''' <summary>
     ''' Imports the family file, then makes the named type current. With no FAMILIA property nothing
-    ''' happens, and any failure is swallowed without a message.
+    ''' happens, and any failure is reported with an error message.
     ''' </summary>
     Private Sub PimListaFamiliasFavoritas_ItemSeleccionado(ByVal item As BIMControlesPriletec.PIMItemFamilia) Handles PimListaFamilias.InsertItemToProject
 
@@ -474,7 +474,7 @@ Partial Public Class Hys_Forjados
             End If
 
         Catch ex As Exception
-
+            msgError.showError("No se ha podido insertar la familia.", ex.Message)
         End Try
     End Sub
 
