@@ -215,7 +215,11 @@ Partial Public Class Hys_Medianerias
         imagename = myDatas.getImage(TypeObject.Medianerias, imagename, "png")
 
         If imagename IsNot Nothing Then
-            Imagen.Image = System.Drawing.Image.FromFile(imagename)
+            Dim anterior = Imagen.Image
+            Using img = System.Drawing.Image.FromFile(imagename)
+                Imagen.Image = New System.Drawing.Bitmap(img)
+            End Using
+            If anterior IsNot Nothing Then anterior.Dispose()
             ' Tag keeps the catalogue image name, not the resolved path.
             Imagen.Tag = PimListaFamilias.currentItem.getProperty("Imagen")
             TextoSin.SendToBack()
@@ -243,11 +247,11 @@ Partial Public Class Hys_Medianerias
             filtro.Clear()
         End If
 
-        ' Must come before the CTE filters, which read valorHE and valorSI_R when they build their
-        ' bounds.
-        UpdateCteValues()
-
         Try
+            ' Must come before the CTE filters, which read valorHE and valorSI_R when they build their
+            ' bounds.
+            UpdateCteValues()
+
             Dim parametros As New Dictionary(Of String, String)
 
             'Filtros Características
@@ -372,7 +376,7 @@ Partial Public Class Hys_Medianerias
                     If Ctl.Id.ToUpper = "PRESTACIONES - U (w/m2K)".ToUpper Then
                         ' For U, the stricter limit is the lower maximum. For example, HE 0.6 and
                         ' a user range of 0.2 to 0.45 give "#<>0.2#0.45".
-                        Dim valor = Convert.ToSingle(valorHE)
+                        Dim valor = Convert.ToSingle(valorHE, CultureInfo.InvariantCulture)
 
                         If Ctl.ValueMax < valor Then valor = Ctl.ValueMax
 

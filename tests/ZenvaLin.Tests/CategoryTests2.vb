@@ -49,10 +49,21 @@ Public Class CategoryTests2
                 Marcar(f.PimCteSI)
                 f.H_MedianeriaSustentante.Checked = True
                 vistos.Add(f.cteSI_ValorR.Text & ": " & Refs(f.PimListaFamilias))
+                ' HE with a user U range, on a machine with a decimal comma: U at most 0.80 (zone A),
+                ' which SIST_ME01-A1 reaches by its insulation.
+                Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+                Marcar(f.PimCteHE)
+                Dim filtroU = f.PanelFiltros.Controls.OfType(Of PIMFiltro)().First(Function(p) p.Id.ToUpper() = "PRESTACIONES - U (W/M2K)")
+                filtroU.Checked = True
+                vistos.Add(f.cteHE_ValorHE.Text & ": " & Refs(f.PimListaFamilias))
+                filtroU.Checked = False
+                Marcar(f.PimCteHE)
+                Threading.Thread.CurrentThread.CurrentCulture = cultura
                 Pulsar(f.CrearNuevo)
             End Sub)))
         Dim host = Ui.RunCommand("Cmd_CTEMedianerias", Modelo())
-        Assert.Equal({"SIST_ME01-A1,SIST_ME02-A2,SIST_ME03-B3,SIST_ME03-B4", "1: SIST_ME01-A1,SIST_ME03-B4", "R (min) ≥ 60: SIST_ME01-A1"}, vistos)
+        Assert.Equal({"SIST_ME01-A1,SIST_ME02-A2,SIST_ME03-B3,SIST_ME03-B4", "1: SIST_ME01-A1,SIST_ME03-B4", "R (min) ≥ 60: SIST_ME01-A1", "U (W/m²K) ≤ 0.80: SIST_ME01-A1"}, vistos)
         Assert.Equal(Autodesk.Revit.UI.Result.Succeeded, host.CommandResult)
         Assert.Equal("Priletec Medianera Bloque 24", host.PlacedElement?.Name)
 
