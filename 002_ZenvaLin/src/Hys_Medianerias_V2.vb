@@ -120,7 +120,7 @@ Partial Public Class Hys_Medianerias
             Dim fichero = item.getProperty("FAMILIA")
 
             ' The family is imported first so that its type exists in the document before it is
-            ' made the current wall type. Any failure here is swallowed and nothing is reported.
+            ' made the current wall type. Any failure here is reported to the user.
             If Not fichero Is Nothing Then
                 'IMPORTAR FAMILIA + CAMBIAR DE TIPO ACTUAL
                 Dim doc = RevitUtilities.ApplicationRevit.getCurrentDocument
@@ -130,6 +130,7 @@ Partial Public Class Hys_Medianerias
             End If
 
         Catch ex As Exception
+            msgError.showError("No se ha podido insertar la familia en el proyecto.", ex.Message)
         End Try
 
     End Sub
