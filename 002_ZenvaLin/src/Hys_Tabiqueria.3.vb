@@ -228,6 +228,7 @@ Partial Public Class Hys_Tabiqueria
             PanelFamilia.setInformacion(tipo, longitud, area)
 
         Catch ex As Exception
+            msgError.showError("Error FamiliaSeleccionada", ex.Message)
         End Try
     End Sub
 
@@ -396,7 +397,9 @@ Partial Public Class Hys_Tabiqueria
         filename = myDatas.getImage(TypeObject.Tabiqueria, filename, "png")
         ' No image file found shows the placeholder text instead.
         If Not filename Is Nothing Then
+            Dim imagenAnterior As System.Drawing.Image = Imagen.Image
             Imagen.Image = System.Drawing.Image.FromFile(filename)
+            If imagenAnterior IsNot Nothing Then imagenAnterior.Dispose()
             ' The tag keeps the catalogue image name, not the resolved file path.
             Imagen.Tag = PimListaFamilias.currentItem.getProperty("Imagen")
             TextoSin.SendToBack()
