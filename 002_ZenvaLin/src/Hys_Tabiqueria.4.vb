@@ -113,7 +113,16 @@ Partial Public Class Hys_Tabiqueria
           parametros.Add(f.Id.ToUpper(), "#<>" & f.ValueMin & "#" & f.ValueMax)
         Else
           If f.Id.ToUpper() = "PROPIEDADES PROTECCIÓN FRENTE AL FUEGO EI".ToUpper() Then
-            Dim s As Single = CInt(valorSI_EI)
+            Dim s As Single
+            If SI_Separacion.Checked And SI_Delimitacion.Checked Then
+              s = Convert.ToInt32(valorSI_Fijo)
+              Dim pEi As Integer
+              If Int32.TryParse(valorSI_EI, pEi) AndAlso pEi > s Then s = pEi
+            ElseIf SI_Separacion.Checked Then
+              s = Convert.ToInt32(valorSI_Fijo)
+            Else
+              s = CInt(valorSI_EI)
+            End If
             If f.ValueMin > s Then s = f.ValueMin
             parametros.Item("PROPIEDADES PROTECCIÓN FRENTE AL FUEGO EI".ToUpper()) = "#<>" & s & "#" & f.ValueMax
           ElseIf f.Id.ToUpper() = "PROPIEDADES PROTECCIÓN FRENTE AL FUEGO R".ToUpper() Then
@@ -472,7 +481,7 @@ Partial Public Class Hys_Tabiqueria
         RevitUtilities.Familias.setCurrentElementType(doc, _familia, RevitUtilities.Familias.FamilyType.Walls)
       End If
     Catch ex As Exception
-
+      msgError.showError("No se ha podido insertar la familia.", ex.Message)
     End Try
 
 

@@ -14,6 +14,16 @@ Public Class CategoryTests2
         Ui.Run(Sub() Ui.Answer(Ui.Window(Of Hys_Tabiqueria)(
             Sub(f)
                 vistos.Add(Refs(f.PimListaFamilias))
+                ' SI: "Separación entre viviendas" alone asks EI of at least the fixed 60, also when
+                ' a user EI range is merged with it; h > 28 m (120) is for sector delimitation.
+                Marcar(f.PimCteSI)
+                f.SI_Altura_Evacuacion.SelectedItem = "h > 28 m"
+                f.SI_Separacion.Checked = True
+                Dim filtroEI = f.PanelFiltros.Controls.OfType(Of PIMFiltro)().First(Function(p) p.Id.ToUpper() = "PROPIEDADES PROTECCIÓN FRENTE AL FUEGO EI")
+                filtroEI.Checked = True
+                vistos.Add(f.cteSI_valorEI.Text & ": " & Refs(f.PimListaFamilias))
+                filtroEI.Checked = False
+                Marcar(f.PimCteSI)
                 f.H_TipoEdificio.Checked = True
                 vistos.Add(f.C_TipoEdificio.Text & ": " & Refs(f.PimListaFamilias))
                 ' HE: U at most the CTE-HE value of the wall type and zone (Tabiquería interior, E: 1.20).
@@ -23,7 +33,7 @@ Public Class CategoryTests2
                 Pulsar(f.CrearNuevo)
             End Sub)))
         Dim host = Ui.RunCommand("Cmd_CTETabiques", Modelo())
-        Assert.Equal({"TAB-01,TAB-02,TAB-03,TAB-04,TAB-05", "Residencial: TAB-01,TAB-03,TAB-04", "U (W/m²K) ≤ 1.20: TAB-03"}, vistos)
+        Assert.Equal({"TAB-01,TAB-02,TAB-03,TAB-04,TAB-05", "EI (min) ≥ 120: TAB-02,TAB-03,TAB-04,TAB-05", "Residencial: TAB-01,TAB-03,TAB-04", "U (W/m²K) ≤ 1.20: TAB-03"}, vistos)
         Assert.Equal(Autodesk.Revit.UI.Result.Succeeded, host.CommandResult)
         Assert.Equal("Priletec Separadora LHD 7 + LHD 7", host.PlacedElement?.Name)
 
