@@ -237,7 +237,8 @@ Partial Public Class Hys_Fachadas
 
             PanelFamilia.getdatosFamilia()
             PanelFamilia.setInformacion(nLadrillos, area, longitud)
-        Catch
+        Catch ex As Exception
+            msgError.showError("Error Familia seleccionada", ex.Message)
         End Try
     End Sub
 
