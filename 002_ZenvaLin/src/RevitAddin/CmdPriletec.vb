@@ -207,6 +207,7 @@ Namespace RevitAddin
 
 			BBDDPanel.AddItem(pushBtnData_Documentacion)
 		End Sub
+		Private Declare Function DeleteObject Lib "gdi32.dll" (ByVal hObject As IntPtr) As Boolean
 		'Resource de form hay que decirle la clase sobre la que carga Nombre raro Revit.My...
 		Private Function GetImageSource(image As System.Drawing.Bitmap) As System.Windows.Media.ImageSource
 			Try
@@ -216,7 +217,12 @@ Namespace RevitAddin
 				' Int32Rect.Empty takes the whole bitmap, and FromWidthAndHeight keeps it at its
 				' own pixel size. The ribbon therefore shows the resource at the size it was
 				' drawn, for example 32 by 32 for the email image.
-				Return System.Windows.Interop.Imaging.CreateBitmapSourceFromHBitmap(image.GetHbitmap(), IntPtr.Zero, System.Windows.Int32Rect.Empty, System.Windows.Media.Imaging.BitmapSizeOptions.FromWidthAndHeight(width, height))
+				Dim hBitmap As IntPtr = image.GetHbitmap()
+				Try
+					Return System.Windows.Interop.Imaging.CreateBitmapSourceFromHBitmap(hBitmap, IntPtr.Zero, System.Windows.Int32Rect.Empty, System.Windows.Media.Imaging.BitmapSizeOptions.FromWidthAndHeight(width, height))
+				Finally
+					DeleteObject(hBitmap)
+				End Try
 			Catch
 			End Try
 
