@@ -177,6 +177,13 @@ Namespace Autodesk.Revit.DB
         End Function
 
         ''' <summary>
+        ''' Closes the document. Nothing is ever saved, so saveModified changes nothing.
+        ''' </summary>
+        Public Function Close(saveModified As Boolean) As Boolean
+            Return Close()
+        End Function
+
+        ''' <summary>
         ''' Records the type new elements of the group get (the one the wall, roof or floor tool starts with).
         ''' </summary>
         Public Sub SetDefaultElementTypeId(defaultTypeId As ElementTypeGroup, elementTypeId As ElementId)

@@ -285,14 +285,19 @@ Namespace Autodesk.Revit.DB
     Public Class FilteredElementCollector
 
         Private ReadOnly doc As Document
-        Private classFilter As Type
+        Private classFilter As IList(Of Type)
 
         Public Sub New(document As Document)
             doc = document
         End Sub
 
         Public Function OfClass(type As Type) As FilteredElementCollector
-            classFilter = type
+            classFilter = {type}
+            Return Me
+        End Function
+
+        Public Function WherePasses(filter As ElementMulticlassFilter) As FilteredElementCollector
+            classFilter = filter.Types
             Return Me
         End Function
 
@@ -308,8 +313,21 @@ Namespace Autodesk.Revit.DB
             If classFilter Is Nothing Then
                 Throw New InvalidOperationException("The collector does not have a filter applied. Extraction or iteration of elements is not permitted without a filter.")
             End If
-            Return doc.Elements.Where(Function(e) classFilter.IsInstanceOfType(e))
+            Return doc.Elements.Where(Function(e) classFilter.Any(Function(t) t.IsInstanceOfType(e)))
         End Function
+
+    End Class
+
+    ''' <summary>
+    ''' Passes the elements of any of the classes, or their subclasses.
+    ''' </summary>
+    Public Class ElementMulticlassFilter
+
+        Friend ReadOnly Types As IList(Of Type)
+
+        Public Sub New(typeList As IList(Of Type))
+            Types = typeList
+        End Sub
 
     End Class
 

@@ -59,7 +59,7 @@ Namespace RevitUtilities
                 file = Directories.PathAddinRevit & "\" & file
                 If My.Computer.FileSystem.FileExists(file) Then
                     'leemos el CSV
-                    Dim sModelos As StreamReader = My.Computer.FileSystem.OpenTextFileReader(file, Encoding.GetEncoding("utf-8"))
+                    Using sModelos As StreamReader = My.Computer.FileSystem.OpenTextFileReader(file, Encoding.GetEncoding("utf-8"))
 
                     Dim linea As String
                     Dim comienzo As Integer = 0
@@ -121,6 +121,7 @@ Namespace RevitUtilities
                     Loop While Not IsNothing(linea)
 
                     sModelos.Close()
+                    End Using
                 Else
                     Return False
                 End If
@@ -143,7 +144,7 @@ Namespace RevitUtilities
                 file = Directories.PathAddinRevit & "\" & file
                 If My.Computer.FileSystem.FileExists(file) Then
                     'leemos el CSV
-                    Dim sModelos As StreamReader = My.Computer.FileSystem.OpenTextFileReader(file, Encoding.GetEncoding("utf-8"))
+                    Using sModelos As StreamReader = My.Computer.FileSystem.OpenTextFileReader(file, Encoding.GetEncoding("utf-8"))
 
                     Dim linea As String
                     Dim comienzo As Integer = 0
@@ -177,6 +178,7 @@ Namespace RevitUtilities
                     Loop While Not IsNothing(linea)
 
                     sModelos.Close()
+                    End Using
                 Else
                     Return False
                 End If
@@ -401,11 +403,12 @@ Namespace RevitUtilities
                 MsgBox("No se puede encontrar la familia: " & PathtoRTE, MsgBoxStyle.Critical)
                 Return familia
             End If
+            Dim docFamily As Document = Nothing
             Try
                 ' The template is opened as a separate document. The first wall, roof or floor
                 ' instance in it supplies the type name, and copying that instance brings its type
                 ' into doc.
-                Dim docFamily As Document = ApplicationRevit.application.OpenDocumentFile(PathtoRTE)
+                docFamily = ApplicationRevit.application.OpenDocumentFile(PathtoRTE)
                 Dim _element As Element = Nothing
                 If Not IsNothing(docFamily) Then
                     _element = GetItemFromRTE(docFamily, tipoFamilia)
@@ -430,6 +433,7 @@ Namespace RevitUtilities
                         ' in the second transaction below, so the instance is removed and the
                         ' copied type stays in doc.
                         Dim elemIds As Collections.Generic.ICollection(Of Autodesk.Revit.DB.ElementId) = CopyElements(docFamily, doc, value, tipoFamilia)
+                        If IsNothing(elemIds) Then Return ""
 
                         '/ Delete the families elements
                         '/ and simulates loading a Family by name
@@ -443,11 +447,14 @@ Namespace RevitUtilities
                         t.Commit()
 
                         docFamily.Close()
+                        docFamily = Nothing
                         Return familia
                     End If
                 End If
             Catch ex As Exception
                 Return familia
+            Finally
+                If Not IsNothing(docFamily) Then docFamily.Close(False)
             End Try
             Return familia
         End Function
@@ -477,14 +484,18 @@ Namespace RevitUtilities
             Dim PathtoRTE As String = Directories.PathAddinRevit & "\families\" & filename & ".rte"
             Dim docFamily As Document = ApplicationRevit.application.OpenDocumentFile(PathtoRTE)
             If Not IsNothing(docFamily) Then
-                Dim _element As Element
-                Dim fc As New FilteredElementCollector(docFamily)
-                _element = fc.FirstElement
-                If Not IsNothing(_element) Then
-                    Return _element.Name
-                Else
-                    Throw New InvalidDataException("El fichero RTE no contiene ninguna familia")
-                End If
+                Try
+                    Dim _element As Element
+                    Dim fc As New FilteredElementCollector(docFamily)
+                    _element = fc.WherePasses(New ElementMulticlassFilter(New List(Of System.Type) From {GetType(Wall), GetType(RoofBase), GetType(Floor)})).FirstElement
+                    If Not IsNothing(_element) Then
+                        Return _element.Name
+                    Else
+                        Throw New InvalidDataException("El fichero RTE no contiene ninguna familia")
+                    End If
+                Finally
+                    docFamily.Close(False)
+                End Try
             Else
                 Throw New FileNotFoundException("No se ha podido cargar el archivo RTE")
             End If
@@ -667,7 +678,7 @@ Namespace RevitUtilities
                 elements.Add(eid)
                 Dim cpyops As New CopyPasteOptions
 
-                Dim t As Transaction = New Transaction(TargetDoc, "DalvaLio_1")
+                Using t As Transaction = New Transaction(TargetDoc, "DalvaLio_1")
                 t.Start()
                 Dim failOpts As FailureHandlingOptions = t.GetFailureHandlingOptions()
                 failOpts.SetFailuresPreprocessor(New WarningSwallower())
@@ -681,6 +692,7 @@ Namespace RevitUtilities
                                                        Transform.Identity, _
                                                        cpyops)
                 t.Commit()
+                End Using
             Catch ex As Exception
 
             End Try
@@ -838,6 +850,7 @@ Namespace RevitUtilities
                         t.Commit()
                     End Using
                     Press.Keys(backup_key)
+                    Return True
                 End If
             Catch ex As Exception
 
