@@ -13,10 +13,12 @@ Public Class StatsManager
 
     Public Shared registryPath As String = "Software\Talbeto\Software\Planillas\PIM-Priletec\"
     Private Shared regKey As RegistryKey
+    Private Shared ReadOnly reportLock As New Object()
 
     Public Shared Sub Report(toolName As String,
                              server As String)
 
+        SyncLock reportLock
         Dim statsFile = New StatsFile()
         Dim stats = statsFile.Read()
 
@@ -33,6 +35,7 @@ Public Class StatsManager
         End If
 
         statsFile.Update(stats, server)
+        End SyncLock
 
     End Sub
 
@@ -61,6 +64,7 @@ Public Class StatsFile
     Const FOLDERNAME As String = "priletec"
     Const FILENAME As String = "priletec.stats"
     Dim path As String = ""
+    Private Shared lastReportThread As Thread
 
     Public Sub New()
 
@@ -110,6 +114,9 @@ Public Class StatsFile
                                      Write(stats)
                                  End Sub)
 
+        Dim previous As Thread = lastReportThread
+        If previous IsNot Nothing Then previous.Join()
+        lastReportThread = reportThread
         reportThread.Start()
 
 
@@ -132,6 +139,8 @@ Public Class StatsFile
         Dim statsFilePath As String = path + "\" + FOLDERNAME + "\" + FILENAME
 
         Dim result As StatsData = Nothing
+        Dim previous As Thread = lastReportThread
+        If previous IsNot Nothing Then previous.Join()
         ' A missing or unreadable file, as on first run, starts again from empty data.
         Try
 
@@ -168,7 +177,7 @@ Public Class StatsNet
 
         Dim json As String = JsonConvert.SerializeObject(stats)
 
-        Dim client As New WebClientEx
+        Using client As New WebClientEx
         client.Timeout = 2000
 
         Try
@@ -182,6 +191,7 @@ Public Class StatsNet
             Return False
 
         End Try
+        End Using
 
         Return True
 
