@@ -226,9 +226,9 @@ Public Class Hys_Adoquines
         If limpiar Then
             filtro.Clear()
         End If
-        ' Recomputes the SUA class on every filter pass, even when the CTE panel is off.
-        UpdateCteValues()
         Try
+            ' Recomputes the SUA class on every filter pass, even when the CTE panel is off.
+            UpdateCteValues()
             Dim parametros As New Dictionary(Of String, String)
             If PanelCumpleCaracteristicas.Checked Then
                 Me.AplicarFiltroCaracteristicas(parametros)

@@ -255,11 +255,11 @@ Partial Public Class Hys_Cubiertas
         filtrando = True
 
         If limpiar Then filtro.Clear()
-        ' This runs before the parameters are built, so the HR, HE and SI values used below are
-        ' current.
-        UpdateCteValues()
-
         Try
+            ' This runs before the parameters are built, so the HR, HE and SI values used below are
+            ' current.
+            UpdateCteValues()
+
             Dim parametros As New Dictionary(Of String, String)
             'cogemos filtros caracteristicas
             If PanelCumpleCaracteristicas.Checked Then AplicarFiltroCaracteristicas(parametros)

@@ -107,11 +107,10 @@ Partial Public Class Hys_Fachadas
         ' Passing False keeps the existing filtro entries and adds to them.
         If limpiar Then filtro.Clear()
 
-        ' The CTE values are refreshed first, because the filter steps and the thickness
-        ' calculation read valorHR, valorHS, valorHE, valorSI_EI and valorSI_R.
-        UpdateCteValues()
-
         Try
+            ' The CTE values are refreshed first, because the filter steps and the thickness
+            ' calculation read valorHR, valorHS, valorHE, valorSI_EI and valorSI_R.
+            UpdateCteValues()
 
             Dim parametros As New Dictionary(Of String, String)
 

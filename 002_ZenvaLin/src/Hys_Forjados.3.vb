@@ -282,9 +282,9 @@ Partial Public Class Hys_Forjados
         Cursor = Cursors.WaitCursor
         filtrando = True
         If limpiar Then filtro.Clear()
-        UpdateCteValues()
         Dim parametros As New Dictionary(Of String, String)
         Try
+            UpdateCteValues()
 
             ' The characteristics filter follows its check box. The CTE and user filters follow
             ' only the panels' visibility.

@@ -424,8 +424,8 @@ Partial Public Class Hys_Tabiqueria
         If limpiar Then
             filtro.Clear()
         End If
-        UpdateCteValues()
         Try
+            UpdateCteValues()
             Dim configuracion As New Dictionary(Of String, String)
 
             If PanelCumpleCaracteristicas.Checked Then
