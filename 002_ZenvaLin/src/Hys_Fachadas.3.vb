@@ -398,7 +398,7 @@ Partial Public Class Hys_Fachadas
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub

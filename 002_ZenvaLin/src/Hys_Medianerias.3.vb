@@ -485,7 +485,7 @@ Partial Public Class Hys_Medianerias
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
