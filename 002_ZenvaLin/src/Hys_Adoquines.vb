@@ -127,12 +127,12 @@ Public Class Hys_Adoquines
             Dim area As Double = 0
             Dim Longitud As Double = 0
             ' Fills area and Longitud by reference and returns the number of elements. On any
-            ' error, the panel keeps its previous figures.
+            ' error, the panel keeps its previous figures and the error is shown.
             Dim elem As Integer = Familias.GetAreaAndLongitud(nombre, area, Longitud, Familias.FamilyType.Floors)
             PanelFamilia.getdatosFamilia() 'guardo el numero de elemetos
             PanelFamilia.setInformacion(elem, area, Longitud)
         Catch ex As Exception
-
+            msgError.showError("Error FamiliaSeleccionada", ex.Message)
         End Try
     End Sub
     Private Sub ActualizarImagenTrama()

@@ -324,7 +324,7 @@ Public Class Hys_Favoritos
             PanelFamilia.setInformacion(unidades, area, longitud)
 
         Catch ex As Exception
-
+            msgError.showError("Error FamiliaSeleccionada", ex.Message)
         End Try
 
     End Sub

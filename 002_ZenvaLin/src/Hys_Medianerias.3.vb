@@ -146,8 +146,8 @@ Partial Public Class Hys_Medianerias
             Dim area As Double = 0
             Dim longitud As Double = 0
 
-            ' area and longitud are filled in by the call. Any error is swallowed and leaves the
-            ' panel as it was.
+            ' area and longitud are filled in by the call. Any error is shown and leaves the panel
+            ' as it was.
             Dim nElements = RevitUtilities.Familias.GetAreaAndLongitud(nombre, area, longitud, RevitUtilities.Familias.FamilyType.Walls)
 
             PanelFamilia.getdatosFamilia()
@@ -155,7 +155,7 @@ Partial Public Class Hys_Medianerias
             PanelFamilia.setInformacion(nElements, area, longitud)
 
         Catch ex As Exception
-
+            msgError.showError("Error FamiliaSeleccionada", ex.Message)
         End Try
     End Sub
 
