@@ -379,7 +379,7 @@ Public Class Hys_Adoquines
                 Familias.setCurrentElementType(doc, familia, Familias.FamilyType.Floors)
             End If
         Catch ex As Exception
-
+            msgError.showError("No se ha podido insertar la familia.", ex.Message)
         End Try
     End Sub
 
