@@ -137,6 +137,7 @@ Public Class Hys_Adoquines
     End Sub
     Private Sub ActualizarImagenTrama()
         Dim encontrada As Boolean = False
+        Dim imagenAnterior As Image = ImagenAdoquin.Image
         For Each diccionario As Dictionary(Of String, String) In Lista
             ' The first catalogue row matching both the bond pattern and the colour decides the
             ' pattern image. If no row matches, the image is cleared instead of keeping the
@@ -152,6 +153,7 @@ Public Class Hys_Adoquines
         If Not encontrada Then
             ImagenAdoquin.Image = Nothing
         End If
+        If imagenAnterior IsNot Nothing Then imagenAnterior.Dispose()
 
     End Sub
 
@@ -200,7 +202,9 @@ Public Class Hys_Adoquines
             rutaImagen = Me.PimListaFamilias.currentItem.getProperty("Imagen")
             rutaImagen = myDatas.getImage(TypeObject.Adoquines, rutaImagen, "png")
             If rutaImagen Is Nothing = False Then
+                Dim imagenAnterior As Image = Me.Imagen.Image
                 Me.Imagen.Image = Image.FromFile(rutaImagen)
+                If imagenAnterior IsNot Nothing Then imagenAnterior.Dispose()
                 ' Keeps the raw image name, because the legend tooltip builds its page as
                 ' "<name>_leyenda.html" from this Tag. Until an item with an image has been shown,
                 ' the Tag is empty.
