@@ -181,7 +181,7 @@ Public Class Hys_Adoquines
         createFilter()
     End Sub
     Private Sub PimListaFamilias_ItemsFiltrados(items As List(Of PIMItemFamilia)) Handles PimListaFamilias.ItemsFiltrados
-        Dim n As Integer = IIf(items Is Nothing, 0, items.Count)
+        Dim n As Integer = If(items Is Nothing, 0, items.Count)
         ' For example, 14 filtered items show as "14 adoquines encontrados".
         Me.PanelListado.SubTitle = n.ToString + " adoquines encontrados"
         ButtonLeyendaFamilias.BringToFront()

@@ -230,7 +230,7 @@ Partial Public Class Hys_Forjados
 #End Region
 #Region "Panel Listado"
     Private Sub PimListaFamilias_ItemsFiltrados(items As List(Of PIMItemFamilia)) Handles PimListaFamilias.ItemsFiltrados
-        Dim num As Integer = IIf(items Is Nothing, 0, items.Count)
+        Dim num As Integer = If(items Is Nothing, 0, items.Count)
         PanelListado.SubTitle = num & " forjados encontrados"
         ButtonLeyendaFamilias.BringToFront()
         setImageElement()
