@@ -35,7 +35,16 @@ Partial Public Class Hys_Forjados
 
 
                         If filtro_usuario.Id.ToUpper = "SI - EI".ToUpper Then
-                            Dim minimo_anterior As Single = CInt(valorSI_EI)
+                            Dim minimo_anterior As Single
+                            If CType(H_Separacion_Viviendas, System.Windows.Forms.CheckBox).Checked And CType(H_Delimitacion_Sectores, System.Windows.Forms.CheckBox).Checked Then
+                                minimo_anterior = CInt(valorSI_fijo)
+                                Dim pEi As Integer
+                                If Int32.TryParse(valorSI_EI, pEi) AndAlso pEi > minimo_anterior Then minimo_anterior = pEi
+                            ElseIf CType(H_Separacion_Viviendas, System.Windows.Forms.CheckBox).Checked Then
+                                minimo_anterior = CInt(valorSI_fijo)
+                            Else
+                                minimo_anterior = CInt(valorSI_EI)
+                            End If
                             'Se elige el máximo de los dos valores
                             If filtro_usuario.ValueMin > minimo_anterior Then
                                 minimo_anterior = filtro_usuario.ValueMin
