@@ -254,6 +254,7 @@ Namespace RevitAddin
 			' Passing the Revit window handle makes the dialog modal over Revit. Execute blocks
 			' here until the window is closed.
 			frm_ventana.ShowDialog(ApplicationRevit.GetRevitWindowHandle)
+			frm_ventana.Dispose()
 			Return Autodesk.Revit.UI.Result.Succeeded
 		End Function
 	End Class
@@ -308,6 +309,7 @@ Namespace RevitAddin
 				CmdHelper.InsertarFamilia(ventana.currentFamily, ventana.currentRteFile, ventana.actionToExecute, ventana.tipoFamilia, commandData)
 
 			End If
+			ventana.Dispose()
 
 			Return Autodesk.Revit.UI.Result.Succeeded
 		End Function
@@ -341,6 +343,7 @@ Namespace RevitAddin
 				' Partition solutions are always inserted as walls, whatever the form returns.
 				CmdHelper.InsertarFamilia(form.currentFamily, form.currentRteFile, form.actionToExecute, RevitUtilities.Familias.FamilyType.Walls, commandData)
 			End If
+			form.Dispose()
 
 			Return Autodesk.Revit.UI.Result.Succeeded
 		End Function
@@ -373,6 +376,7 @@ Namespace RevitAddin
 				' Facade solutions are also inserted as walls.
 				CmdHelper.InsertarFamilia(form.currentFamily, form.currentRteFile, form.actionToExecute, RevitUtilities.Familias.FamilyType.Walls, commandData)
 			End If
+			form.Dispose()
 
 			Return Autodesk.Revit.UI.Result.Succeeded
 		End Function
@@ -404,6 +408,7 @@ Namespace RevitAddin
 				' Roof solutions are inserted as roofs.
 				CmdHelper.InsertarFamilia(form.currentFamily, form.currentRteFile, form.actionToExecute, RevitUtilities.Familias.FamilyType.Roofs, commandData)
 			End If
+			form.Dispose()
 
 			Return Autodesk.Revit.UI.Result.Succeeded
 		End Function
@@ -435,6 +440,7 @@ Namespace RevitAddin
 				CmdHelper.InsertarFamilia(ventana.currentFamily, ventana.currentRteFile, ventana.actionToExecute, ventana.tipoFamilia, commandData)
 
 			End If
+			ventana.Dispose()
 
 			Return Autodesk.Revit.UI.Result.Succeeded
 		End Function
@@ -467,6 +473,7 @@ Namespace RevitAddin
 				' Floor slab solutions are inserted as floors.
 				CmdHelper.InsertarFamilia(form.currentFamily, form.currentRteFile, form.actionToExecute, RevitUtilities.Familias.FamilyType.Floors, commandData)
 			End If
+			form.Dispose()
 
 			Return Autodesk.Revit.UI.Result.Succeeded
 		End Function

@@ -64,6 +64,7 @@ Namespace RevitAddin
                         frmActualizar.Filelist = filesChanged
 
                         frmActualizar.ShowDialog()
+                        frmActualizar.Dispose()
 
                     Else
                         MessageBox.Show("Actualización cancelada.", "CANCELADO", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)

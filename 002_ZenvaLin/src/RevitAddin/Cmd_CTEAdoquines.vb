@@ -42,6 +42,7 @@ Namespace RevitAddin
                 'Si existe alguna acción a realizar
                 CmdHelper.InsertarFamilia(form.currentFamily, form.currentRteFile, form.actionToExecute, FamilyType.Floors, commandData)
             End If
+            form.Dispose()
             Return Result.Succeeded
 
         End Function

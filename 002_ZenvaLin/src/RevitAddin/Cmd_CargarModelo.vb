@@ -37,6 +37,7 @@ Namespace RevitAddin
                 Dim form As New Hys_CargaModelo With {.fileRelativePath = EdificioReferencia.GetRelativePath(revitVersion)}
                 ' Shown without an owner handle, unlike the dialogs opened with the Revit window.
                 form.ShowDialog()
+                form.Dispose()
             Else
                 MessageBox.Show("No se ha encontrado el fichero del edificio de referencia correspondiente a esta versión." & Environment.NewLine _
                                 & Environment.NewLine & "Compruebe que el existe el fichero:" & Environment.NewLine _

@@ -34,6 +34,7 @@ Namespace RevitAddin
             ' Passing the Revit window handle makes Revit the owner, so the dialog stays in front
             ' of it while open.
             form.ShowDialog(ApplicationRevit.GetRevitWindowHandle)
+            form.Dispose()
 
             Return Result.Succeeded
 

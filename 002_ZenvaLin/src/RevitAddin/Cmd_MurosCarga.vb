@@ -26,6 +26,7 @@ Namespace RevitAddin
             If path = "" Then
                 Dim form = New AvisoMurosCarga
                 form.ShowDialog()
+                form.Dispose()
             Else
                 ' Process.Start opens the path through the shell, so the configured value may be a
                 ' document or a web address.
