@@ -78,7 +78,7 @@ Partial Public Class FormUtilities
         Private Function CrearFiltro() As Dictionary(Of String, String)
             Dim filtro As New Dictionary(Of String, String)
             For Each caract In caracteristicas
-                Dim chequeado As Boolean = CType(caract.check, Windows.Forms.CheckBox).Checked()
+                Dim chequeado As Boolean = caract.check.Checked()
                 If chequeado Then
                     filtro.Add(caract.columna.ToUpper, caract.Combo.Text)
                 End If
@@ -88,7 +88,7 @@ Partial Public Class FormUtilities
 
         Public Function isFiltering() As Boolean
             For Each caract In caracteristicas
-                Dim chequeado As Boolean = CType(caract.check, Windows.Forms.CheckBox).Checked()
+                Dim chequeado As Boolean = caract.check.Checked()
                 If chequeado Then
                     Return True
                 End If

@@ -32,7 +32,7 @@ Public Class FormUtilities
                 End With
 
                 If filtro.check IsNot Nothing Then
-                    AddHandler CType(filtro.check, Windows.Forms.CheckBox).CheckedChanged, AddressOf OptionsTextChanged
+                    AddHandler filtro.check.CheckedChanged, AddressOf OptionsTextChanged
                 End If
             Next
         End Sub

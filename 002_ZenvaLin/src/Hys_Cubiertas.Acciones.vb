@@ -258,7 +258,7 @@ Partial Public Class Hys_Cubiertas
     Private Sub H_Tipo_CheckedChanged(sender As Object, e As EventArgs) Handles H_Tipo.CheckedChanged
         ' While H_Tipo is checked the roof type combo is locked, so the value copied from C_Tipo
         ' cannot be changed here.
-        HS_TipoCubierta.Enabled = Not CType(H_Tipo, CheckBox).Checked
+        HS_TipoCubierta.Enabled = Not H_Tipo.Checked
     End Sub
 
     ''' <summary>

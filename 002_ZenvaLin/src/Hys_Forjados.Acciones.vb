@@ -36,11 +36,11 @@ Partial Public Class Hys_Forjados
 
                         If filtro_usuario.Id.ToUpper = "SI - EI".ToUpper Then
                             Dim minimo_anterior As Single
-                            If CType(H_Separacion_Viviendas, System.Windows.Forms.CheckBox).Checked And CType(H_Delimitacion_Sectores, System.Windows.Forms.CheckBox).Checked Then
+                            If H_Separacion_Viviendas.Checked And H_Delimitacion_Sectores.Checked Then
                                 minimo_anterior = CInt(valorSI_fijo)
                                 Dim pEi As Integer
                                 If Int32.TryParse(valorSI_EI, pEi) AndAlso pEi > minimo_anterior Then minimo_anterior = pEi
-                            ElseIf CType(H_Separacion_Viviendas, System.Windows.Forms.CheckBox).Checked Then
+                            ElseIf H_Separacion_Viviendas.Checked Then
                                 minimo_anterior = CInt(valorSI_fijo)
                             Else
                                 minimo_anterior = CInt(valorSI_EI)

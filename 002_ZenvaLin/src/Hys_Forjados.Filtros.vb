@@ -311,10 +311,10 @@ Partial Public Class Hys_Forjados
     End Sub
 
     Private Sub AplicarFiltroCaracteristicas(ByRef parametros As Dictionary(Of String, String))
-        If CType(H_Tipo, System.Windows.Forms.CheckBox).Checked Then
+        If H_Tipo.Checked Then
             parametros.Add("SE - Tipo de forjado".ToUpper, C_Tipo.Text)
         End If
-        If CType(H_Canto_Forjado, System.Windows.Forms.CheckBox).Checked Then
+        If H_Canto_Forjado.Checked Then
             parametros.Add("SE - Canto del forjado (cm)".ToUpper, C_Canto_Forjado.Text)
         End If
     End Sub
@@ -322,9 +322,9 @@ Partial Public Class Hys_Forjados
     Private Sub AplicarFiltrosCte(ByRef parametros As Dictionary(Of String, String))
         ' pilar hr
         If PimCteHR.Checked Then
-            If CType(H_HR_OpcionGeneral, System.Windows.Forms.CheckBox).Checked Then
+            If H_HR_OpcionGeneral.Checked Then
 
-                If CType(H_HR_Otras, System.Windows.Forms.CheckBox).Checked Then
+                If H_HR_Otras.Checked Then
                     ' If the text is not a number, the implicit conversion throws and the box is
                     ' reset. For m and Ra the bound then stays at 0.
                     Dim numm As Integer = 0
@@ -354,7 +354,7 @@ Partial Public Class Hys_Forjados
                     parametros.Add("HR - RA (dBA)".ToUpper, "#>=" & numRa.ToString)
                     parametros.Add("HR - Ln,w".ToUpper, "#<=" & numLn.ToString)
                 End If
-            ElseIf CType(H_HR_OpcionSimplificada, System.Windows.Forms.CheckBox).Checked Then
+            ElseIf H_HR_OpcionSimplificada.Checked Then
                 ' The simplified option takes the text as given, with no numeric check.
                 parametros.Add("HR - m (Kg/m2)".ToUpper, "#>=" & cteHR_ForjadoM.Text)
                 parametros.Add("HR - RA (dBA)".ToUpper, "#>=" & cteHR_ForjadoRa.Text)
@@ -403,7 +403,7 @@ Partial Public Class Hys_Forjados
 
         'pilar si
         If PimCteSI.Checked Then
-            If CType(H_Separacion_Viviendas, System.Windows.Forms.CheckBox).Checked And CType(H_Delimitacion_Sectores, System.Windows.Forms.CheckBox).Checked Then
+            If H_Separacion_Viviendas.Checked And H_Delimitacion_Sectores.Checked Then
                 Try
                     ' When both requirements apply, the higher EI wins. For example, EI 90 against
                     ' a fixed 60 gives "#>=90". If either value is not an integer, only the fixed
@@ -417,9 +417,9 @@ Partial Public Class Hys_Forjados
                 Catch ex As Exception
                     parametros.Add("SI - EI".ToUpper, "#>=" & valorSI_fijo)
                 End Try
-            ElseIf CType(H_Separacion_Viviendas, System.Windows.Forms.CheckBox).Checked Then
+            ElseIf H_Separacion_Viviendas.Checked Then
                 parametros.Add("SI - EI".ToUpper, "#>=" & valorSI_fijo)
-            ElseIf CType(H_Delimitacion_Sectores, System.Windows.Forms.CheckBox).Checked Then
+            ElseIf H_Delimitacion_Sectores.Checked Then
                 Try
                     ' Converted only to check that the value is numeric. If it is not, no EI
                     ' condition is added.
