@@ -89,7 +89,7 @@ Partial Public Class Hys_Tabiqueria
         ' ToUpper, so they must stay upper-case.
         parametros.Add("PROPIEDADES PROTECCIÓN FRENTE AL FUEGO EI", "#>=" & vEi.ToString)
       ElseIf SI_Separacion.Checked Then
-        parametros.Add("PROPIEDADES PROTECCIÓN FRENTE AL FUEGO EI", "#>=60")
+        parametros.Add("PROPIEDADES PROTECCIÓN FRENTE AL FUEGO EI", "#>=" & valorSI_Fijo)
       ElseIf SI_Delimitacion.Checked Then
         parametros.Add("PROPIEDADES PROTECCIÓN FRENTE AL FUEGO EI", "#>=" & valorSI_EI)
       End If

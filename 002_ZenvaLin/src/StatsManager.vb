@@ -178,7 +178,7 @@ Public Class StatsNet
         Dim json As String = JsonConvert.SerializeObject(stats)
 
         Using client As New WebClientEx
-        client.Timeout = 2000
+        client.Timeout = SERVER_TIMEOUT
 
         Try
 
