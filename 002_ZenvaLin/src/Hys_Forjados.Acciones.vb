@@ -35,16 +35,8 @@ Partial Public Class Hys_Forjados
 
 
                         If filtro_usuario.Id.ToUpper = "SI - EI".ToUpper Then
-                            Dim minimo_anterior As Single
-                            If H_Separacion_Viviendas.Checked And H_Delimitacion_Sectores.Checked Then
-                                minimo_anterior = CInt(valorSI_fijo)
-                                Dim pEi As Integer
-                                If Int32.TryParse(valorSI_EI, pEi) AndAlso pEi > minimo_anterior Then minimo_anterior = pEi
-                            ElseIf H_Separacion_Viviendas.Checked Then
-                                minimo_anterior = CInt(valorSI_fijo)
-                            Else
-                                minimo_anterior = CInt(valorSI_EI)
-                            End If
+                            ' Starts from the EI minimum AplicarFiltrosCte wrote, "#>=" & value.
+                            Dim minimo_anterior As Single = CInt(parametros("SI - EI".ToUpper).Substring(3))
                             'Se elige el máximo de los dos valores
                             If filtro_usuario.ValueMin > minimo_anterior Then
                                 minimo_anterior = filtro_usuario.ValueMin

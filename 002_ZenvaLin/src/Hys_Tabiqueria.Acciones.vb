@@ -113,16 +113,8 @@ Partial Public Class Hys_Tabiqueria
           parametros.Add(f.Id.ToUpper(), "#<>" & f.ValueMin & "#" & f.ValueMax)
         Else
           If f.Id.ToUpper() = "PROPIEDADES PROTECCIÓN FRENTE AL FUEGO EI".ToUpper() Then
-            Dim s As Single
-            If SI_Separacion.Checked And SI_Delimitacion.Checked Then
-              s = Convert.ToInt32(valorSI_Fijo)
-              Dim pEi As Integer
-              If Int32.TryParse(valorSI_EI, pEi) AndAlso pEi > s Then s = pEi
-            ElseIf SI_Separacion.Checked Then
-              s = Convert.ToInt32(valorSI_Fijo)
-            Else
-              s = CInt(valorSI_EI)
-            End If
+            ' Starts from the EI minimum AplicarFiltrosCte wrote, "#>=" & value.
+            Dim s As Single = CInt(parametros.Item("PROPIEDADES PROTECCIÓN FRENTE AL FUEGO EI".ToUpper()).Substring(3))
             If f.ValueMin > s Then s = f.ValueMin
             parametros.Item("PROPIEDADES PROTECCIÓN FRENTE AL FUEGO EI".ToUpper()) = "#<>" & s & "#" & f.ValueMax
           ElseIf f.Id.ToUpper() = "PROPIEDADES PROTECCIÓN FRENTE AL FUEGO R".ToUpper() Then
