@@ -1,9 +1,10 @@
 Public Class PIMFavoritosItem
+    Private eliminado As Boolean = False
     ''' <summary>
-    ''' Visible is also False while any parent is hidden.
+    ''' False once the user has removed the item, also while its form is hidden.
     ''' </summary>
     Public Function IsEnabled() As Boolean
-        Return Visible
+        Return Not eliminado
     End Function
     Public Property Nombre As String
         Get
@@ -29,6 +30,7 @@ Public Class PIMFavoritosItem
     ''' it.
     ''' </summary>
     Private Sub ButtonRemove_Click(sender As Object, e As EventArgs) Handles ButtonRemove.Click
+        eliminado = True
         Visible = False
     End Sub
 End Class

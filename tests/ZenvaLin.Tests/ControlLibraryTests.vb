@@ -71,4 +71,22 @@ Public Class ControlLibraryTests
         Assert.Equal(12.5F, Convert.ToSingle("12.5", Filtrados.GetDecimalFormat("12.5")))
     End Sub
 
+    <Fact>
+    Public Sub FavouritesSectionKeepsItsListWhileHidden()
+        Dim vistos As New List(Of String)
+        Ui.Run(Sub()
+                   Using f As New Form, seccion As New PIMFavoritosSeccion
+                       f.Controls.Add(seccion)
+                       seccion.SetFavorites(New List(Of BasicSolution) From {New BasicSolution("A", "a"), New BasicSolution("B", "b")})
+                       f.Show()
+                       seccion.PanelItems.Controls.OfType(Of PIMFavoritosItem)().Last().ButtonRemove.PerformClick()
+                       vistos.Add(String.Join(",", seccion.GetFavorites().Select(Function(b) b.referencia)))
+                       ' Closing hides the form before its favourites are read.
+                       f.Hide()
+                       vistos.Add(String.Join(",", seccion.GetFavorites().Select(Function(b) b.referencia)))
+                   End Using
+               End Sub)
+        Assert.Equal({"A", "A"}, vistos)
+    End Sub
+
 End Class
