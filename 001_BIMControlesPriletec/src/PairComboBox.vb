@@ -54,10 +54,9 @@ Public Class PairComboBox
     End Function
 
     Public Function GetSelectedPair() As KeyValuePair(Of String, String)
-        ' There is no Try here, so text without the separator makes part 1 throw; SelectedSecond
-        ' returns "" instead.
+        ' Text without the separator gives "" as the second value, as SelectedSecond does.
         Dim first = Me.Text.Split(New String() {separator}, StringSplitOptions.None)(0).Trim()
-        Dim second = Me.Text.Split(New String() {separator}, StringSplitOptions.None)(1).Trim()
+        Dim second = SelectedSecond()
 
         Return (New KeyValuePair(Of String, String)(first, second))
     End Function

@@ -89,4 +89,11 @@ Public Class ControlLibraryTests
         Assert.Equal({"A", "A"}, vistos)
     End Sub
 
+    <Fact>
+    Public Sub PairWithoutSeparatorHasAnEmptySecond()
+        Using combo As New PairComboBox With {.Text = "45"}
+            Assert.Equal(New KeyValuePair(Of String, String)("45", ""), combo.GetSelectedPair())
+        End Using
+    End Sub
+
 End Class
