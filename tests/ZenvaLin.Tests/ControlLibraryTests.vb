@@ -91,9 +91,15 @@ Public Class ControlLibraryTests
 
     <Fact>
     Public Sub PairWithoutSeparatorHasAnEmptySecond()
-        Using combo As New PairComboBox With {.Text = "45"}
-            Assert.Equal(New KeyValuePair(Of String, String)("45", ""), combo.GetSelectedPair())
-        End Using
+        Dim par As KeyValuePair(Of String, String) = Nothing
+        ' On the UI thread: Mono posts every form's async completions (the updater's downloads)
+        ' to the thread that made the first control, and a test thread runs no message loop.
+        Ui.Run(Sub()
+                   Using combo As New PairComboBox With {.Text = "45"}
+                       par = combo.GetSelectedPair()
+                   End Using
+               End Sub)
+        Assert.Equal(New KeyValuePair(Of String, String)("45", ""), par)
     End Sub
 
 End Class
